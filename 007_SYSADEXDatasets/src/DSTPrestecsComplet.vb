@@ -1,0 +1,2 @@
+Partial Class DSTPrestecsComplet
+End Class

@@ -1,0 +1,3 @@
+Public Class TransformadorDadesPrestecs
+
+End Class
