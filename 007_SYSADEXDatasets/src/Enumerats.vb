@@ -10,12 +10,16 @@ Public Enum eEstatPrestec
     Pendents = 1
     Finalitzats = 2
     Pendents15dies = 3   ' estàn pendents a 15 dies de la data de retorn
+    PrestecsTots = 0
+    PrestecsCaducatsINOTornats = 1
+    PrestecsTornats = 2
+    PrestecsCaducats = 3
 
 End Enum
 
 Public Enum eNivellAnalisi
-    JM = 0
-    PM = 1
-    AH = 2
-    CH = 3
+    M = 0
+    N = 1
+    Z = 2
+    PS = 3
 End Enum
