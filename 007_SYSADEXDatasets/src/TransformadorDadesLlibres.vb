@@ -44,6 +44,61 @@ Public Class TransformadorDadesLlibres
     End Function
 
 
+    ''' <summary>
+    ''' Obté les dades de la rejilla de llibres: una fila per llibre
+    ''' </summary>
+    ''' <param name="llibres">Llibres amb els seus camps (LLIBRE_CLAU_VALOR)</param>
+    ''' <returns>DataSet amb una fila a LLIBRES_REJILLA per cada llibre</returns>
+    Public Shared Function ObtenirDadesLlibresRejilla(ByVal llibres As List(Of LLIBRE)) As DSTLlibresRejilla
+        Dim ds As New DSTLlibresRejilla
+        For Each llibre As LLIBRE In llibres
+            Dim fila As DSTLlibresRejilla.LLIBRES_REJILLARow = ds.LLIBRES_REJILLA.NewLLIBRES_REJILLARow
+            fila.ID_LLIBRE = llibre.ID_LLIBRE
+            fila.DESC_DOMINI = CType(llibre.DOMINI, eTipusDomini).ToString
+            OmplirDadesLlibre(fila, llibre)
+            ds.LLIBRES_REJILLA.AddLLIBRES_REJILLARow(fila)
+        Next
+        Return ds
+    End Function
+
+    ''' <summary>
+    ''' Omple les columnes del llibre que tenen en comú les rejilles de llibres i de préstecs: el tipus i els valors dels camps
+    ''' </summary>
+    ''' <param name="fila">Fila amb les columnes DESC_TIPUS, SIGNATURA, TITOL, AUTOR, ISBN, ISSN, LLOC_PUB, TEMA i DATA_ENTRADA</param>
+    ''' <param name="llibre">Llibre amb els seus camps; un camp que no hi és deixa la columna buida i un de repetit hi deixa el darrer valor</param>
+    Friend Shared Sub OmplirDadesLlibre(ByVal fila As DataRow, ByVal llibre As LLIBRE)
+        fila("DESC_TIPUS") = CType(llibre.TIPUS, eTipusPublicacio).ToString
+        For Each clauValor As LLIBRE_CLAU_VALOR In llibre.LLIBRE_CLAU_VALOR
+            Select Case clauValor.CLAU
+                Case CAMP_SIGNATURA : fila("SIGNATURA") = LlegirValorCamp(clauValor)
+                Case CAMP_TITOL : fila("TITOL") = LlegirValorCamp(clauValor)
+                Case CAMP_AUTOR : fila("AUTOR") = LlegirValorCamp(clauValor)
+                Case CAMP_ISBN : fila("ISBN") = LlegirValorCamp(clauValor)
+                Case CAMP_ISSN : fila("ISSN") = LlegirValorCamp(clauValor)
+                Case CAMP_LLOC_PUB : fila("LLOC_PUB") = LlegirValorCamp(clauValor)
+                Case CAMP_TEMA : fila("TEMA") = LlegirValorCamp(clauValor)
+                Case CAMP_DATA_ENTRADA
+                    ' Els formularis guarden la data d'entrada com a aaaammdd
+                    Dim data As Date
+                    If Date.TryParseExact(clauValor.VALOR, "yyyyMMdd", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, data) Then fila("DATA_ENTRADA") = data
+            End Select
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Valor d'un camp tal com es mostra: els formularis guarden en XML (&lt;Cnnn&gt;&lt;A&gt;…&lt;/A&gt;…&lt;/Cnnn&gt;) els camps amb subcamps, i la resta tal qual
+    ''' </summary>
+    ''' <param name="clauValor">Camp del llibre</param>
+    ''' <returns>El subcamp A d'un camp en XML (de l'autor, nom i cognoms) o el valor tal qual</returns>
+    Private Shared Function LlegirValorCamp(ByVal clauValor As LLIBRE_CLAU_VALOR) As String
+        Dim valor As String = clauValor.VALOR
+        If Not valor.StartsWith("<C" & clauValor.CLAU & ">") Then Return valor
+        If clauValor.CLAU = CAMP_AUTOR Then
+            Return (LlegirValorTagXML(valor, CAMP_AUTOR, "A") & " " & LlegirValorTagXML(valor, CAMP_AUTOR, "B")).Trim
+        End If
+        Return LlegirValorTagXML(valor, clauValor.CLAU, "A")
+    End Function
+
     Public Shared Function GetMetadadesCampsSYSADEXLlibre() As Stream
         Dim execute As Assembly = Assembly.GetExecutingAssembly
         Dim stream As Stream = execute.GetManifestResourceStream("SYSADEX.Datasets.DSMetadadesCampsSysadexLlibre.xml") 'namespace + name resource

@@ -5,16 +5,16 @@
  Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
  Global.System.ComponentModel.ToolboxItem(true),  _
  Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- Global.System.Xml.Serialization.XmlRootAttribute("DSTCampsMarc"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("DSTCampsSysadexLlibre"),  _
  Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
-Public Class DSTCampsMarc
+Public Class DSTCampsSysadexLlibre
     Inherits Global.System.Data.DataSet
     
-    Private tableCAMPS_MARK As CAMPS_MARKDataTable
+    Private tableCAMPS_SYSADEXLlibre As CAMPS_SYSADEXLlibreDataTable
     
-    Private tableSUBCAMPS_MARK As SUBCAMPS_MARKDataTable
+    Private tableSUBCAMPS_SYSADEXLlibre As SUBCAMPS_SYSADEXLlibreDataTable
     
-    Private relationFK_CAMPS_MARK_SUBCAMPS_MARK As Global.System.Data.DataRelation
+    Private relationFK_CAMPS_SYSADEXLlibre_SUBCAMPS_SYSADEXLlibre As Global.System.Data.DataRelation
     
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
@@ -45,11 +45,11 @@ Public Class DSTCampsMarc
         If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
             ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
-            If (Not (ds.Tables("CAMPS_MARK")) Is Nothing) Then
-                MyBase.Tables.Add(New CAMPS_MARKDataTable(ds.Tables("CAMPS_MARK")))
+            If (Not (ds.Tables("CAMPS_SYSADEXLlibre")) Is Nothing) Then
+                MyBase.Tables.Add(New CAMPS_SYSADEXLlibreDataTable(ds.Tables("CAMPS_SYSADEXLlibre")))
             End If
-            If (Not (ds.Tables("SUBCAMPS_MARK")) Is Nothing) Then
-                MyBase.Tables.Add(New SUBCAMPS_MARKDataTable(ds.Tables("SUBCAMPS_MARK")))
+            If (Not (ds.Tables("SUBCAMPS_SYSADEXLlibre")) Is Nothing) Then
+                MyBase.Tables.Add(New SUBCAMPS_SYSADEXLlibreDataTable(ds.Tables("SUBCAMPS_SYSADEXLlibre")))
             End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
@@ -72,9 +72,9 @@ Public Class DSTCampsMarc
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property CAMPS_MARK() As CAMPS_MARKDataTable
+    Public ReadOnly Property CAMPS_SYSADEXLlibre() As CAMPS_SYSADEXLlibreDataTable
         Get
-            Return Me.tableCAMPS_MARK
+            Return Me.tableCAMPS_SYSADEXLlibre
         End Get
     End Property
     
@@ -82,9 +82,9 @@ Public Class DSTCampsMarc
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property SUBCAMPS_MARK() As SUBCAMPS_MARKDataTable
+    Public ReadOnly Property SUBCAMPS_SYSADEXLlibre() As SUBCAMPS_SYSADEXLlibreDataTable
         Get
-            Return Me.tableSUBCAMPS_MARK
+            Return Me.tableSUBCAMPS_SYSADEXLlibre
         End Get
     End Property
     
@@ -130,7 +130,7 @@ Public Class DSTCampsMarc
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Overrides Function Clone() As Global.System.Data.DataSet
-        Dim cln As DSTCampsMarc = CType(MyBase.Clone,DSTCampsMarc)
+        Dim cln As DSTCampsSysadexLlibre = CType(MyBase.Clone,DSTCampsSysadexLlibre)
         cln.InitVars
         cln.SchemaSerializationMode = Me.SchemaSerializationMode
         Return cln
@@ -155,11 +155,11 @@ Public Class DSTCampsMarc
             Me.Reset
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
             ds.ReadXml(reader)
-            If (Not (ds.Tables("CAMPS_MARK")) Is Nothing) Then
-                MyBase.Tables.Add(New CAMPS_MARKDataTable(ds.Tables("CAMPS_MARK")))
+            If (Not (ds.Tables("CAMPS_SYSADEXLlibre")) Is Nothing) Then
+                MyBase.Tables.Add(New CAMPS_SYSADEXLlibreDataTable(ds.Tables("CAMPS_SYSADEXLlibre")))
             End If
-            If (Not (ds.Tables("SUBCAMPS_MARK")) Is Nothing) Then
-                MyBase.Tables.Add(New SUBCAMPS_MARKDataTable(ds.Tables("SUBCAMPS_MARK")))
+            If (Not (ds.Tables("SUBCAMPS_SYSADEXLlibre")) Is Nothing) Then
+                MyBase.Tables.Add(New SUBCAMPS_SYSADEXLlibreDataTable(ds.Tables("SUBCAMPS_SYSADEXLlibre")))
             End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
@@ -193,52 +193,52 @@ Public Class DSTCampsMarc
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Friend Overloads Sub InitVars(ByVal initTable As Boolean)
-        Me.tableCAMPS_MARK = CType(MyBase.Tables("CAMPS_MARK"),CAMPS_MARKDataTable)
+        Me.tableCAMPS_SYSADEXLlibre = CType(MyBase.Tables("CAMPS_SYSADEXLlibre"),CAMPS_SYSADEXLlibreDataTable)
         If (initTable = true) Then
-            If (Not (Me.tableCAMPS_MARK) Is Nothing) Then
-                Me.tableCAMPS_MARK.InitVars
+            If (Not (Me.tableCAMPS_SYSADEXLlibre) Is Nothing) Then
+                Me.tableCAMPS_SYSADEXLlibre.InitVars
             End If
         End If
-        Me.tableSUBCAMPS_MARK = CType(MyBase.Tables("SUBCAMPS_MARK"),SUBCAMPS_MARKDataTable)
+        Me.tableSUBCAMPS_SYSADEXLlibre = CType(MyBase.Tables("SUBCAMPS_SYSADEXLlibre"),SUBCAMPS_SYSADEXLlibreDataTable)
         If (initTable = true) Then
-            If (Not (Me.tableSUBCAMPS_MARK) Is Nothing) Then
-                Me.tableSUBCAMPS_MARK.InitVars
+            If (Not (Me.tableSUBCAMPS_SYSADEXLlibre) Is Nothing) Then
+                Me.tableSUBCAMPS_SYSADEXLlibre.InitVars
             End If
         End If
-        Me.relationFK_CAMPS_MARK_SUBCAMPS_MARK = Me.Relations("FK_CAMPS_MARK_SUBCAMPS_MARK")
+        Me.relationFK_CAMPS_SYSADEXLlibre_SUBCAMPS_SYSADEXLlibre = Me.Relations("FK_CAMPS_SYSADEXLlibre_SUBCAMPS_SYSADEXLlibre")
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Private Sub InitClass()
-        Me.DataSetName = "DSTCampsMarc"
+        Me.DataSetName = "DSTCampsSysadexLlibre"
         Me.Prefix = ""
-        Me.Namespace = "http://tempuri.org/DSTCampsMarc.xsd"
+        Me.Namespace = "http://tempuri.org/DSTCampsSysadexLlibre.xsd"
         Me.EnforceConstraints = true
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
-        Me.tableCAMPS_MARK = New CAMPS_MARKDataTable()
-        MyBase.Tables.Add(Me.tableCAMPS_MARK)
-        Me.tableSUBCAMPS_MARK = New SUBCAMPS_MARKDataTable()
-        MyBase.Tables.Add(Me.tableSUBCAMPS_MARK)
+        Me.tableCAMPS_SYSADEXLlibre = New CAMPS_SYSADEXLlibreDataTable()
+        MyBase.Tables.Add(Me.tableCAMPS_SYSADEXLlibre)
+        Me.tableSUBCAMPS_SYSADEXLlibre = New SUBCAMPS_SYSADEXLlibreDataTable()
+        MyBase.Tables.Add(Me.tableSUBCAMPS_SYSADEXLlibre)
         Dim fkc As Global.System.Data.ForeignKeyConstraint
-        fkc = New Global.System.Data.ForeignKeyConstraint("FK_CAMPS_MARK_SUBCAMPS_MARK", New Global.System.Data.DataColumn() {Me.tableCAMPS_MARK.NUM_CAMPColumn}, New Global.System.Data.DataColumn() {Me.tableSUBCAMPS_MARK.NUM_CAMPColumn})
-        Me.tableSUBCAMPS_MARK.Constraints.Add(fkc)
+        fkc = New Global.System.Data.ForeignKeyConstraint("FK_CAMPS_SYSADEXLlibre_SUBCAMPS_SYSADEXLlibre", New Global.System.Data.DataColumn() {Me.tableCAMPS_SYSADEXLlibre.NUM_CAMPColumn}, New Global.System.Data.DataColumn() {Me.tableSUBCAMPS_SYSADEXLlibre.NUM_CAMPColumn})
+        Me.tableSUBCAMPS_SYSADEXLlibre.Constraints.Add(fkc)
         fkc.AcceptRejectRule = Global.System.Data.AcceptRejectRule.None
         fkc.DeleteRule = Global.System.Data.Rule.Cascade
         fkc.UpdateRule = Global.System.Data.Rule.Cascade
-        Me.relationFK_CAMPS_MARK_SUBCAMPS_MARK = New Global.System.Data.DataRelation("FK_CAMPS_MARK_SUBCAMPS_MARK", New Global.System.Data.DataColumn() {Me.tableCAMPS_MARK.NUM_CAMPColumn}, New Global.System.Data.DataColumn() {Me.tableSUBCAMPS_MARK.NUM_CAMPColumn}, false)
-        Me.Relations.Add(Me.relationFK_CAMPS_MARK_SUBCAMPS_MARK)
+        Me.relationFK_CAMPS_SYSADEXLlibre_SUBCAMPS_SYSADEXLlibre = New Global.System.Data.DataRelation("FK_CAMPS_SYSADEXLlibre_SUBCAMPS_SYSADEXLlibre", New Global.System.Data.DataColumn() {Me.tableCAMPS_SYSADEXLlibre.NUM_CAMPColumn}, New Global.System.Data.DataColumn() {Me.tableSUBCAMPS_SYSADEXLlibre.NUM_CAMPColumn}, false)
+        Me.Relations.Add(Me.relationFK_CAMPS_SYSADEXLlibre_SUBCAMPS_SYSADEXLlibre)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Private Function ShouldSerializeCAMPS_MARK() As Boolean
+    Private Function ShouldSerializeCAMPS_SYSADEXLlibre() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Private Function ShouldSerializeSUBCAMPS_MARK() As Boolean
+    Private Function ShouldSerializeSUBCAMPS_SYSADEXLlibre() As Boolean
         Return false
     End Function
     
@@ -253,7 +253,7 @@ Public Class DSTCampsMarc
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
-        Dim ds As DSTCampsMarc = New DSTCampsMarc()
+        Dim ds As DSTCampsSysadexLlibre = New DSTCampsSysadexLlibre()
         Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
         Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
         Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
@@ -301,18 +301,18 @@ Public Class DSTCampsMarc
     End Function
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Public Delegate Sub CAMPS_MARKRowChangeEventHandler(ByVal sender As Object, ByVal e As CAMPS_MARKRowChangeEvent)
+    Public Delegate Sub CAMPS_SYSADEXLlibreRowChangeEventHandler(ByVal sender As Object, ByVal e As CAMPS_SYSADEXLlibreRowChangeEvent)
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Public Delegate Sub SUBCAMPS_MARKRowChangeEventHandler(ByVal sender As Object, ByVal e As SUBCAMPS_MARKRowChangeEvent)
+    Public Delegate Sub SUBCAMPS_SYSADEXLlibreRowChangeEventHandler(ByVal sender As Object, ByVal e As SUBCAMPS_SYSADEXLlibreRowChangeEvent)
     
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class CAMPS_MARKDataTable
-        Inherits Global.System.Data.TypedTableBase(Of CAMPS_MARKRow)
+    Public Class CAMPS_SYSADEXLlibreDataTable
+        Inherits Global.System.Data.TypedTableBase(Of CAMPS_SYSADEXLlibreRow)
         
         Private columnNUM_CAMP As Global.System.Data.DataColumn
         
@@ -324,7 +324,7 @@ Public Class DSTCampsMarc
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "CAMPS_MARK"
+            Me.TableName = "CAMPS_SYSADEXLlibre"
             Me.BeginInit
             Me.InitClass
             Me.EndInit
@@ -390,50 +390,50 @@ Public Class DSTCampsMarc
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As CAMPS_MARKRow
+        Public Default ReadOnly Property Item(ByVal index As Integer) As CAMPS_SYSADEXLlibreRow
             Get
-                Return CType(Me.Rows(index),CAMPS_MARKRow)
+                Return CType(Me.Rows(index),CAMPS_SYSADEXLlibreRow)
             End Get
         End Property
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event CAMPS_MARKRowChanging As CAMPS_MARKRowChangeEventHandler
+        Public Event CAMPS_SYSADEXLlibreRowChanging As CAMPS_SYSADEXLlibreRowChangeEventHandler
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event CAMPS_MARKRowChanged As CAMPS_MARKRowChangeEventHandler
+        Public Event CAMPS_SYSADEXLlibreRowChanged As CAMPS_SYSADEXLlibreRowChangeEventHandler
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event CAMPS_MARKRowDeleting As CAMPS_MARKRowChangeEventHandler
+        Public Event CAMPS_SYSADEXLlibreRowDeleting As CAMPS_SYSADEXLlibreRowChangeEventHandler
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event CAMPS_MARKRowDeleted As CAMPS_MARKRowChangeEventHandler
+        Public Event CAMPS_SYSADEXLlibreRowDeleted As CAMPS_SYSADEXLlibreRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddCAMPS_MARKRow(ByVal row As CAMPS_MARKRow)
+        Public Overloads Sub AddCAMPS_SYSADEXLlibreRow(ByVal row As CAMPS_SYSADEXLlibreRow)
             Me.Rows.Add(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddCAMPS_MARKRow(ByVal NUM_CAMP As Integer, ByVal DESCRIPCIO As String, ByVal ES_REPLICABLE As Boolean) As CAMPS_MARKRow
-            Dim rowCAMPS_MARKRow As CAMPS_MARKRow = CType(Me.NewRow,CAMPS_MARKRow)
+        Public Overloads Function AddCAMPS_SYSADEXLlibreRow(ByVal NUM_CAMP As Integer, ByVal DESCRIPCIO As String, ByVal ES_REPLICABLE As Boolean) As CAMPS_SYSADEXLlibreRow
+            Dim rowCAMPS_SYSADEXLlibreRow As CAMPS_SYSADEXLlibreRow = CType(Me.NewRow,CAMPS_SYSADEXLlibreRow)
             Dim columnValuesArray() As Object = New Object() {NUM_CAMP, DESCRIPCIO, ES_REPLICABLE}
-            rowCAMPS_MARKRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowCAMPS_MARKRow)
-            Return rowCAMPS_MARKRow
+            rowCAMPS_SYSADEXLlibreRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowCAMPS_SYSADEXLlibreRow)
+            Return rowCAMPS_SYSADEXLlibreRow
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByNUM_CAMP(ByVal NUM_CAMP As Integer) As CAMPS_MARKRow
-            Return CType(Me.Rows.Find(New Object() {NUM_CAMP}),CAMPS_MARKRow)
+        Public Function FindByNUM_CAMP(ByVal NUM_CAMP As Integer) As CAMPS_SYSADEXLlibreRow
+            Return CType(Me.Rows.Find(New Object() {NUM_CAMP}),CAMPS_SYSADEXLlibreRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As CAMPS_MARKDataTable = CType(MyBase.Clone,CAMPS_MARKDataTable)
+            Dim cln As CAMPS_SYSADEXLlibreDataTable = CType(MyBase.Clone,CAMPS_SYSADEXLlibreDataTable)
             cln.InitVars
             Return cln
         End Function
@@ -441,7 +441,7 @@ Public Class DSTCampsMarc
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New CAMPS_MARKDataTable()
+            Return New CAMPS_SYSADEXLlibreDataTable()
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -472,28 +472,28 @@ Public Class DSTCampsMarc
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewCAMPS_MARKRow() As CAMPS_MARKRow
-            Return CType(Me.NewRow,CAMPS_MARKRow)
+        Public Function NewCAMPS_SYSADEXLlibreRow() As CAMPS_SYSADEXLlibreRow
+            Return CType(Me.NewRow,CAMPS_SYSADEXLlibreRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New CAMPS_MARKRow(builder)
+            Return New CAMPS_SYSADEXLlibreRow(builder)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(CAMPS_MARKRow)
+            Return GetType(CAMPS_SYSADEXLlibreRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
-            If (Not (Me.CAMPS_MARKRowChangedEvent) Is Nothing) Then
-                RaiseEvent CAMPS_MARKRowChanged(Me, New CAMPS_MARKRowChangeEvent(CType(e.Row,CAMPS_MARKRow), e.Action))
+            If (Not (Me.CAMPS_SYSADEXLlibreRowChangedEvent) Is Nothing) Then
+                RaiseEvent CAMPS_SYSADEXLlibreRowChanged(Me, New CAMPS_SYSADEXLlibreRowChangeEvent(CType(e.Row,CAMPS_SYSADEXLlibreRow), e.Action))
             End If
         End Sub
         
@@ -501,8 +501,8 @@ Public Class DSTCampsMarc
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
-            If (Not (Me.CAMPS_MARKRowChangingEvent) Is Nothing) Then
-                RaiseEvent CAMPS_MARKRowChanging(Me, New CAMPS_MARKRowChangeEvent(CType(e.Row,CAMPS_MARKRow), e.Action))
+            If (Not (Me.CAMPS_SYSADEXLlibreRowChangingEvent) Is Nothing) Then
+                RaiseEvent CAMPS_SYSADEXLlibreRowChanging(Me, New CAMPS_SYSADEXLlibreRowChangeEvent(CType(e.Row,CAMPS_SYSADEXLlibreRow), e.Action))
             End If
         End Sub
         
@@ -510,8 +510,8 @@ Public Class DSTCampsMarc
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
-            If (Not (Me.CAMPS_MARKRowDeletedEvent) Is Nothing) Then
-                RaiseEvent CAMPS_MARKRowDeleted(Me, New CAMPS_MARKRowChangeEvent(CType(e.Row,CAMPS_MARKRow), e.Action))
+            If (Not (Me.CAMPS_SYSADEXLlibreRowDeletedEvent) Is Nothing) Then
+                RaiseEvent CAMPS_SYSADEXLlibreRowDeleted(Me, New CAMPS_SYSADEXLlibreRowChangeEvent(CType(e.Row,CAMPS_SYSADEXLlibreRow), e.Action))
             End If
         End Sub
         
@@ -519,14 +519,14 @@ Public Class DSTCampsMarc
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
-            If (Not (Me.CAMPS_MARKRowDeletingEvent) Is Nothing) Then
-                RaiseEvent CAMPS_MARKRowDeleting(Me, New CAMPS_MARKRowChangeEvent(CType(e.Row,CAMPS_MARKRow), e.Action))
+            If (Not (Me.CAMPS_SYSADEXLlibreRowDeletingEvent) Is Nothing) Then
+                RaiseEvent CAMPS_SYSADEXLlibreRowDeleting(Me, New CAMPS_SYSADEXLlibreRowChangeEvent(CType(e.Row,CAMPS_SYSADEXLlibreRow), e.Action))
             End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveCAMPS_MARKRow(ByVal row As CAMPS_MARKRow)
+        Public Sub RemoveCAMPS_SYSADEXLlibreRow(ByVal row As CAMPS_SYSADEXLlibreRow)
             Me.Rows.Remove(row)
         End Sub
         
@@ -535,7 +535,7 @@ Public Class DSTCampsMarc
         Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
             Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
-            Dim ds As DSTCampsMarc = New DSTCampsMarc()
+            Dim ds As DSTCampsSysadexLlibre = New DSTCampsSysadexLlibre()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
             any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
@@ -553,7 +553,7 @@ Public Class DSTCampsMarc
             type.Attributes.Add(attribute1)
             Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
             attribute2.Name = "tableTypeName"
-            attribute2.FixedValue = "CAMPS_MARKDataTable"
+            attribute2.FixedValue = "CAMPS_SYSADEXLlibreDataTable"
             type.Attributes.Add(attribute2)
             type.Particle = sequence
             Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
@@ -602,8 +602,8 @@ Public Class DSTCampsMarc
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class SUBCAMPS_MARKDataTable
-        Inherits Global.System.Data.TypedTableBase(Of SUBCAMPS_MARKRow)
+    Public Class SUBCAMPS_SYSADEXLlibreDataTable
+        Inherits Global.System.Data.TypedTableBase(Of SUBCAMPS_SYSADEXLlibreRow)
         
         Private columnNUM_CAMP As Global.System.Data.DataColumn
         
@@ -615,7 +615,7 @@ Public Class DSTCampsMarc
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "SUBCAMPS_MARK"
+            Me.TableName = "SUBCAMPS_SYSADEXLlibre"
             Me.BeginInit
             Me.InitClass
             Me.EndInit
@@ -681,53 +681,53 @@ Public Class DSTCampsMarc
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As SUBCAMPS_MARKRow
+        Public Default ReadOnly Property Item(ByVal index As Integer) As SUBCAMPS_SYSADEXLlibreRow
             Get
-                Return CType(Me.Rows(index),SUBCAMPS_MARKRow)
+                Return CType(Me.Rows(index),SUBCAMPS_SYSADEXLlibreRow)
             End Get
         End Property
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event SUBCAMPS_MARKRowChanging As SUBCAMPS_MARKRowChangeEventHandler
+        Public Event SUBCAMPS_SYSADEXLlibreRowChanging As SUBCAMPS_SYSADEXLlibreRowChangeEventHandler
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event SUBCAMPS_MARKRowChanged As SUBCAMPS_MARKRowChangeEventHandler
+        Public Event SUBCAMPS_SYSADEXLlibreRowChanged As SUBCAMPS_SYSADEXLlibreRowChangeEventHandler
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event SUBCAMPS_MARKRowDeleting As SUBCAMPS_MARKRowChangeEventHandler
+        Public Event SUBCAMPS_SYSADEXLlibreRowDeleting As SUBCAMPS_SYSADEXLlibreRowChangeEventHandler
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event SUBCAMPS_MARKRowDeleted As SUBCAMPS_MARKRowChangeEventHandler
+        Public Event SUBCAMPS_SYSADEXLlibreRowDeleted As SUBCAMPS_SYSADEXLlibreRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddSUBCAMPS_MARKRow(ByVal row As SUBCAMPS_MARKRow)
+        Public Overloads Sub AddSUBCAMPS_SYSADEXLlibreRow(ByVal row As SUBCAMPS_SYSADEXLlibreRow)
             Me.Rows.Add(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddSUBCAMPS_MARKRow(ByVal parentCAMPS_MARKRowByFK_CAMPS_MARK_SUBCAMPS_MARK As CAMPS_MARKRow, ByVal SUBCAMP As String, ByVal DESCRIPCIO As String) As SUBCAMPS_MARKRow
-            Dim rowSUBCAMPS_MARKRow As SUBCAMPS_MARKRow = CType(Me.NewRow,SUBCAMPS_MARKRow)
+        Public Overloads Function AddSUBCAMPS_SYSADEXLlibreRow(ByVal parentCAMPS_SYSADEXLlibreRowByFK_CAMPS_SYSADEXLlibre_SUBCAMPS_SYSADEXLlibre As CAMPS_SYSADEXLlibreRow, ByVal SUBCAMP As String, ByVal DESCRIPCIO As String) As SUBCAMPS_SYSADEXLlibreRow
+            Dim rowSUBCAMPS_SYSADEXLlibreRow As SUBCAMPS_SYSADEXLlibreRow = CType(Me.NewRow,SUBCAMPS_SYSADEXLlibreRow)
             Dim columnValuesArray() As Object = New Object() {Nothing, SUBCAMP, DESCRIPCIO}
-            If (Not (parentCAMPS_MARKRowByFK_CAMPS_MARK_SUBCAMPS_MARK) Is Nothing) Then
-                columnValuesArray(0) = parentCAMPS_MARKRowByFK_CAMPS_MARK_SUBCAMPS_MARK(0)
+            If (Not (parentCAMPS_SYSADEXLlibreRowByFK_CAMPS_SYSADEXLlibre_SUBCAMPS_SYSADEXLlibre) Is Nothing) Then
+                columnValuesArray(0) = parentCAMPS_SYSADEXLlibreRowByFK_CAMPS_SYSADEXLlibre_SUBCAMPS_SYSADEXLlibre(0)
             End If
-            rowSUBCAMPS_MARKRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowSUBCAMPS_MARKRow)
-            Return rowSUBCAMPS_MARKRow
+            rowSUBCAMPS_SYSADEXLlibreRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowSUBCAMPS_SYSADEXLlibreRow)
+            Return rowSUBCAMPS_SYSADEXLlibreRow
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByNUM_CAMPSUBCAMP(ByVal NUM_CAMP As Integer, ByVal SUBCAMP As String) As SUBCAMPS_MARKRow
-            Return CType(Me.Rows.Find(New Object() {NUM_CAMP, SUBCAMP}),SUBCAMPS_MARKRow)
+        Public Function FindByNUM_CAMPSUBCAMP(ByVal NUM_CAMP As Integer, ByVal SUBCAMP As String) As SUBCAMPS_SYSADEXLlibreRow
+            Return CType(Me.Rows.Find(New Object() {NUM_CAMP, SUBCAMP}),SUBCAMPS_SYSADEXLlibreRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As SUBCAMPS_MARKDataTable = CType(MyBase.Clone,SUBCAMPS_MARKDataTable)
+            Dim cln As SUBCAMPS_SYSADEXLlibreDataTable = CType(MyBase.Clone,SUBCAMPS_SYSADEXLlibreDataTable)
             cln.InitVars
             Return cln
         End Function
@@ -735,7 +735,7 @@ Public Class DSTCampsMarc
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New SUBCAMPS_MARKDataTable()
+            Return New SUBCAMPS_SYSADEXLlibreDataTable()
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -764,28 +764,28 @@ Public Class DSTCampsMarc
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewSUBCAMPS_MARKRow() As SUBCAMPS_MARKRow
-            Return CType(Me.NewRow,SUBCAMPS_MARKRow)
+        Public Function NewSUBCAMPS_SYSADEXLlibreRow() As SUBCAMPS_SYSADEXLlibreRow
+            Return CType(Me.NewRow,SUBCAMPS_SYSADEXLlibreRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New SUBCAMPS_MARKRow(builder)
+            Return New SUBCAMPS_SYSADEXLlibreRow(builder)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(SUBCAMPS_MARKRow)
+            Return GetType(SUBCAMPS_SYSADEXLlibreRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
-            If (Not (Me.SUBCAMPS_MARKRowChangedEvent) Is Nothing) Then
-                RaiseEvent SUBCAMPS_MARKRowChanged(Me, New SUBCAMPS_MARKRowChangeEvent(CType(e.Row,SUBCAMPS_MARKRow), e.Action))
+            If (Not (Me.SUBCAMPS_SYSADEXLlibreRowChangedEvent) Is Nothing) Then
+                RaiseEvent SUBCAMPS_SYSADEXLlibreRowChanged(Me, New SUBCAMPS_SYSADEXLlibreRowChangeEvent(CType(e.Row,SUBCAMPS_SYSADEXLlibreRow), e.Action))
             End If
         End Sub
         
@@ -793,8 +793,8 @@ Public Class DSTCampsMarc
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
-            If (Not (Me.SUBCAMPS_MARKRowChangingEvent) Is Nothing) Then
-                RaiseEvent SUBCAMPS_MARKRowChanging(Me, New SUBCAMPS_MARKRowChangeEvent(CType(e.Row,SUBCAMPS_MARKRow), e.Action))
+            If (Not (Me.SUBCAMPS_SYSADEXLlibreRowChangingEvent) Is Nothing) Then
+                RaiseEvent SUBCAMPS_SYSADEXLlibreRowChanging(Me, New SUBCAMPS_SYSADEXLlibreRowChangeEvent(CType(e.Row,SUBCAMPS_SYSADEXLlibreRow), e.Action))
             End If
         End Sub
         
@@ -802,8 +802,8 @@ Public Class DSTCampsMarc
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
-            If (Not (Me.SUBCAMPS_MARKRowDeletedEvent) Is Nothing) Then
-                RaiseEvent SUBCAMPS_MARKRowDeleted(Me, New SUBCAMPS_MARKRowChangeEvent(CType(e.Row,SUBCAMPS_MARKRow), e.Action))
+            If (Not (Me.SUBCAMPS_SYSADEXLlibreRowDeletedEvent) Is Nothing) Then
+                RaiseEvent SUBCAMPS_SYSADEXLlibreRowDeleted(Me, New SUBCAMPS_SYSADEXLlibreRowChangeEvent(CType(e.Row,SUBCAMPS_SYSADEXLlibreRow), e.Action))
             End If
         End Sub
         
@@ -811,14 +811,14 @@ Public Class DSTCampsMarc
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
-            If (Not (Me.SUBCAMPS_MARKRowDeletingEvent) Is Nothing) Then
-                RaiseEvent SUBCAMPS_MARKRowDeleting(Me, New SUBCAMPS_MARKRowChangeEvent(CType(e.Row,SUBCAMPS_MARKRow), e.Action))
+            If (Not (Me.SUBCAMPS_SYSADEXLlibreRowDeletingEvent) Is Nothing) Then
+                RaiseEvent SUBCAMPS_SYSADEXLlibreRowDeleting(Me, New SUBCAMPS_SYSADEXLlibreRowChangeEvent(CType(e.Row,SUBCAMPS_SYSADEXLlibreRow), e.Action))
             End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveSUBCAMPS_MARKRow(ByVal row As SUBCAMPS_MARKRow)
+        Public Sub RemoveSUBCAMPS_SYSADEXLlibreRow(ByVal row As SUBCAMPS_SYSADEXLlibreRow)
             Me.Rows.Remove(row)
         End Sub
         
@@ -827,7 +827,7 @@ Public Class DSTCampsMarc
         Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
             Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
-            Dim ds As DSTCampsMarc = New DSTCampsMarc()
+            Dim ds As DSTCampsSysadexLlibre = New DSTCampsSysadexLlibre()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
             any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
@@ -845,7 +845,7 @@ Public Class DSTCampsMarc
             type.Attributes.Add(attribute1)
             Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
             attribute2.Name = "tableTypeName"
-            attribute2.FixedValue = "SUBCAMPS_MARKDataTable"
+            attribute2.FixedValue = "SUBCAMPS_SYSADEXLlibreDataTable"
             type.Attributes.Add(attribute2)
             type.Particle = sequence
             Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
@@ -892,26 +892,26 @@ Public Class DSTCampsMarc
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class CAMPS_MARKRow
+    Public Class CAMPS_SYSADEXLlibreRow
         Inherits Global.System.Data.DataRow
         
-        Private tableCAMPS_MARK As CAMPS_MARKDataTable
+        Private tableCAMPS_SYSADEXLlibre As CAMPS_SYSADEXLlibreDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tableCAMPS_MARK = CType(Me.Table,CAMPS_MARKDataTable)
+            Me.tableCAMPS_SYSADEXLlibre = CType(Me.Table,CAMPS_SYSADEXLlibreDataTable)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NUM_CAMP() As Integer
             Get
-                Return CType(Me(Me.tableCAMPS_MARK.NUM_CAMPColumn),Integer)
+                Return CType(Me(Me.tableCAMPS_SYSADEXLlibre.NUM_CAMPColumn),Integer)
             End Get
             Set
-                Me(Me.tableCAMPS_MARK.NUM_CAMPColumn) = value
+                Me(Me.tableCAMPS_SYSADEXLlibre.NUM_CAMPColumn) = value
             End Set
         End Property
         
@@ -919,10 +919,10 @@ Public Class DSTCampsMarc
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property DESCRIPCIO() As String
             Get
-                Return CType(Me(Me.tableCAMPS_MARK.DESCRIPCIOColumn),String)
+                Return CType(Me(Me.tableCAMPS_SYSADEXLlibre.DESCRIPCIOColumn),String)
             End Get
             Set
-                Me(Me.tableCAMPS_MARK.DESCRIPCIOColumn) = value
+                Me(Me.tableCAMPS_SYSADEXLlibre.DESCRIPCIOColumn) = value
             End Set
         End Property
         
@@ -930,20 +930,20 @@ Public Class DSTCampsMarc
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property ES_REPLICABLE() As Boolean
             Get
-                Return CType(Me(Me.tableCAMPS_MARK.ES_REPLICABLEColumn),Boolean)
+                Return CType(Me(Me.tableCAMPS_SYSADEXLlibre.ES_REPLICABLEColumn),Boolean)
             End Get
             Set
-                Me(Me.tableCAMPS_MARK.ES_REPLICABLEColumn) = value
+                Me(Me.tableCAMPS_SYSADEXLlibre.ES_REPLICABLEColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function GetSUBCAMPS_MARKRows() As SUBCAMPS_MARKRow()
-            If (Me.Table.ChildRelations("FK_CAMPS_MARK_SUBCAMPS_MARK") Is Nothing) Then
-                Return New SUBCAMPS_MARKRow(-1) {}
+        Public Function GetSUBCAMPS_SYSADEXLlibreRows() As SUBCAMPS_SYSADEXLlibreRow()
+            If (Me.Table.ChildRelations("FK_CAMPS_SYSADEXLlibre_SUBCAMPS_SYSADEXLlibre") Is Nothing) Then
+                Return New SUBCAMPS_SYSADEXLlibreRow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_CAMPS_MARK_SUBCAMPS_MARK")),SUBCAMPS_MARKRow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_CAMPS_SYSADEXLlibre_SUBCAMPS_SYSADEXLlibre")),SUBCAMPS_SYSADEXLlibreRow())
             End If
         End Function
     End Class
@@ -951,26 +951,26 @@ Public Class DSTCampsMarc
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class SUBCAMPS_MARKRow
+    Public Class SUBCAMPS_SYSADEXLlibreRow
         Inherits Global.System.Data.DataRow
         
-        Private tableSUBCAMPS_MARK As SUBCAMPS_MARKDataTable
+        Private tableSUBCAMPS_SYSADEXLlibre As SUBCAMPS_SYSADEXLlibreDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tableSUBCAMPS_MARK = CType(Me.Table,SUBCAMPS_MARKDataTable)
+            Me.tableSUBCAMPS_SYSADEXLlibre = CType(Me.Table,SUBCAMPS_SYSADEXLlibreDataTable)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NUM_CAMP() As Integer
             Get
-                Return CType(Me(Me.tableSUBCAMPS_MARK.NUM_CAMPColumn),Integer)
+                Return CType(Me(Me.tableSUBCAMPS_SYSADEXLlibre.NUM_CAMPColumn),Integer)
             End Get
             Set
-                Me(Me.tableSUBCAMPS_MARK.NUM_CAMPColumn) = value
+                Me(Me.tableSUBCAMPS_SYSADEXLlibre.NUM_CAMPColumn) = value
             End Set
         End Property
         
@@ -978,10 +978,10 @@ Public Class DSTCampsMarc
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property SUBCAMP() As String
             Get
-                Return CType(Me(Me.tableSUBCAMPS_MARK.SUBCAMPColumn),String)
+                Return CType(Me(Me.tableSUBCAMPS_SYSADEXLlibre.SUBCAMPColumn),String)
             End Get
             Set
-                Me(Me.tableSUBCAMPS_MARK.SUBCAMPColumn) = value
+                Me(Me.tableSUBCAMPS_SYSADEXLlibre.SUBCAMPColumn) = value
             End Set
         End Property
         
@@ -989,21 +989,21 @@ Public Class DSTCampsMarc
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property DESCRIPCIO() As String
             Get
-                Return CType(Me(Me.tableSUBCAMPS_MARK.DESCRIPCIOColumn),String)
+                Return CType(Me(Me.tableSUBCAMPS_SYSADEXLlibre.DESCRIPCIOColumn),String)
             End Get
             Set
-                Me(Me.tableSUBCAMPS_MARK.DESCRIPCIOColumn) = value
+                Me(Me.tableSUBCAMPS_SYSADEXLlibre.DESCRIPCIOColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property CAMPS_MARKRow() As CAMPS_MARKRow
+        Public Property CAMPS_SYSADEXLlibreRow() As CAMPS_SYSADEXLlibreRow
             Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_CAMPS_MARK_SUBCAMPS_MARK")),CAMPS_MARKRow)
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_CAMPS_SYSADEXLlibre_SUBCAMPS_SYSADEXLlibre")),CAMPS_SYSADEXLlibreRow)
             End Get
             Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("FK_CAMPS_MARK_SUBCAMPS_MARK"))
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_CAMPS_SYSADEXLlibre_SUBCAMPS_SYSADEXLlibre"))
             End Set
         End Property
     End Class
@@ -1012,16 +1012,16 @@ Public Class DSTCampsMarc
     '''Row event argument class
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Public Class CAMPS_MARKRowChangeEvent
+    Public Class CAMPS_SYSADEXLlibreRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private eventRow As CAMPS_MARKRow
+        Private eventRow As CAMPS_SYSADEXLlibreRow
         
         Private eventAction As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub New(ByVal row As CAMPS_MARKRow, ByVal action As Global.System.Data.DataRowAction)
+        Public Sub New(ByVal row As CAMPS_SYSADEXLlibreRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
             Me.eventRow = row
             Me.eventAction = action
@@ -1029,7 +1029,7 @@ Public Class DSTCampsMarc
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Row() As CAMPS_MARKRow
+        Public ReadOnly Property Row() As CAMPS_SYSADEXLlibreRow
             Get
                 Return Me.eventRow
             End Get
@@ -1048,16 +1048,16 @@ Public Class DSTCampsMarc
     '''Row event argument class
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Public Class SUBCAMPS_MARKRowChangeEvent
+    Public Class SUBCAMPS_SYSADEXLlibreRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private eventRow As SUBCAMPS_MARKRow
+        Private eventRow As SUBCAMPS_SYSADEXLlibreRow
         
         Private eventAction As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub New(ByVal row As SUBCAMPS_MARKRow, ByVal action As Global.System.Data.DataRowAction)
+        Public Sub New(ByVal row As SUBCAMPS_SYSADEXLlibreRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
             Me.eventRow = row
             Me.eventAction = action
@@ -1065,7 +1065,7 @@ Public Class DSTCampsMarc
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Row() As SUBCAMPS_MARKRow
+        Public ReadOnly Property Row() As SUBCAMPS_SYSADEXLlibreRow
             Get
                 Return Me.eventRow
             End Get
