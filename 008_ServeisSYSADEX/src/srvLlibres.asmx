@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" CodeBehind="srvLlibres.asmx.vb" Class="ServeisSYSADEX.srvLlibres" %>

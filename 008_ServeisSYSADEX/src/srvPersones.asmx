@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" CodeBehind="srvPersones.asmx.vb" Class="ServeisSYSADEX.srvPersones" %>

@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" CodeBehind="srvPrestecs.asmx.vb" Class="ServeisSYSADEX.srvPrestecs" %>
