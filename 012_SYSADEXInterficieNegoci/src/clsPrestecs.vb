@@ -8,7 +8,7 @@ Imports SYSADEX.Model
 Public Class clsPrestecs
     Dim srvPrestecs As serveiPrestecs.srvPrestecsSoapClient
 
-    Public Function DonaPrestecs(P_ID_PRESTEC As Long) As List(Of PRESTEC)
+    Public Function DonaPrestecs(P_ID_PRESTEC As Long) As PRESTEC
         Try
             If srvPrestecs Is Nothing Then srvPrestecs = New serveiPrestecs.srvPrestecsSoapClient
 
@@ -16,7 +16,7 @@ Public Class clsPrestecs
             ' text CStr would give.
             Dim idPrestec As String = JsonConvert.SerializeObject(P_ID_PRESTEC)
             Dim collPrestecIsJson As String = srvPrestecs.DonaPrestec(idPrestec)
-            Dim collPrestec As List(Of PRESTEC) = JsonConvert.DeserializeObject(Of List(Of PRESTEC))(collPrestecIsJson)
+            Dim collPrestec As PRESTEC = JsonConvert.DeserializeObject(Of PRESTEC)(collPrestecIsJson)
             Return collPrestec
         Catch ex As Exception
             Throw

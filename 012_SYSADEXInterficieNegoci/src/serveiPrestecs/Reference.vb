@@ -391,4 +391,544 @@ Namespace serveiPrestecs
             Return CType(Me,SYSADEX.InterficieNegoci.serveiPrestecs.srvPrestecsSoap).ActualitzaAsync(inValue)
         End Function
     End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Public Class DonaPrestecRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="DonaPrestec", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecRequestBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecRequestBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/")>  _
+    Public Class DonaPrestecRequestBody
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public ID_PRESTEC As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal ID_PRESTEC As String)
+            MyBase.New
+            Me.ID_PRESTEC = ID_PRESTEC
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Public Class DonaPrestecResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="DonaPrestecResponse", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecResponseBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecResponseBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/")>  _
+    Public Class DonaPrestecResponseBody
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public DonaPrestecResult As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal DonaPrestecResult As String)
+            MyBase.New
+            Me.DonaPrestecResult = DonaPrestecResult
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Public Class DonaPrestecsPerFiltresRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="DonaPrestecsPerFiltres", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPerFiltresRequestBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPerFiltresRequestBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/")>  _
+    Public Class DonaPrestecsPerFiltresRequestBody
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public P_DATA_PRESTEC_INI As String
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=1)>  _
+        Public P_DATA_PRESTEC_FI As String
+        
+        <System.Runtime.Serialization.DataMemberAttribute(Order:=2)>  _
+        Public estatPrestec As SYSADEX.InterficieNegoci.serveiPrestecs.eEstatPrestec
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=3)>  _
+        Public P_NIF_PASS As String
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=4)>  _
+        Public P_NOM As String
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=5)>  _
+        Public P_COGNOM As String
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=6)>  _
+        Public sfiltreLlibres As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal P_DATA_PRESTEC_INI As String, ByVal P_DATA_PRESTEC_FI As String, ByVal estatPrestec As SYSADEX.InterficieNegoci.serveiPrestecs.eEstatPrestec, ByVal P_NIF_PASS As String, ByVal P_NOM As String, ByVal P_COGNOM As String, ByVal sfiltreLlibres As String)
+            MyBase.New
+            Me.P_DATA_PRESTEC_INI = P_DATA_PRESTEC_INI
+            Me.P_DATA_PRESTEC_FI = P_DATA_PRESTEC_FI
+            Me.estatPrestec = estatPrestec
+            Me.P_NIF_PASS = P_NIF_PASS
+            Me.P_NOM = P_NOM
+            Me.P_COGNOM = P_COGNOM
+            Me.sfiltreLlibres = sfiltreLlibres
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Public Class DonaPrestecsPerFiltresResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="DonaPrestecsPerFiltresResponse", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPerFiltresResponseBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPerFiltresResponseBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/")>  _
+    Public Class DonaPrestecsPerFiltresResponseBody
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public DonaPrestecsPerFiltresResult As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal DonaPrestecsPerFiltresResult As String)
+            MyBase.New
+            Me.DonaPrestecsPerFiltresResult = DonaPrestecsPerFiltresResult
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Public Class DonaPrestecsPerIdPrestecRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="DonaPrestecsPerIdPrestec", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPerIdPrestecRequestBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPerIdPrestecRequestBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/")>  _
+    Public Class DonaPrestecsPerIdPrestecRequestBody
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public ID_PRESTEC As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal ID_PRESTEC As String)
+            MyBase.New
+            Me.ID_PRESTEC = ID_PRESTEC
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Public Class DonaPrestecsPerIdPrestecResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="DonaPrestecsPerIdPrestecResponse", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPerIdPrestecResponseBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPerIdPrestecResponseBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/")>  _
+    Public Class DonaPrestecsPerIdPrestecResponseBody
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public DonaPrestecsPerIdPrestecResult As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal DonaPrestecsPerIdPrestecResult As String)
+            MyBase.New
+            Me.DonaPrestecsPerIdPrestecResult = DonaPrestecsPerIdPrestecResult
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Public Class DonaPrestecsPendentsPerIdLlibreRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="DonaPrestecsPendentsPerIdLlibre", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPendentsPerIdLlibreRequestBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPendentsPerIdLlibreRequestBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/")>  _
+    Public Class DonaPrestecsPendentsPerIdLlibreRequestBody
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public idLlibre As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal idLlibre As String)
+            MyBase.New
+            Me.idLlibre = idLlibre
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Public Class DonaPrestecsPendentsPerIdLlibreResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="DonaPrestecsPendentsPerIdLlibreResponse", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPendentsPerIdLlibreResponseBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPendentsPerIdLlibreResponseBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/")>  _
+    Public Class DonaPrestecsPendentsPerIdLlibreResponseBody
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public DonaPrestecsPendentsPerIdLlibreResult As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal DonaPrestecsPendentsPerIdLlibreResult As String)
+            MyBase.New
+            Me.DonaPrestecsPendentsPerIdLlibreResult = DonaPrestecsPendentsPerIdLlibreResult
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Public Class DonaPrestecsPerIdLlibreRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="DonaPrestecsPerIdLlibre", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPerIdLlibreRequestBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPerIdLlibreRequestBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/")>  _
+    Public Class DonaPrestecsPerIdLlibreRequestBody
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public idLlibre As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal idLlibre As String)
+            MyBase.New
+            Me.idLlibre = idLlibre
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Public Class DonaPrestecsPerIdLlibreResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="DonaPrestecsPerIdLlibreResponse", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPerIdLlibreResponseBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPerIdLlibreResponseBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/")>  _
+    Public Class DonaPrestecsPerIdLlibreResponseBody
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public DonaPrestecsPerIdLlibreResult As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal DonaPrestecsPerIdLlibreResult As String)
+            MyBase.New
+            Me.DonaPrestecsPerIdLlibreResult = DonaPrestecsPerIdLlibreResult
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Public Class ActualitzaPrestecRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="ActualitzaPrestec", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As SYSADEX.InterficieNegoci.serveiPrestecs.ActualitzaPrestecRequestBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As SYSADEX.InterficieNegoci.serveiPrestecs.ActualitzaPrestecRequestBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/")>  _
+    Public Class ActualitzaPrestecRequestBody
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public strPrestecs As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal strPrestecs As String)
+            MyBase.New
+            Me.strPrestecs = strPrestecs
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Public Class ActualitzaPrestecResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="ActualitzaPrestecResponse", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As SYSADEX.InterficieNegoci.serveiPrestecs.ActualitzaPrestecResponseBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As SYSADEX.InterficieNegoci.serveiPrestecs.ActualitzaPrestecResponseBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute()>  _
+    Public Class ActualitzaPrestecResponseBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Public Class ActualitzaRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="Actualitza", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As SYSADEX.InterficieNegoci.serveiPrestecs.ActualitzaRequestBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As SYSADEX.InterficieNegoci.serveiPrestecs.ActualitzaRequestBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/")>  _
+    Public Class ActualitzaRequestBody
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public strPrestecsComplert As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal strPrestecsComplert As String)
+            MyBase.New
+            Me.strPrestecsComplert = strPrestecsComplert
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Public Class ActualitzaResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="ActualitzaResponse", [Namespace]:="http://tempuri.org/", Order:=0)>  _
+        Public Body As SYSADEX.InterficieNegoci.serveiPrestecs.ActualitzaResponseBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Body As SYSADEX.InterficieNegoci.serveiPrestecs.ActualitzaResponseBody)
+            MyBase.New
+            Me.Body = Body
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute()>  _
+    Public Class ActualitzaResponseBody
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
 End Namespace
