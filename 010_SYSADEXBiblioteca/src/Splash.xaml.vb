@@ -31,7 +31,7 @@ Class Splash
     End Sub
 
     ''' <summary>
-    ''' Safe to call from the loading thread. The bar spans 0 to 100, so pass a percentage.
+    ''' Safe to call from the loading thread. The bar spans 0 to 1, so pass a fraction.
     ''' </summary>
     Public Sub SetProgress(ByVal val As Double)
         Me.Dispatcher.BeginInvoke(New Action(Of Double)(AddressOf Me._SetProgress),

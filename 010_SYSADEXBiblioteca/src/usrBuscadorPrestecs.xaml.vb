@@ -49,6 +49,50 @@ Partial Public Class usrBuscadorPrestecs
     End Sub
 
     ''' <summary>
+    ''' Cerca els préstecs amb les dates, l'estat i les dades del llibre i de la persona de la
+    ''' pantalla. Les dates van com a text 'yyyy-MM-dd HH:mm:ss', la forma amb què es comparen les
+    ''' dates desades; la data final inclou tot el dia. Sense cap estat marcat es cerquen tots.
+    ''' </summary>
+    Public Sub BuscarPrestecsPerFiltres()
+        Try
+            Cursor = System.Windows.Input.Cursors.Wait
+            Dim Prestecs As New List(Of PRESTEC)
+            Dim clsObj As New SYSADEX.InterficieNegoci.clsPrestecs
+            Dim F As New SYSADEX.Datasets.FiltreDadesLlibres
+            Dim sDataIni As String = String.Empty
+            Dim sDataFi As String = String.Empty
+            Dim estat As SYSADEX.Datasets.eEstatPrestec = SYSADEX.Datasets.eEstatPrestec.Tots
+            Dim nif As String = String.Empty
+            Dim nom As String = String.Empty
+            Dim cognoms As String = String.Empty
+
+            If dpDataInici.SelectedDate.HasValue Then sDataIni = dpDataInici.SelectedDate.Value.ToString("yyyy-MM-dd' 00:00:00'", Globalization.CultureInfo.InvariantCulture)
+            If dpDataFi.SelectedDate.HasValue Then sDataFi = dpDataFi.SelectedDate.Value.ToString("yyyy-MM-dd' 23:59:59'", Globalization.CultureInfo.InvariantCulture)
+            If chkEstatPendents15dies.IsChecked Then
+                estat = SYSADEX.Datasets.eEstatPrestec.Pendents15dies
+            ElseIf chkEstatPendents.IsChecked Then
+                estat = SYSADEX.Datasets.eEstatPrestec.Pendents
+            ElseIf chkEstatFinalitzats.IsChecked Then
+                estat = SYSADEX.Datasets.eEstatPrestec.Finalitzats
+            End If
+            usrDadesBuscarLlibres.OmplirFiltreBuscarLlibres(F)
+            usrDadesBuscarPersones.OmplirDadesBuscarPersones(nif, nom, cognoms)
+
+            Prestecs = clsObj.DonaPrestecsPerFiltres(sDataIni, sDataFi, estat, nif, nom, cognoms, F)
+            If Prestecs Is Nothing OrElse Prestecs.Count = 0 Then
+                MessageBox.Show(My.Resources.erLanguage.UsrBuscarLlibrelblBuscarLlibreNoTrobat, My.Resources.erLanguage.UsrBuscarLlibrelblBuscarLlibreBusca, MessageBoxButton.OK, MessageBoxImage.Information)
+            ElseIf Prestecs.Count >= 2000 Then
+                MessageBox.Show(My.Resources.erLanguage.UsrBuscarLlibrelblBuscarLlibreAvis, My.Resources.erLanguage.UsrBuscarLlibrelblBuscarLlibreBusca, MessageBoxButton.OK, MessageBoxImage.Information)
+            End If
+            RaiseEvent BusquedaPrestecsPerFiltre(Me, New ListaEvent(Prestecs))
+        Catch ex As Exception
+            Throw
+        Finally
+            Cursor = System.Windows.Input.Cursors.Arrow
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Captions are read from resources on each Loaded, which can fire again if the control
     ''' re-enters the visual tree.
     ''' </summary>

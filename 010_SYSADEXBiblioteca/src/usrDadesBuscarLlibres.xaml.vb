@@ -11,7 +11,7 @@ Public Class usrDadesBuscarLlibres
         ElseIf chkTipusPubLlibres.IsChecked Then
             filtre.tipusPublicacio = Datasets.eTipusPublicacio.Llibre
         ElseIf chkTipusPubSuports.IsChecked Then
-            filtre.tipusPublicacio = Datasets.eTipusPublicacio.Suport
+            filtre.tipusPublicacio = Datasets.eTipusPublicacio.SuportDigital
         End If
 
         ' Every text criterion goes through the same asterisk handling before it is stored in the
@@ -52,7 +52,7 @@ Public Class usrDadesBuscarLlibres
     Private Sub usrDadesBuscarLlibres_Loaded(sender As System.Object, e As System.Windows.RoutedEventArgs) Handles Me.Loaded
         lblNetejar.Content = My.Resources.erLanguage.lblNetejar
 
-        Tipus.Text = My.Resources.erLanguage.lblNetejar
+        Tipus.Text = My.Resources.erLanguage.usrDadesBuscarLlibreTipus
         chkTipusPubTots.Content = My.Resources.erLanguage.usrDadesBuscarLlibreTots
         chkTipusPubLlibres.Content = My.Resources.erLanguage.usrDadesBuscarLlibreLlibres
         chkTipusPubSuports.Content = My.Resources.erLanguage.usrDadesBuscarLlibreSD
