@@ -13,7 +13,14 @@ Public Class DadesTests
         Directory.CreateDirectory(carpeta)
         AppDomain.CurrentDomain.SetData("DataDirectory", carpeta)
         File.Delete(Path.Combine(carpeta, "SYSADEX-proves.db"))
-        SYSADEX.SQLite.BaseDadesSQLite.CreaBaseDades(System.Configuration.ConfigurationManager.ConnectionStrings("Contexte").ConnectionString, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "EsquemaSYSADEX.sql"))
+        ' SQLite crea el fitxer en obrir la connexió; l'script d'esquema hi fa les taules.
+        Using connexio As New System.Data.SQLite.SQLiteConnection(System.Configuration.ConfigurationManager.ConnectionStrings("Contexte").ConnectionString)
+            connexio.Open()
+            Using ordre As System.Data.SQLite.SQLiteCommand = connexio.CreateCommand()
+                ordre.CommandText = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "EsquemaSYSADEX.sql"))
+                ordre.ExecuteNonQuery()
+            End Using
+        End Using
     End Sub
 
     ''' <summary>

@@ -1,13 +1,12 @@
 ''' <summary>
-''' Camps MARC dels llibres pels quals es filtra: els mateixos números que fan servir gestorLlibre i
-''' TransformadorDadesLlibres.
+''' Camps MARC dels llibres pels quals es filtra: els números de TransformadorDadesLlibres.
 ''' </summary>
 Public Enum eCampLlibre
-    signatura = 5
-    titol = 245
-    nomAutor = 100
-    tema0 = 650
-    ISBN = 21
-    ISSN = 22
-    lloc = 259
+    signatura = TransformadorDadesLlibres.CAMP_SIGNATURA
+    titol = TransformadorDadesLlibres.CAMP_TITOL
+    nomAutor = TransformadorDadesLlibres.CAMP_AUTOR
+    tema0 = TransformadorDadesLlibres.CAMP_TEMA
+    ISBN = TransformadorDadesLlibres.CAMP_ISBN
+    ISSN = TransformadorDadesLlibres.CAMP_ISSN
+    lloc = TransformadorDadesLlibres.CAMP_LLOC_PUB
 End Enum
