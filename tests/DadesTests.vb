@@ -82,6 +82,15 @@ Public Class DadesTests
             Assert.Equal(0, bd.llibre_clau_valor.Count(Function(cv) cv.ID_LLIBRE = esborrat))
             Assert.Equal(7, bd.llibre_clau_valor.Count())
         End Using
+
+        ' Esborrat amb els seus camps: el llibre i els camps desats se'n van, i no se'n torna a afegir cap.
+        llegit = PerJson(gestorLlibre.DonaLlibresPerIdLlibre(llibres(1).ID_LLIBRE))
+        llegit.Estat = ObjecteAmbEstat.EnumEstat.Esborrat
+        gestorLlibre.ActualitzaLlibres(PerJson(New List(Of LLIBRE) From {llegit}))
+        Assert.Null(gestorLlibre.DonaLlibresPerIdLlibre(llibres(1).ID_LLIBRE))
+        Using bd As New Contexte
+            Assert.Equal(0, bd.llibre_clau_valor.Count())
+        End Using
     End Sub
 
     <Fact>
@@ -135,11 +144,13 @@ Public Class DadesTests
         gestorPersona.ActualitzaPersones(PerJson(New List(Of PERSONA) From {marta}))
         Assert.Equal("MARTA M.", gestorPersona.DonaPersonaPerId("A00000001").NOM)
 
-        ' L'escriptori marca Eliminat; gestorPersona llegeix Borrat.
+        ' L'escriptori marca Eliminat; gestorPersona llegeix Borrat. Les persones que la segueixen a la llista també es desen.
         marta.Estat = ObjecteAmbEstat.EnumEstat.Eliminat
-        gestorPersona.ActualitzaPersones(PerJson(New List(Of PERSONA) From {marta}))
+        gestorPersona.ActualitzaPersones(PerJson(New List(Of PERSONA) From {marta,
+            New PERSONA With {.NIF_PASS = "C00000003", .MOT_PASS = "c", .ROL = 1, .NOM = "PERE", .COGNOMS = "ROCA", .Estat = ObjecteAmbEstat.EnumEstat.Nou}}))
         Assert.Null(gestorPersona.DonaPersonaPerId("A00000001"))
         Assert.NotNull(gestorPersona.DonaPersonaPerId("B00000002"))
+        Assert.Equal("PERE", gestorPersona.DonaPersonaPerId("C00000003").NOM)
     End Sub
 
     <Fact>
@@ -196,12 +207,17 @@ Public Class DadesTests
         Assert.Null(gestorPrestec.DonaPrestecsPendentsPerIdLlibre(CDec(llibres(1).ID_LLIBRE)))
         Assert.Equal(New Long() {2, 3}, cerca("", "", eEstatPrestec.Finalitzats, "", "", "", cap))
 
-        ' L'escriptori marca Esborrat; gestorPrestec llegeix ObjecteEliminat.
+        ' L'escriptori marca Esborrat; gestorPrestec llegeix ObjecteEliminat. Un préstec nou marcat Esborrat no es desa,
+        ' i els que segueixen un d'esborrat a la llista també es desen.
         Dim tercer As PRESTEC = PerJson(gestorPrestec.DonaPrestecsPerIdPrestec(3)).Single()
         tercer.Estat = ObjecteAmbEstat.EnumEstat.Esborrat
-        gestorPrestec.ActualitzaPrestec(PerJson(New List(Of PRESTEC) From {tercer}))
+        gestorPrestec.ActualitzaPrestec(PerJson(New List(Of PRESTEC) From {
+            New PRESTEC With {.ID_PRESTEC = -1, .NIF_PASS = "B00000002", .ID_LLIBRE = llibres(0).ID_LLIBRE, .DATA_PRESTEC = avui, .Estat = ObjecteAmbEstat.EnumEstat.Esborrat},
+            tercer,
+            New PRESTEC With {.ID_PRESTEC = -1, .NIF_PASS = "B00000002", .ID_LLIBRE = llibres(0).ID_LLIBRE, .DATA_PRESTEC = avui, .COMENTARIS = "quatre"}}))
         Assert.Null(gestorPrestec.DonaPrestecs(3))
-        Assert.Equal(New Long() {1, 2}, cerca("", "", eEstatPrestec.Tots, "", "", "", cap))
+        Assert.Equal(New Long() {1, 2, 4}, cerca("", "", eEstatPrestec.Tots, "", "", "", cap))
+        Assert.Equal("quatre", gestorPrestec.DonaPrestecs(4).COMENTARIS)
     End Sub
 
 End Class

@@ -8,6 +8,10 @@ Public Class gestorLlibre
                     ' Only deleted or modified books are saved here; books in other states go
                     ' straight to their fields.
                     If aLlibre.Estat = ObjecteAmbEstat.EnumEstat.Esborrat OrElse aLlibre.Estat = ObjecteAmbEstat.EnumEstat.Modificat Then
+                        ' Attach takes in the whole object graph, so a deleted book drops the fields it
+                        ' carries: only the book row is deleted here, its stored fields below, and none
+                        ' is added again.
+                        If aLlibre.Estat = ObjecteAmbEstat.EnumEstat.Esborrat Then aLlibre.LLIBRE_CLAU_VALOR.Clear()
                         dbContext.llibre.Attach(aLlibre)
                         If aLlibre.Estat = ObjecteAmbEstat.EnumEstat.Esborrat Then
                             dbContext.Entry(aLlibre).State = Data.EntityState.Deleted

@@ -56,25 +56,27 @@ Public Class gestorPersona
 
     Public Shared Sub ActualitzaPersones(ByVal persones As List(Of PERSONA))
         Try
-            Dim db As New Contexte
-            For Each persona As PERSONA In persones
-                Dim personaActual As PERSONA = DonaPersonaPerId(persona.NIF_PASS)
-                If persona.Estat = ObjecteAmbEstat.EnumEstat.Borrat Then
-                    personaActual.Estat = ObjecteAmbEstat.EnumEstat.Borrat
-                    db.Persona.Attach(persona)
-                    db.Entry(persona).State = EntityState.Deleted
-                    db.SaveChanges()
-                    Return
-                Else
-                    If personaActual Is Nothing Then
-                        db.ActualitzaEntitat(persona)
-                    Else
+            Using db As New Contexte
+                For Each persona As PERSONA In persones
+                    Dim personaActual As PERSONA = DonaPersonaPerId(persona.NIF_PASS)
+                    ' A deleted person that is not in the database goes to ActualitzaEntitat, which saves none.
+                    If persona.Estat = ObjecteAmbEstat.EnumEstat.Borrat AndAlso personaActual IsNot Nothing Then
+                        personaActual.Estat = ObjecteAmbEstat.EnumEstat.Borrat
                         db.Persona.Attach(persona)
-                        db.Entry(persona).State = EntityState.Modified
+                        db.Entry(persona).State = EntityState.Deleted
                         db.SaveChanges()
+                        Continue For
+                    Else
+                        If personaActual Is Nothing Then
+                            db.ActualitzaEntitat(persona)
+                        Else
+                            db.Persona.Attach(persona)
+                            db.Entry(persona).State = EntityState.Modified
+                            db.SaveChanges()
+                        End If
                     End If
-                End If
-            Next
+                Next
+            End Using
         Catch ex As Exception
             Throw
         End Try

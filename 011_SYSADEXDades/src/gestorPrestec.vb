@@ -184,18 +184,18 @@ Public Class gestorPrestec
                     ' An ID_PRESTEC of -1 marks a loan not yet stored, so no lookup is made for
                     ' it.
                     If Not prestec.ID_PRESTEC = -1 Then
-                        prestecExitent = DonaPrestecsPerIdPrestec(prestec.ID_PRESTEC)(0)
+                        prestecExitent = DonaPrestecPerIdPrestec(prestec.ID_PRESTEC)
                     End If
-                    If prestec.Estat = ObjecteAmbEstat.EnumEstat.ObjecteEliminat Then
+                    If prestec.Estat = ObjecteAmbEstat.EnumEstat.ObjecteEliminat AndAlso prestecExitent IsNot Nothing Then
                         prestecExitent.Estat = ObjecteAmbEstat.EnumEstat.ObjecteEliminat
                         bd.prestec.Attach(prestec)
                         bd.Entry(prestec).State = EntityState.Deleted
                         bd.SaveChanges()
-                        Return
+                        Continue For
                     Else
-                        ' Loans not found in the database go through ActualitzaEntitat. Found
-                        ' loans are attached and marked Modified, so every column is written, and
-                        ' each one is saved on its own.
+                        ' Loans not found in the database go through ActualitzaEntitat, which saves
+                        ' none marked deleted. Found loans are attached and marked Modified, so every
+                        ' column is written, and each one is saved on its own.
                         If prestecExitent Is Nothing Then
                             bd.ActualitzaEntitat(prestec)
                         Else
@@ -214,8 +214,9 @@ Public Class gestorPrestec
 
     Public Shared Sub Actualitza(prestecs As List(Of PRESTEC), persones As List(Of PERSONA), llibres As List(Of LLIBRE), llibres_clau_valor As List(Of LLIBRE_CLAU_VALOR))
         Try
-            Dim bd As Contexte = New Contexte()
-            bd.ActualitzaLlistaEntitat(prestecs)
+            Using bd As Contexte = New Contexte()
+                bd.ActualitzaLlistaEntitat(prestecs)
+            End Using
         Catch ex As Exception
             Throw
         End Try
