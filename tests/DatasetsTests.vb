@@ -87,4 +87,12 @@ Public Class DatasetsTests
         Assert.Equal(3, ds.CAMPS_SYSADEXLlibre.FindByNUM_CAMP(259).GetSUBCAMPS_SYSADEXLlibreRows().Length)
     End Sub
 
+    <Fact>
+    Public Sub ComparaDataSetsDonaLesTaulesQueNoCoincideixen()
+        Dim ds As DSTLlibresRejilla = TransformadorDadesLlibres.ObtenirDadesLlibresRejilla(Llibres())
+        Assert.Empty(Utils.ComparaDataSets(ds, ds.Copy()))
+        ' Una taula que el segon no té també és una diferència.
+        Assert.Equal({"LLIBRES_REJILLA"}, Utils.ComparaDataSets(ds, New DataSet).Cast(Of String)())
+    End Sub
+
 End Class

@@ -44,7 +44,8 @@ Public NotInheritable Class Utils
         For Each tablaDS1 As DataTable In ds1.Tables
             Dim tablaDS2 As DataTable = ds2.Tables(tablaDS1.TableName)
 
-            If Not comparaTablas(tablaDS1, tablaDS2) Then
+            ' Una taula que ds2 no té també és una diferència.
+            If tablaDS2 Is Nothing OrElse Not comparaTablas(tablaDS1, tablaDS2) Then
                 collResultat.Add(tablaDS1.TableName)
             End If
         Next
