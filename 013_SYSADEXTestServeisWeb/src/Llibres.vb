@@ -29,49 +29,49 @@ Public Class Llibres
             Dim clau2 As New Model.LLIBRE_CLAU_VALOR
             clau2.CLAU = 5 'Signatura
             clau2.VALOR = "cv_CAMP_SIGNATURA"
-            clau.ID_LLIBRE = -1 'Nou registre
+            clau2.ID_LLIBRE = -1 'Nou registre
             claus.Add(clau2)
 
             Dim clau3 As New Model.LLIBRE_CLAU_VALOR
             clau3.CLAU = 245 'Titol
             clau3.VALOR = "cv_CAMP_TITOL"
-            clau.ID_LLIBRE = -1 'Nou registre
+            clau3.ID_LLIBRE = -1 'Nou registre
             claus.Add(clau3)
 
             Dim clau4 As New Model.LLIBRE_CLAU_VALOR
             clau4.CLAU = 100 'Autor
             clau4.VALOR = "cv_CAMP_AUTOR"
-            clau.ID_LLIBRE = -1 'Nou registre
+            clau4.ID_LLIBRE = -1 'Nou registre
             claus.Add(clau4)
 
             Dim clau5 As New Model.LLIBRE_CLAU_VALOR
             clau5.CLAU = 650 'Tema
             clau5.VALOR = "cv_CAMP_TEMA"
-            clau.ID_LLIBRE = -1 'Nou registre
+            clau5.ID_LLIBRE = -1 'Nou registre
             claus.Add(clau5)
 
             Dim clau6 As New Model.LLIBRE_CLAU_VALOR
             clau6.CLAU = 21 'ISBN
             clau6.VALOR = "cv_CAMP_ISBN"
-            clau.ID_LLIBRE = -1 'Nou registre
+            clau6.ID_LLIBRE = -1 'Nou registre
             claus.Add(clau6)
 
             Dim clau7 As New Model.LLIBRE_CLAU_VALOR
             clau7.CLAU = 22 'ISSN
             clau7.VALOR = "cv_CAMP_ISSN"
-            clau.ID_LLIBRE = -1 'Nou registre
+            clau7.ID_LLIBRE = -1 'Nou registre
             claus.Add(clau7)
 
             Dim clau8 As New Model.LLIBRE_CLAU_VALOR
             clau8.CLAU = 259 'Lloc_publicacio
             clau8.VALOR = "cv_CAMP_LLOC_PUB"
-            clau.ID_LLIBRE = -1 'Nou registre
+            clau8.ID_LLIBRE = -1 'Nou registre
             claus.Add(clau8)
 
             Dim clau9 As New Model.LLIBRE_CLAU_VALOR
             clau9.CLAU = 2 'Data d'entrada
             clau9.VALOR = "cv_CAMP_DATA_ENTRADA"
-            clau.ID_LLIBRE = -1 'Nou registre
+            clau9.ID_LLIBRE = -1 'Nou registre
             claus.Add(clau9)
 
             ' The assignment makes nclau refer to the same key object, so the book holds the keys
@@ -86,6 +86,7 @@ Public Class Llibres
             Dim client As New serveiLlibres.srvLlibresSoapClient
             Dim s As String = Newtonsoft.Json.JsonConvert.SerializeObject(llibres)
             client.ActualitzaLlibres(s)
+            client.Close()
 
         Catch ex As Exception
             Throw
@@ -101,9 +102,9 @@ Public Class Llibres
     Public Shared Function DonaLlibresPerFiltre() As List(Of Model.LLIBRE)
         Try
             Dim filtre As New Datasets.FiltreDadesLlibres
-            filtre.cognomsAutor = "CAMP_SIGNATURA"
+            filtre.cognomsAutor = "CAMP_AUTOR"
             filtre.ISBN = "cv_CAMP_ISBN"
-            filtre.ISSN = "cv_CAMP_ISSN"""
+            filtre.ISSN = "cv_CAMP_ISSN"
             filtre.llocPublicacio = "cv_CAMP_LLOC_PUB"
             filtre.nomAutor = "cv_CAMP_AUTOR"
             filtre.signatura = "CAMP_SIGNATURA"
@@ -115,9 +116,11 @@ Public Class Llibres
             Try
                 Dim sfiltre As String = Newtonsoft.Json.JsonConvert.SerializeObject(filtre)
                 Dim s As String = client.DonaLlibresPerFiltre(sfiltre)
+                client.Close()
                 lretorn = Newtonsoft.Json.JsonConvert.DeserializeObject(Of List(Of Model.LLIBRE))(s)
                 Return lretorn
             Catch ex As Exception
+                client.Abort()
                 ' A bare Throw keeps the original stack trace, so Form1 shows where the call
                 ' failed.
                 Throw

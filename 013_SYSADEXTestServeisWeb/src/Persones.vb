@@ -47,9 +47,11 @@ Public Class Persones
         Dim lretorn As New List(Of Model.PERSONA)
         Try
             Dim s As String = client.DonaPersonesPerLogin(sMOT_PASS, sNIF_PASS)
+            client.Close()
             lretorn = Newtonsoft.Json.JsonConvert.DeserializeObject(Of List(Of Model.PERSONA))(s)
             Return lretorn
         Catch ex As Exception
+            client.Abort()
             Throw
         End Try
     End Function
@@ -58,9 +60,11 @@ Public Class Persones
         Dim lretorn As New List(Of Model.PERSONA)
         Try
             Dim s As String = client.DonaPersonesPerIdNomCognom(sNIF, sNOM, sCOGNOM)
+            client.Close()
             lretorn = Newtonsoft.Json.JsonConvert.DeserializeObject(Of List(Of Model.PERSONA))(s)
             Return lretorn
         Catch ex As Exception
+            client.Abort()
             Throw
         End Try
     End Function
@@ -68,10 +72,12 @@ Public Class Persones
         Dim client As New serveiPersones.srvPersonesSoapClient
         Try
             Dim s As String = client.DonaPersonesPerId(NIF)
+            client.Close()
             ' Unlike the other lookups, the reply is read as a single PERSONA, not a list.
             Dim persona As Model.PERSONA = Newtonsoft.Json.JsonConvert.DeserializeObject(Of Model.PERSONA)(s)
             Return persona
         Catch ex As Exception
+            client.Abort()
             Throw
         End Try
     End Function
