@@ -69,6 +69,16 @@ Public Class usrEditPersona
             MessageBox.Show("S'ha d'omplir els cognoms de la persona", "Edició de persona", MessageBoxButton.OK, MessageBoxImage.Asterisk)
             Return False
         End If
+        ' El telèfon i el codi postal són opcionals, però si s'omplen han de ser números.
+        Dim numero As Integer
+        If Me.txtTelefon.Text.Trim <> String.Empty AndAlso Not Integer.TryParse(Me.txtTelefon.Text.Trim, numero) Then
+            MessageBox.Show("El telèfon ha de ser un número", "Edició de persona", MessageBoxButton.OK, MessageBoxImage.Asterisk)
+            Return False
+        End If
+        If Me.txtCodiPostal.Text.Trim <> String.Empty AndAlso Not Integer.TryParse(Me.txtCodiPostal.Text.Trim, numero) Then
+            MessageBox.Show("El codi postal ha de ser un número", "Edició de persona", MessageBoxButton.OK, MessageBoxImage.Asterisk)
+            Return False
+        End If
 
         'Crear la nova fila si cal
         Dim newFila As DSTPersones.PERSONESRow
