@@ -61,7 +61,8 @@ Public Class OmplirBD
     End Function
 
     ''' <summary>
-    ''' Saves one reader with ROL 0, using the given NIF in upper case.
+    ''' Saves one reader with ROL 0, using the given NIF in upper case and the password of the
+    ''' MOT_PASS_ADMIN setting.
     ''' </summary>
     Public Sub AfegirAdmin(ByVal NIF As String)
         Try
@@ -72,7 +73,7 @@ Public Class OmplirBD
             elem.ADRECA = "Carrer SYSADEX numero 10".ToUpper()
             elem.COGNOMS = "Serra Vidal".ToUpper()
             elem.CP = 2013
-            elem.MOT_PASS = "123456"
+            elem.MOT_PASS = My.Settings.MOT_PASS_ADMIN
             elem.EMAIL = "admin@biblioteca.example".ToUpper()
             elem.NIF_PASS = NIF.ToUpper()
             elem.ROL = 0
@@ -161,7 +162,9 @@ Public Class OmplirBD
 
         ' un cop establert el datset amb proporcio, afegim l'element de llibre corresponent al marc
         Dim ds As DSTCampsSysadexLlibre = New DSTCampsSysadexLlibre()
-        ds.ReadXml(GetMetadadesCampsSYSADEXLlibre())
+        Using metadades As System.IO.Stream = GetMetadadesCampsSYSADEXLlibre()
+            ds.ReadXml(metadades)
+        End Using
 
         ' fem un bucle pels camps del marc del libre
         For Each itmFila As DSTCampsSysadexLlibre.CAMPS_SYSADEXLlibreRow In ds.CAMPS_SYSADEXLlibre

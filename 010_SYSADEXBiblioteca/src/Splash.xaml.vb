@@ -11,7 +11,8 @@ Class Splash
     End Sub
 
     Private Sub _initCompleted(ByVal ar As IAsyncResult)
-        My.Application.dLoadSplash.EndInvoke(result)
+        ' ar is this call's handle even when the load ends before BeginInvoke has returned it.
+        My.Application.dLoadSplash.EndInvoke(ar)
         ' This callback runs off the UI thread, so closing must go through the dispatcher.
         Dispatcher.BeginInvoke(New Action(AddressOf _closeWindow),
                                System.Windows.Threading.DispatcherPriority.Normal, Nothing)

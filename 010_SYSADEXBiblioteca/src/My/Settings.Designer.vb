@@ -67,6 +67,17 @@ Namespace My
                 Me("COGNOMS") = value
             End Set
         End Property
+
+        ''' <summary>
+        ''' Mot de pas amb què l'inici crea l'administrador quan no existeix; el valor és a la configuració.
+        ''' </summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public ReadOnly Property MOT_PASS_ADMIN() As String
+            Get
+                Return CType(Me("MOT_PASS_ADMIN"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
