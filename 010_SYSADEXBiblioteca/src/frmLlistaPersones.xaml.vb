@@ -48,10 +48,10 @@ Public Class frmLlistaPersones
                 If Not String.IsNullOrEmpty(p.ROL) Then dt.ROL = p.ROL
                 If Not String.IsNullOrEmpty(p.NOM) Then dt.NOM = p.NOM
                 If Not String.IsNullOrEmpty(p.COGNOMS) Then dt.COGNOMS = p.COGNOMS
-                If Not String.IsNullOrEmpty(p.TELEFON) Then dt.TELEFON = p.TELEFON
+                If p.TELEFON.HasValue Then dt.TELEFON = p.TELEFON
                 If Not String.IsNullOrEmpty(p.EMAIL) Then dt.EMAIL = p.EMAIL
                 If Not String.IsNullOrEmpty(p.ADRECA) Then dt.ADRECA = p.ADRECA
-                If Not String.IsNullOrEmpty(p.CP) Then dt.CP = p.CP
+                If p.CP.HasValue Then dt.CP = p.CP
                 dt.ROWVERSION = p.RowVersion
                 ds.PERSONA.AddPERSONARow(dt)
             Next
@@ -93,10 +93,10 @@ Public Class frmLlistaPersones
     Private Sub btnAceptar_Click(sender As Object, e As EventArgs) Handles btnAceptar.Click
 
         Try
-            ' Rows were added in list order, so the grid index picks the matching PERSONA. With no
-            ' selection the index is -1, the lookup throws, and the catch shows the selection
-            ' prompt.
-            Dim I As Integer = rjPersonesSel.SelectedIndex
+            ' Rows were added to the table in list order, so the selected row's place in the table
+            ' picks the matching PERSONA, however the grid is sorted. With no selection the lookup
+            ' throws, and the catch shows the selection prompt.
+            Dim I As Integer = ds.PERSONA.Rows.IndexOf(CType(rjPersonesSel.SelectedItem, System.Data.DataRowView).Row)
             filaSeleccionada = listaPersones(I)
 
             If Not filaSeleccionada Is Nothing Then

@@ -49,9 +49,12 @@ Public Class frmPrestarLlibre
             .EstablirPersona(Nothing, New List(Of SYSADEX.Model.PERSONA))
         End With
         frm.ShowDialog()
-        ' The edited person is shown only when the editor returns True. Cancelling keeps what
-        ' was displayed.
-        If frm.DialogResult = True Then Me.usrDadesPersona.EstablirPersona(frm.PersonaEditada)
+        ' The new person is shown, and becomes the borrower, only when the editor returns True.
+        ' Cancelling keeps what was displayed.
+        If frm.DialogResult = True Then
+            personaSeleccionada = frm.PersonaEditada
+            Me.usrDadesPersona.EstablirPersona(personaSeleccionada)
+        End If
     End Sub
 
     Public Sub btnEditarPersona_Click(ByVal sender As Object, ByVal e As EventArgs)

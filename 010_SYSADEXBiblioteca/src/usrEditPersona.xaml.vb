@@ -89,11 +89,12 @@ Partial Public Class usrEditPersona
                 End If
             End If
         End If
-        If Not IsNumeric(txtTelefon.Text.Trim) OrElse txtTelefon.Text.Length > 9 Then
+        ' El telèfon i el codi postal són opcionals: només es comprova el valor que s'hi escrigui.
+        If txtTelefon.Text.Trim <> String.Empty AndAlso (Not IsNumeric(txtTelefon.Text.Trim) OrElse txtTelefon.Text.Length > 9) Then
             MessageBox.Show(My.Resources.erLanguage.usrEditPersonaErr7, My.Resources.erLanguage.usrEditPerona, MessageBoxButton.OK, MessageBoxImage.Information)
             Return False
         End If
-        If Not IsNumeric(txtCodiPostal.Text.Trim) OrElse txtCodiPostal.Text.Length > 5 Then
+        If txtCodiPostal.Text.Trim <> String.Empty AndAlso (Not IsNumeric(txtCodiPostal.Text.Trim) OrElse txtCodiPostal.Text.Length > 5) Then
             MessageBox.Show(My.Resources.erLanguage.usrEditPersonaErr8, My.Resources.erLanguage.usrEditPerona, MessageBoxButton.OK, MessageBoxImage.Information)
             Return False
         End If
@@ -142,10 +143,10 @@ Partial Public Class usrEditPersona
         pers.NOM = txtNomPersona.Text.Trim
         pers.MOT_PASS = txtPwd.Text.Trim
         pers.COGNOMS = txtCognomsPersona.Text.Trim
-        If Not txtTelefon.Text.Trim = String.Empty Then pers.TELEFON = CLng(Convert.ToInt32(txtTelefon.Text.Trim()))
+        If Not txtTelefon.Text.Trim = String.Empty Then pers.TELEFON = CLng(Convert.ToInt32(txtTelefon.Text.Trim())) Else pers.TELEFON = Nothing
         If txtEMailPersona.Text.Trim = String.Empty Then pers.EMAIL = "" Else pers.EMAIL = txtEMailPersona.Text.Trim
         If txtAdrecaPersona.Text.Trim = String.Empty Then pers.ADRECA = "" Else pers.ADRECA = txtAdrecaPersona.Text.Trim
-        If Not txtCodiPostal.Text.Trim = String.Empty Then pers.CP = CType(Convert.ToInt32(txtCodiPostal.Text.Trim()), Integer)
+        If Not txtCodiPostal.Text.Trim = String.Empty Then pers.CP = CType(Convert.ToInt32(txtCodiPostal.Text.Trim()), Integer) Else pers.CP = Nothing
         filaAEditar = pers
 
         ' Finalment, grabem els canvis

@@ -37,7 +37,7 @@ Partial Public Class usrPersones
     End Sub
     Public Sub btnEditar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
 
-        If Me.rjPersones.Items.Count > 0 AndAlso Me.rjPersones.SelectedIndex < Me.rjPersones.Items.Count - 1 Then
+        If Me.rjPersones.Items.Count > 0 AndAlso Me.rjPersones.SelectedIndex >= 0 AndAlso Me.rjPersones.SelectedIndex < Me.rjPersones.Items.Count - 1 Then
             Dim vista As frmEditPersona = New frmEditPersona
             Dim mPersona As Model.PERSONA = CType(Me.rjPersones.SelectedItem, Model.PERSONA)
             vista.EstablirPersona(mPersona, Nothing)

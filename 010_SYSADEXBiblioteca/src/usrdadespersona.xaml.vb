@@ -32,7 +32,7 @@ Public Class usrDadesPersona
             txtCognomsPersona.Text = fila.COGNOMS
             ' Telephone, email, address and postcode are optional; when null or empty their boxes
             ' keep the blank set by NetejarCamps.
-            If Not String.IsNullOrEmpty(fila.TELEFON) Then
+            If fila.TELEFON.HasValue Then
                 txtTelefon.Text = fila.TELEFON.ToString()
             End If
             If Not String.IsNullOrEmpty(fila.EMAIL) Then
@@ -41,7 +41,7 @@ Public Class usrDadesPersona
             If Not String.IsNullOrEmpty(fila.ADRECA) Then
                 txtAdrecaPersona.Text = fila.ADRECA
             End If
-            If Not String.IsNullOrEmpty(fila.CP) Then
+            If fila.CP.HasValue Then
                 txtCodiPostal.Text = fila.CP.ToString()
             End If
         End If
