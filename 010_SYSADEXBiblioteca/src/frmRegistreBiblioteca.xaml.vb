@@ -77,7 +77,8 @@ Partial Public Class frmRegistreBiblioteca
         For Each filaCamp As DSTCampsSysadexLlibre.CAMPS_SYSADEXLlibreRow In dsCampsLlibre.CAMPS_SYSADEXLlibre
 
             Dim contingut As String = String.Empty
-            Dim idClauValor As Long
+            ' A field with no stored row gets id 0, not the previous field's.
+            Dim idClauValor As Long = 0
             Dim idLlibre As Long
 
             Dim lsValors As New List(Of Model.LLIBRE_CLAU_VALOR)
@@ -231,7 +232,7 @@ Partial Public Class frmRegistreBiblioteca
             End If
         Next
 
-        ' Errors in this first pass are only logged, and the second pass still runs.
+        ' An error in this first pass is logged and rethrown, so the second pass does not run.
         Try
             Me.Cursor = Cursors.Wait
             If llibres Is Nothing Then
@@ -243,6 +244,7 @@ Partial Public Class frmRegistreBiblioteca
             ll.Clear()
         Catch ex As Exception
             Utils.escriureLog(ex.ToString)
+            Throw
         Finally
             Me.Cursor = Cursors.Arrow
         End Try

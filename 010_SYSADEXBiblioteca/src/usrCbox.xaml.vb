@@ -36,7 +36,8 @@ Partial Public Class usrCbox
 
   Public Property ValorCampo() As String
     Get
-      ' Needs a selected item; with none, SelectedItem is Nothing and ToString throws.
+      ' With no selected item the value is empty.
+      If cboValor.SelectedItem Is Nothing Then Return String.Empty
       Return cboValor.SelectedItem.ToString
     End Get
     Set(value As String)

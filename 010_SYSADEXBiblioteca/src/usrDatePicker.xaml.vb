@@ -30,7 +30,8 @@ Public Class usrDatePicker
             dtData.DisplayDate = value
         End Set
         Get
-            Return dtData.DisplayDate
+            ' The selected date, not the month on show; with none selected, Nothing.
+            Return dtData.SelectedDate.GetValueOrDefault()
         End Get
     End Property
 End Class

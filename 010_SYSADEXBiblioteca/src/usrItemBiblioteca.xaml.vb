@@ -349,6 +349,8 @@ Public Class usrItemBiblioteca
                 ' Nothing for combos and dates. Their values are stored raw, not wrapped in
                 ' XML.
                 AfegiFilaLlibre(lsLlibres, filaSubCampsMarc, hlpClauValor, esNivellAnalisi, valor, "1")
+                ' The row just added is in the list; the next one needs its own object.
+                hlpClauValor = New LLIBRE_CLAU_VALOR
 
             End If
         Next
@@ -368,6 +370,7 @@ Public Class usrItemBiblioteca
                     ' give "00070305".
                     valor = dataActual.Year.ToString.PadLeft(4, "0") & dataActual.Month.ToString().PadLeft(2, "0") & dataActual.Day.ToString().PadLeft(2, "0")
                     AfegiFilaLlibre(lsLlibres, filaSubCampsMarc, hlpClauValor, esNivellAnalisi, valor, "2")
+                    hlpClauValor = New LLIBRE_CLAU_VALOR
                 Catch ex As Exception
 
                 End Try

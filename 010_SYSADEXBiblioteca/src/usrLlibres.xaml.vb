@@ -141,9 +141,9 @@ Partial Public Class usrLlibres
 
         If rjLlibres.Items.Count > 0 Then
             ' The last grid item is the new-row placeholder the DataGrid adds by default, so only
-            ' rows above it count as a selected record. The Integer flag is used as a Boolean: 1
-            ' is True, 0 is False.
-            If rjLlibres.SelectedIndex < (rjLlibres.Items.Count - 1) Then
+            ' rows above it count as a selected record, and -1 means none. The Integer flag is used
+            ' as a Boolean: 1 is True, 0 is False.
+            If rjLlibres.SelectedIndex >= 0 AndAlso rjLlibres.SelectedIndex < (rjLlibres.Items.Count - 1) Then
                 registrePrestar = 1
             End If
         End If
@@ -216,7 +216,7 @@ Partial Public Class usrLlibres
         If rjLlibres.Items.Count > 0 Then
             ' Same placeholder rule as lending: the last item is never treated as an editable
             ' record.
-            If rjLlibres.SelectedIndex < (rjLlibres.Items.Count - 1) Then
+            If rjLlibres.SelectedIndex >= 0 AndAlso rjLlibres.SelectedIndex < (rjLlibres.Items.Count - 1) Then
                 registreEdicio = 1
             End If
         End If
@@ -283,7 +283,7 @@ Partial Public Class usrLlibres
         Dim registreEdicio As Integer = 0
 
         If rjLlibres.Items.Count > 0 Then
-            If rjLlibres.SelectedIndex < (rjLlibres.Items.Count - 1) Then
+            If rjLlibres.SelectedIndex >= 0 AndAlso rjLlibres.SelectedIndex < (rjLlibres.Items.Count - 1) Then
                 registreEdicio = 1
             End If
         End If
@@ -307,8 +307,11 @@ Partial Public Class usrLlibres
                 Me.Cursor = Cursors.Arrow
 
             Catch ex As Exception
+                ' As in editing, a failed lookup opens no form.
+                frm.Close()
                 escriureLog(ex.ToString)
                 MessageBox.Show(My.Resources.erLanguage.ErrorBBDD, My.Resources.erLanguage.usrLlibresConsulta, MessageBoxButton.OK, MessageBoxImage.Warning)
+                Exit Sub
             Finally
                 Me.Cursor = Cursors.Arrow
             End Try
@@ -326,7 +329,7 @@ Partial Public Class usrLlibres
         Dim registreEliminacio As Integer = 0
 
         If rjLlibres.Items.Count > 0 Then
-            If rjLlibres.SelectedIndex < (rjLlibres.Items.Count - 1) Then
+            If rjLlibres.SelectedIndex >= 0 AndAlso rjLlibres.SelectedIndex < (rjLlibres.Items.Count - 1) Then
                 registreEliminacio = 1
             End If
         End If
