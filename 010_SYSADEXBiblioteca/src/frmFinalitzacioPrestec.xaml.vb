@@ -42,8 +42,8 @@ Public Class frmFinalitzacioPrestec
     End Sub
 
     ''' <summary>
-    ''' Returns False only when validation fails, which keeps the dialog open. Errors from the
-    ''' business layer reach the caller after the cursor is reset.
+    ''' Returns False when validation fails or the loan is no longer found, which keeps the dialog
+    ''' open. Errors from the business layer reach the caller after the cursor is reset.
     ''' </summary>
     Private Function GuardarCanvisPrestec() As Boolean
         'Validem si existeix data de tornada. Ans de continuar verifiquem que la data de tornada sigui major o igual que la de prestec
@@ -64,9 +64,13 @@ Public Class frmFinalitzacioPrestec
                 Me.Cursor = Cursors.Wait
                 Dim lsFiltrat As New List(Of PRESTEC)
                 lsFiltrat = prestecs.DonaPrestecsPerIdPrestec(filaAEditar.ID_PRESTEC)
-                ' When no loan matches the id, nothing is saved, yet True is returned and the
-                ' dialog closes as accepted.
-                If lsFiltrat Is Nothing OrElse lsFiltrat.Count = 0 Then Return True
+                ' When no loan matches the id, nothing is saved: the row gets no return date and
+                ' the dialog is not accepted.
+                If lsFiltrat Is Nothing OrElse lsFiltrat.Count = 0 Then
+                    filaAEditar.SetDATA_TORNADANull()
+                    MessageBox.Show(My.Resources.erLanguage.usrPrestarErr5, My.Resources.erLanguage.frmFinPrestec, MessageBoxButton.OK, MessageBoxImage.Information)
+                    Return False
+                End If
                 lsFiltrat(0).DATA_TORNADA = dpDataRetorn.SelectedDate
                 If Not (String.IsNullOrEmpty(txtComentaris.Text)) Then lsFiltrat(0).COMENTARIS = filaAEditar.COMENTARIS
                 'Cridem a la capa del modificador de prestecss

@@ -166,7 +166,7 @@ Partial Public Class usrPrestecs
         If Not (btnFinalitzar.Visibility = Windows.Visibility.Visible) Then Return
 
         ' si no hi ha files, avisem i sortim
-        If Not (rjPrestecs.Items.Count > 0 AndAlso rjPrestecs.SelectedIndex < rjPrestecs.Items.Count - 1) Then
+        If Not (rjPrestecs.Items.Count > 0 AndAlso rjPrestecs.SelectedIndex >= 0 AndAlso rjPrestecs.SelectedIndex < rjPrestecs.Items.Count - 1) Then
             MessageBox.Show(My.Resources.erLanguage.usrPrestarErr2, My.Resources.erLanguage.frmFinPrestec, MessageBoxButton.OK, MessageBoxImage.Information)
             Return
         End If
@@ -212,7 +212,7 @@ Partial Public Class usrPrestecs
 
         ' The last item is excluded because the grid keeps an add-row placeholder at the end,
         ' and that placeholder has no data row behind it.
-        If Not (rjPrestecs.Items.Count > 0 AndAlso rjPrestecs.SelectedIndex < rjPrestecs.Items.Count - 1) Then
+        If Not (rjPrestecs.Items.Count > 0 AndAlso rjPrestecs.SelectedIndex >= 0 AndAlso rjPrestecs.SelectedIndex < rjPrestecs.Items.Count - 1) Then
             MessageBox.Show(My.Resources.erLanguage.usrPrestarErr6, My.Resources.erLanguage.frmFinPrestec, MessageBoxButton.OK, MessageBoxImage.Information)
             Return
         End If
@@ -271,6 +271,8 @@ Partial Public Class usrPrestecs
 
                 MessageBox.Show(My.Resources.erLanguage.usrPrestarErr5, My.Resources.erLanguage.frmFinPrestec, MessageBoxButton.OK, MessageBoxImage.Information)
 
+                ' Nothing was saved: the reload drops the reopened look of the row.
+                RecarregarRejilla()
                 Exit Sub
 
             End If
@@ -280,7 +282,7 @@ Partial Public Class usrPrestecs
 
             Try
 
-                Me.Cursor = Cursors.Arrow
+                Me.Cursor = Cursors.Wait
 
                 ' actualitzem
                 inf.ActualitzaPrestec(prestec)
@@ -308,7 +310,7 @@ Partial Public Class usrPrestecs
         If Not (btnEliminar.Visibility = Windows.Visibility.Visible) Then Return
 
         ' The add-row placeholder is excluded here, the same way as in the other handlers.
-        If Not (rjPrestecs.Items.Count > 0 AndAlso rjPrestecs.SelectedIndex < rjPrestecs.Items.Count - 1) Then
+        If Not (rjPrestecs.Items.Count > 0 AndAlso rjPrestecs.SelectedIndex >= 0 AndAlso rjPrestecs.SelectedIndex < rjPrestecs.Items.Count - 1) Then
             MessageBox.Show(My.Resources.erLanguage.usrPrestarErr9, My.Resources.erLanguage.usrLlibresEliminar, MessageBoxButton.OK, MessageBoxImage.Information)
             Return
         End If
@@ -368,6 +370,10 @@ Partial Public Class usrPrestecs
 
             Catch ex As Exception
                 Throw
+
+            Finally
+                ' Also when no loan is found or the lookup fails.
+                Me.Cursor = Cursors.Arrow
 
             End Try
 
