@@ -16,7 +16,7 @@ start)
   "$0" stop
   dotnet build "$app/ServeisSYSADEX.vbproj" -nologo -v q -clp:ErrorsOnly
   mkdir -p "$run/tmp" "$app/App_Data"
-  [ -f "$app/App_Data/SYSADEX.db" ] || sqlite3 "$app/App_Data/SYSADEX.db" < "$dir/../004_SYSADEXModel/src/EsquemaSYSADEX.sql"
+  [ -f "$app/App_Data/SYSADEX.db" ] || sqlite3 "$app/App_Data/SYSADEX.db" < "$dir/../SYSADEXModel/src/EsquemaSYSADEX.sql"
   cd "$dir"
   rm -f run/fastcgi.sock
   TMPDIR="$run/tmp" nohup fastcgi-mono-server4 /applications=/:"$app" /socket=unix:run/fastcgi.sock \
