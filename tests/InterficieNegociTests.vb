@@ -2,7 +2,7 @@ Imports SYSADEX.InterficieNegoci
 
 ''' <summary>
 ''' Cada mètode públic de clsPersones, clsLlibres i clsPrestecs contra els serveis en marxa
-''' (008_ServeisSYSADEX/serveis.sh start). Cada prova fa servir NIFs i títols propis, perquè la base
+''' (ServeisSYSADEX/serveis.sh start). Cada prova fa servir NIFs i títols propis, perquè la base
 ''' de dades dels serveis es conserva d'una execució a l'altra. Les proves que criden els serveis van d'una en
 ''' una (col·lecció "Serveis"): peticions alhora sobre la mateixa base SQLite fallen amb "database is locked".
 ''' </summary>
