@@ -33,10 +33,10 @@ Public Class gestorLlibre
                             ' Fields are replaced, not merged: every stored row is deleted, then
                             ' every field of aLlibre is added. Each row is saved in its own
                             ' context, so rows already saved stay saved if a later row throws.
-                            For Each AlllibresCV As LLIBRE_CLAU_VALOR In llibresCV
+                            For Each llibreCV As LLIBRE_CLAU_VALOR In llibresCV
                                 Using dbCV As New Contexte
-                                    dbCV.llibre_clau_valor.Attach(AlllibresCV)
-                                    dbCV.Entry(AlllibresCV).State = Data.EntityState.Deleted
+                                    dbCV.llibre_clau_valor.Attach(llibreCV)
+                                    dbCV.Entry(llibreCV).State = Data.EntityState.Deleted
                                     dbCV.SaveChanges()
                                 End Using
 
@@ -72,9 +72,9 @@ Public Class gestorLlibre
 
             Using dbContext As New Contexte
                 ' Returns silently when the ID does not exist.
-                Dim _Llibre As LLIBRE = DonaLlibresPerIdLlibre(id_Llibre)
-                If Not _Llibre Is Nothing Then
-                    For Each LlibreCV As LLIBRE_CLAU_VALOR In _Llibre.LLIBRE_CLAU_VALOR
+                Dim llibre As LLIBRE = DonaLlibresPerIdLlibre(id_Llibre)
+                If Not llibre Is Nothing Then
+                    For Each LlibreCV As LLIBRE_CLAU_VALOR In llibre.LLIBRE_CLAU_VALOR
 
                         Using dbCV As New Contexte
                             dbCV.llibre_clau_valor.Attach(LlibreCV)
@@ -85,9 +85,9 @@ Public Class gestorLlibre
                     Next
                     ' Attach takes in the whole object graph, so the field rows just deleted are
                     ' cleared from the book first. Only the book row is then marked Deleted.
-                    _Llibre.LLIBRE_CLAU_VALOR = Nothing
-                    dbContext.llibre.Attach(_Llibre)
-                    dbContext.Entry(_Llibre).State = Data.EntityState.Deleted
+                    llibre.LLIBRE_CLAU_VALOR = Nothing
+                    dbContext.llibre.Attach(llibre)
+                    dbContext.Entry(llibre).State = Data.EntityState.Deleted
                     dbContext.SaveChanges()
 
                 End If
@@ -99,8 +99,6 @@ Public Class gestorLlibre
     End Sub
     Public Shared Function DonaLlibresPerFiltre(filtre As Datasets.FiltreDadesLlibres) As List(Of LLIBRE)
         Dim llibres As New List(Of LLIBRE)
-        Dim lPrestec As New List(Of PRESTEC)
-        Dim llistaIDLlibres As New List(Of LLIBRE)
         ' The "1 =1" lets the filter always be appended with AND.
         Dim sql As String = "SELECT *  FROM LLIBRE where 1 =1 "
         Dim parametres As New List(Of Object)
@@ -111,9 +109,9 @@ Public Class gestorLlibre
 
         Using dbContext As New Contexte
             ' SqlQuery turns the {n} placeholders into parameters taken from the array.
-            For Each llibreID As LLIBRE In dbContext.llibre.SqlQuery(sql, parametres.ToArray)
+            For Each llibreTrobat As LLIBRE In dbContext.llibre.SqlQuery(sql, parametres.ToArray)
                 ' Each match is reloaded with its fields, one load per book.
-                Dim llibre As LLIBRE = DonaLlibresPerIdLlibre(llibreID.ID_LLIBRE)
+                Dim llibre As LLIBRE = DonaLlibresPerIdLlibre(llibreTrobat.ID_LLIBRE)
                 llibres.Add(llibre)
             Next
 
@@ -125,19 +123,19 @@ Public Class gestorLlibre
     Public Shared Function DonaLlibresPerIdLlibre(ByVal ID_LLIBRE As Long) As LLIBRE
         Dim returnLlibre As LLIBRE
 
-        Dim llitres As IQueryable(Of LLIBRE)
+        Dim llibres As IQueryable(Of LLIBRE)
         Dim sql As String = "SELECT * FROM LLIBRE, LLIBRE_CLAU_VALOR  "
         sql &= " WHERE LLIBRE.id_llibre = LLIBRE_CLAU_VALOR.id_llibre "
         sql &= " AND ID_LLIBRE IN (" & ID_LLIBRE & ")"
         Using dbContext As New Contexte
-            llitres = From iL In dbContext.llibre.Include("LLIBRE_CLAU_VALOR") Select iL
+            llibres = From iL In dbContext.llibre.Include("LLIBRE_CLAU_VALOR") Select iL
             dbContext.llibre.SqlQuery(sql)
             dbContext.llibre.Include("LLIBRE_CLAU_VALOR")
             returnLlibre = Nothing
             ' Returns Nothing when no book has this ID.
-            For i As Integer = 0 To llitres.ToList.Count - 1
-                If llitres.ToList(i).ID_LLIBRE = ID_LLIBRE Then
-                    returnLlibre = llitres.ToList(i)
+            For i As Integer = 0 To llibres.ToList.Count - 1
+                If llibres.ToList(i).ID_LLIBRE = ID_LLIBRE Then
+                    returnLlibre = llibres.ToList(i)
                 End If
             Next
             Return returnLlibre
@@ -178,67 +176,67 @@ Public Class gestorLlibre
 
     ''' <summary>
     ''' Each non-empty criterion adds a subquery of book IDs, and INTERSECT keeps only books that
-    ''' match all of them. INTERSECT is written only once text already holds a subquery. When no
+    ''' match all of them. INTERSECT is written only once sqlSelectLlibres already holds a subquery. When no
     ''' criterion is set, this returns an empty string.
     ''' </summary>
     Private Shared Function ObtenirSelectFiltreDadesLlibres(filtre As SYSADEX.Datasets.FiltreDadesLlibres, nomTaula As String, parametres As List(Of Object)) As String
-        Dim text As New StringBuilder
+        Dim sqlSelectLlibres As New StringBuilder
         If Not String.IsNullOrEmpty(filtre.signatura) Then
-            text.AppendLine("SELECT DISTINCT(ID_LLIBRE) FROM " & nomTaula & " WHERE " & "CLAU = " & (5).ToString & " AND VALOR LIKE " & AfegeixParametre(parametres, filtre.signatura))
+            sqlSelectLlibres.AppendLine("SELECT DISTINCT(ID_LLIBRE) FROM " & nomTaula & " WHERE CLAU = " & Datasets.TransformadorDadesLlibres.CAMP_SIGNATURA.ToString & " AND VALOR LIKE " & AfegeixParametre(parametres, filtre.signatura))
         End If
         If Not String.IsNullOrEmpty(filtre.titol) Then
-            If Not text.Length = 0 Then
-                text.AppendLine("INTERSECT")
+            If Not sqlSelectLlibres.Length = 0 Then
+                sqlSelectLlibres.AppendLine("INTERSECT")
             End If
-            text.AppendLine("SELECT DISTINCT(ID_LLIBRE) FROM " & nomTaula & " WHERE " & "CLAU = " & (245).ToString & " AND VALOR LIKE " & AfegeixParametre(parametres, filtre.titol))
+            sqlSelectLlibres.AppendLine("SELECT DISTINCT(ID_LLIBRE) FROM " & nomTaula & " WHERE CLAU = " & Datasets.TransformadorDadesLlibres.CAMP_TITOL.ToString & " AND VALOR LIKE " & AfegeixParametre(parametres, filtre.titol))
         End If
         If Not String.IsNullOrEmpty(filtre.nomAutor) Then
-            If Not text.Length = 0 Then
-                text.AppendLine("INTERSECT")
+            If Not sqlSelectLlibres.Length = 0 Then
+                sqlSelectLlibres.AppendLine("INTERSECT")
             End If
-            text.AppendLine("SELECT DISTINCT(ID_LLIBRE) FROM " & nomTaula & " WHERE " & "CLAU = " & (100).ToString & " AND VALOR LIKE " & AfegeixParametre(parametres, filtre.nomAutor))
+            sqlSelectLlibres.AppendLine("SELECT DISTINCT(ID_LLIBRE) FROM " & nomTaula & " WHERE CLAU = " & Datasets.TransformadorDadesLlibres.CAMP_AUTOR.ToString & " AND VALOR LIKE " & AfegeixParametre(parametres, filtre.nomAutor))
         End If
         If Not String.IsNullOrEmpty(filtre.cognomsAutor) Then
-            If Not text.Length = 0 Then
-                text.AppendLine("INTERSECT")
+            If Not sqlSelectLlibres.Length = 0 Then
+                sqlSelectLlibres.AppendLine("INTERSECT")
             End If
             ' Surname filters on the same key as first name, so both values must occur in that
             ' key's values.
-            text.AppendLine("SELECT DISTINCT(ID_LLIBRE) FROM " & nomTaula & " WHERE " & "CLAU = " & (100).ToString & " AND VALOR LIKE " & AfegeixParametre(parametres, filtre.cognomsAutor))
+            sqlSelectLlibres.AppendLine("SELECT DISTINCT(ID_LLIBRE) FROM " & nomTaula & " WHERE CLAU = " & Datasets.TransformadorDadesLlibres.CAMP_AUTOR.ToString & " AND VALOR LIKE " & AfegeixParametre(parametres, filtre.cognomsAutor))
         End If
         If Not String.IsNullOrEmpty(filtre.tema) Then
-            If Not text.Length = 0 Then
-                text.AppendLine("INTERSECT")
+            If Not sqlSelectLlibres.Length = 0 Then
+                sqlSelectLlibres.AppendLine("INTERSECT")
             End If
-            text.AppendLine("SELECT DISTINCT(ID_LLIBRE) FROM " & nomTaula & " WHERE " & "CLAU = " & (650).ToString & " AND VALOR LIKE " & AfegeixParametre(parametres, filtre.tema))
+            sqlSelectLlibres.AppendLine("SELECT DISTINCT(ID_LLIBRE) FROM " & nomTaula & " WHERE CLAU = " & Datasets.TransformadorDadesLlibres.CAMP_TEMA.ToString & " AND VALOR LIKE " & AfegeixParametre(parametres, filtre.tema))
         End If
         If Not String.IsNullOrEmpty(filtre.ISBN) Then
-            If Not text.Length = 0 Then
-                text.AppendLine("INTERSECT")
+            If Not sqlSelectLlibres.Length = 0 Then
+                sqlSelectLlibres.AppendLine("INTERSECT")
             End If
-            text.AppendLine("SELECT DISTINCT(ID_LLIBRE) FROM " & nomTaula & " WHERE " & "CLAU = " & (21).ToString & " AND VALOR LIKE " & AfegeixParametre(parametres, filtre.ISBN))
+            sqlSelectLlibres.AppendLine("SELECT DISTINCT(ID_LLIBRE) FROM " & nomTaula & " WHERE CLAU = " & Datasets.TransformadorDadesLlibres.CAMP_ISBN.ToString & " AND VALOR LIKE " & AfegeixParametre(parametres, filtre.ISBN))
         End If
         If Not String.IsNullOrEmpty(filtre.ISSN) Then
-            If Not text.Length = 0 Then
-                text.AppendLine("INTERSECT")
+            If Not sqlSelectLlibres.Length = 0 Then
+                sqlSelectLlibres.AppendLine("INTERSECT")
             End If
-            text.AppendLine("SELECT DISTINCT(ID_LLIBRE) FROM " & nomTaula & " WHERE " & "CLAU = " & (22).ToString & " AND VALOR LIKE " & AfegeixParametre(parametres, filtre.ISSN))
+            sqlSelectLlibres.AppendLine("SELECT DISTINCT(ID_LLIBRE) FROM " & nomTaula & " WHERE CLAU = " & Datasets.TransformadorDadesLlibres.CAMP_ISSN.ToString & " AND VALOR LIKE " & AfegeixParametre(parametres, filtre.ISSN))
         End If
         If Not String.IsNullOrEmpty(filtre.llocPublicacio) Then
-            If Not text.Length = 0 Then
-                text.AppendLine("INTERSECT")
+            If Not sqlSelectLlibres.Length = 0 Then
+                sqlSelectLlibres.AppendLine("INTERSECT")
             End If
-            text.AppendLine("SELECT DISTINCT(ID_LLIBRE) FROM " & nomTaula & " WHERE " & "CLAU = " & (259).ToString & " AND VALOR LIKE " & AfegeixParametre(parametres, filtre.llocPublicacio))
+            sqlSelectLlibres.AppendLine("SELECT DISTINCT(ID_LLIBRE) FROM " & nomTaula & " WHERE CLAU = " & Datasets.TransformadorDadesLlibres.CAMP_LLOC_PUB.ToString & " AND VALOR LIKE " & AfegeixParametre(parametres, filtre.llocPublicacio))
         End If
         ' The publication type is read from the LLIBRE table itself, not from nomTaula. Tots turns
         ' this filter off.
         If Not (filtre.tipusPublicacio = Datasets.eTipusPublicacio.Tots) Then
-            If Not text.Length = 0 Then
-                text.AppendLine("INTERSECT")
+            If Not sqlSelectLlibres.Length = 0 Then
+                sqlSelectLlibres.AppendLine("INTERSECT")
             End If
-            text.AppendLine("SELECT ID_LLIBRE FROM LLIBRE WHERE TIPUS = '" & filtre.tipusPublicacio & "'")
+            sqlSelectLlibres.AppendLine("SELECT ID_LLIBRE FROM LLIBRE WHERE TIPUS = '" & filtre.tipusPublicacio & "'")
         End If
-        Return text.ToString
+        Return sqlSelectLlibres.ToString
     End Function
 
 End Class

@@ -6,10 +6,8 @@ Public Class gestorPersona
             Dim lLlista = From persona In db.Persona
                          Where persona.NIF_PASS = sNIF_PASS
                         Select persona
-            Dim llistaCompletaPersona As List(Of PERSONA)
             If lLlista.Count > 0 Then
-                llistaCompletaPersona = lLlista.ToList
-                Return llistaCompletaPersona(0)
+                Return lLlista.ToList()(0)
             End If
             Return Nothing
         End Using
@@ -47,8 +45,8 @@ Public Class gestorPersona
         Using db As New Contexte
 
             Dim llistaPersones As New List(Of PERSONA)
-            For Each docent As PERSONA In db.Persona.SqlQuery(sSQL, parametres.ToArray())
-                llistaPersones.Add(docent)
+            For Each persona As PERSONA In db.Persona.SqlQuery(sSQL, parametres.ToArray())
+                llistaPersones.Add(persona)
             Next
             Return llistaPersones
         End Using

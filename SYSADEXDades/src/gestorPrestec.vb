@@ -12,10 +12,8 @@ Public Class gestorPrestec
             Dim query = (From prestec As PRESTEC In bd.prestec
                         Where prestec.ID_PRESTEC = P_ID_PRESTEC
                         Select prestec)
-            Dim llista As List(Of PRESTEC) = Nothing
             If query.Count > 0 Then
-                llista = query.ToList()
-                Return llista(0)
+                Return query.ToList()(0)
             End If
             Return Nothing
         End Using
@@ -27,7 +25,6 @@ Public Class gestorPrestec
         Dim SQLpersones As String = String.Empty
         Dim sqlselectLlibresIds As String = String.Empty
         Dim estat As eEstatPrestec
-        Dim controlarJaSiguiPosat As Boolean = False
         Dim parametres As New List(Of Object)
         sqlQuery += " SELECT ID_PRESTEC, PRESTEC.NIF_PASS, PRESTEC.ID_LLIBRE, DATA_PRESTEC, " &
                                      " DATA_TORNADA,  " &
@@ -62,7 +59,6 @@ Public Class gestorPrestec
             Case eEstatPrestec.PrestecsTornats
                 sqlQuery += " AND DATA_TORNADA IS NOT NULL"
             Case eEstatPrestec.PrestecsCaducats
-                controlarJaSiguiPosat = True
                 Dim dataFi As String = Now.Day.ToString & "/" & Now.Month.ToString & "/" & Now.Year.ToString
                 ' Overdue means not returned and lent more than 15 days before today. Today is
                 ' written as day/month/year without leading zeros, e.g. day 5 of month 3 gives
@@ -98,13 +94,10 @@ Public Class gestorPrestec
             ' The raw query only yields matching loan ids. Each loan is read again with persona
             ' and llibre included, one query per row, and its LLIBRE is then replaced by
             ' gestorLlibre's copy.
-            Dim llibres = bd.prestec.SqlQuery(sqlQuery, parametres.ToArray())
+            Dim prestecsTrobats = bd.prestec.SqlQuery(sqlQuery, parametres.ToArray())
             Dim llistaPrestecs As New List(Of PRESTEC)
-            Dim prest As PRESTEC
-            For Each ll As PRESTEC In llibres
-                prest = DonaPrestecPerIdPrestec(ll.ID_PRESTEC)
-
-                llistaPrestecs.Add(prest)
+            For Each prestecTrobat As PRESTEC In prestecsTrobats
+                llistaPrestecs.Add(DonaPrestecPerIdPrestec(prestecTrobat.ID_PRESTEC))
             Next
             For Each p In llistaPrestecs
                 p.LLIBRE = gestorLlibre.DonaLlibresPerIdLlibre(p.ID_LLIBRE)
@@ -123,10 +116,8 @@ Public Class gestorPrestec
             Dim query = (From prestec As PRESTEC In bd.prestec.Include("persona").Include("llibre")
                         Where prestec.ID_LLIBRE = idLlibre And prestec.DATA_TORNADA = Nothing
                        Select prestec)
-            Dim llista As List(Of PRESTEC) = Nothing
             If query.Count > 0 Then
-                llista = query.ToList()
-                Return llista
+                Return query.ToList()
             End If
             Return Nothing
         End Using
@@ -138,13 +129,11 @@ Public Class gestorPrestec
     Public Shared Function DonaPrestecsPerIdPrestec(ByVal ID_PRESTEC As Long) As List(Of PRESTEC)
 
         Using bd As New Contexte
-            Dim query = (From pRESTEC As PRESTEC In bd.prestec.Include("persona").Include("llibre")
-                        Where pRESTEC.ID_PRESTEC = ID_PRESTEC
-                       Select pRESTEC)
-            Dim llista As List(Of PRESTEC) = Nothing
+            Dim query = (From prestec As PRESTEC In bd.prestec.Include("persona").Include("llibre")
+                        Where prestec.ID_PRESTEC = ID_PRESTEC
+                       Select prestec)
             If query.Count > 0 Then
-                llista = query.ToList()
-                Return llista
+                Return query.ToList()
             End If
             Return Nothing
         End Using
@@ -167,10 +156,8 @@ Public Class gestorPrestec
             Dim query = (From prestec As PRESTEC In bd.prestec.Include("persona").Include("llibre")
                         Where prestec.ID_LLIBRE = idLlibre
                        Select prestec)
-            Dim llista As List(Of PRESTEC) = Nothing
             If query.Count > 0 Then
-                llista = query.ToList()
-                Return llista
+                Return query.ToList()
             End If
             Return Nothing
         End Using
@@ -180,14 +167,14 @@ Public Class gestorPrestec
         Try
             Using bd As New Contexte
                 For Each prestec In prestecs
-                    Dim prestecExitent As PRESTEC = Nothing
+                    Dim prestecExistent As PRESTEC = Nothing
                     ' An ID_PRESTEC of -1 marks a loan not yet stored, so no lookup is made for
                     ' it.
                     If Not prestec.ID_PRESTEC = -1 Then
-                        prestecExitent = DonaPrestecPerIdPrestec(prestec.ID_PRESTEC)
+                        prestecExistent = DonaPrestecPerIdPrestec(prestec.ID_PRESTEC)
                     End If
-                    If prestec.Estat = ObjecteAmbEstat.EnumEstat.ObjecteEliminat AndAlso prestecExitent IsNot Nothing Then
-                        prestecExitent.Estat = ObjecteAmbEstat.EnumEstat.ObjecteEliminat
+                    If prestec.Estat = ObjecteAmbEstat.EnumEstat.ObjecteEliminat AndAlso prestecExistent IsNot Nothing Then
+                        prestecExistent.Estat = ObjecteAmbEstat.EnumEstat.ObjecteEliminat
                         bd.prestec.Attach(prestec)
                         bd.Entry(prestec).State = EntityState.Deleted
                         bd.SaveChanges()
@@ -196,7 +183,7 @@ Public Class gestorPrestec
                         ' Loans not found in the database go through ActualitzaEntitat, which saves
                         ' none marked deleted. Found loans are attached and marked Modified, so every
                         ' column is written, and each one is saved on its own.
-                        If prestecExitent Is Nothing Then
+                        If prestecExistent Is Nothing Then
                             bd.ActualitzaEntitat(prestec)
                         Else
                             bd.prestec.Attach(prestec)
@@ -281,9 +268,9 @@ Public Class gestorPrestec
             If sqlSelectLlibres.Length <> 0 Then sqlSelectLlibres.AppendLine("INTERSECT")
             sqlSelectLlibres.AppendLine("SELECT DISTINCT(ID_LLIBRE) FROM " & nomTaula & " WHERE CLAU = " & CInt(idCampLlibre).ToString & " AND VALOR LIKE '%' + " & AfegeixParametre(parametres, filtre.llocPublicacio) & " + '%'")
         End If
-        ' A type of 0 means no type filter; this SELECT reads LLIBRE itself, not the key-value
+        ' Tots means no type filter; this SELECT reads LLIBRE itself, not the key-value
         ' table.
-        If filtre.tipusPublicacio <> 0 Then
+        If filtre.tipusPublicacio <> eTipusPublicacio.Tots Then
             If sqlSelectLlibres.Length <> 0 Then sqlSelectLlibres.AppendLine("INTERSECT")
             sqlSelectLlibres.AppendLine("SELECT ID_LLIBRE FROM LLIBRE WHERE TIPUS = '" & CInt(filtre.tipusPublicacio) & "'")
         End If
