@@ -21,8 +21,7 @@ Public Class srvLlibres
             Dim ofiltre As SYSADEX.Datasets.FiltreDadesLlibres = JsonConvert.DeserializeObject(Of SYSADEX.Datasets.FiltreDadesLlibres)(sfiltre)
             Dim oLlibres As List(Of LLIBRE) = gestorLlibre.DonaLlibresPerFiltre(ofiltre)
 
-            Dim strLlibres As String = JsonConvert.SerializeObject(oLlibres)
-            Return strLlibres
+            Return JsonConvert.SerializeObject(oLlibres)
         Catch ex As Exception
             Throw
         End Try
@@ -35,8 +34,7 @@ Public Class srvLlibres
             Dim sID_Llibre As String = JsonConvert.DeserializeObject(Of String)(ID_LLIBRE)
             Dim oLlibres As LLIBRE = gestorLlibre.DonaLlibresPerIdLlibre(sID_Llibre)
 
-            Dim strLlibres As String = JsonConvert.SerializeObject(oLlibres)
-            Return strLlibres
+            Return JsonConvert.SerializeObject(oLlibres)
         Catch ex As Exception
             Throw
         End Try
@@ -46,8 +44,8 @@ Public Class srvLlibres
     Public Sub EsborraPerIdLlibre(ByVal ID_LLIBRE As String)
         Try
 
-            Dim sID_Llibre As Integer = JsonConvert.DeserializeObject(Of Long)(ID_LLIBRE)
-            gestorLlibre.EsborraPerIdLlibre(sID_Llibre)
+            Dim idLlibre As Integer = JsonConvert.DeserializeObject(Of Long)(ID_LLIBRE)
+            gestorLlibre.EsborraPerIdLlibre(idLlibre)
 
         Catch ex As Exception
             Throw

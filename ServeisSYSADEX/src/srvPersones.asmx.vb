@@ -18,8 +18,7 @@ Public Class srvPersones
 
         Dim oPersona As PERSONA = gestorPersona.DonaPersonaPerId(NIF_PASS)
 
-        Dim strLlibres As String = JsonConvert.SerializeObject(oPersona)
-        Return strLlibres
+        Return JsonConvert.SerializeObject(oPersona)
     End Function
 
     <WebMethod()>
@@ -27,8 +26,7 @@ Public Class srvPersones
 
         Dim oPersones As List(Of PERSONA) = gestorPersona.DonaPersonesPerIdNomCognom(NIF_PASS, NOM, COGNOM)
 
-        Dim strLlibres As String = JsonConvert.SerializeObject(oPersones)
-        Return strLlibres
+        Return JsonConvert.SerializeObject(oPersones)
 
     End Function
 
@@ -37,8 +35,7 @@ Public Class srvPersones
 
         Dim oPersones As List(Of PERSONA) = gestorPersona.DonaPersonesPerLogin(sMOT_PASS, sNIF_PASS)
 
-        Dim strLlibres As String = JsonConvert.SerializeObject(oPersones)
-        Return strLlibres
+        Return JsonConvert.SerializeObject(oPersones)
 
     End Function
 

@@ -19,8 +19,7 @@ Public Class srvPrestecs
         Dim oPrestec As PRESTEC = gestorPrestec.DonaPrestecs(ID_PRESTEC)
         
 
-        Dim strLlibres As String = JsonConvert.SerializeObject(oPrestec)
-        Return strLlibres
+        Return JsonConvert.SerializeObject(oPrestec)
     End Function
 
     <WebMethod()>
@@ -37,40 +36,28 @@ Public Class srvPrestecs
         Dim ofiltre As SYSADEX.Datasets.FiltreDadesLlibres = JsonConvert.DeserializeObject(Of SYSADEX.Datasets.FiltreDadesLlibres)(sfiltreLlibres)
 
         Dim oPrestecs As List(Of PRESTEC) = gestorPrestec.DonaPrestecsPerFiltres(P_DATA_PRESTEC_INI, P_DATA_PRESTEC_FI, CInt(estatPrestec), P_NIF_PASS, P_NOM, P_COGNOM, ofiltre)
-        Dim strPrestecs As String = JsonConvert.SerializeObject(oPrestecs)
-
-
-        Return strPrestecs
+        Return JsonConvert.SerializeObject(oPrestecs)
     End Function
 
     <WebMethod()>
     Public Function DonaPrestecsPerIdPrestec(ByVal ID_PRESTEC As String) As String
 
         Dim oPrestecs As List(Of PRESTEC) = gestorPrestec.DonaPrestecsPerIdPrestec(ID_PRESTEC)
-        Dim strPrestecs As String = JsonConvert.SerializeObject(oPrestecs)
-
-
-        Return strPrestecs
+        Return JsonConvert.SerializeObject(oPrestecs)
     End Function
 
     <WebMethod()>
     Public Function DonaPrestecsPendentsPerIdLlibre(ByVal idLlibre As String) As String
 
         Dim oPrestecs As List(Of PRESTEC) = gestorPrestec.DonaPrestecsPendentsPerIdLlibre(CDec(idLlibre))
-        Dim strPrestecs As String = JsonConvert.SerializeObject(oPrestecs)
-
-
-        Return strPrestecs
+        Return JsonConvert.SerializeObject(oPrestecs)
     End Function
 
     <WebMethod()>
     Public Function DonaPrestecsPerIdLlibre(ByVal idLlibre As String) As String
 
         Dim oPrestecs As List(Of PRESTEC) = gestorPrestec.DonaPrestecsPerIdLlibre(idLlibre)
-        Dim strPrestecs As String = JsonConvert.SerializeObject(oPrestecs)
-
-
-        Return strPrestecs
+        Return JsonConvert.SerializeObject(oPrestecs)
     End Function
 
     <WebMethod()>
