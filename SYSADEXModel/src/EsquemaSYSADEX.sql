@@ -1,5 +1,5 @@
 -- Esquema de la base de dades de SYSADEX (SQLite, substitut de SQL Server).
--- Crear-la: sqlite3 SYSADEX.db < EsquemaSYSADEX.sql  (o SYSADEX.SQLite.BaseDadesSQLite.CreaBaseDades).
+-- Crear-la: sqlite3 SYSADEX.db < EsquemaSYSADEX.sql.
 -- Les dates es desen com a text 'aaaa-MM-dd HH:mm:ss'. Els NIF es comparen sense distingir majúscules,
 -- com la intercalació per defecte de SQL Server.
 CREATE TABLE IF NOT EXISTS LLIBRE (
