@@ -32,7 +32,7 @@ Public Class DadesTests
 
     Private Shared Function NouLlibre(tipus As eTipusPublicacio, ParamArray valors As String()) As LLIBRE
         Dim llibre As New LLIBRE With {.ID_LLIBRE = -1, .TIPUS = tipus, .Estat = ObjecteAmbEstat.EnumEstat.Nou}
-        Dim claus As Integer() = {eCampLlibre.signatura, eCampLlibre.titol, eCampLlibre.nomAutor, eCampLlibre.tema0, eCampLlibre.ISBN, eCampLlibre.ISSN, eCampLlibre.lloc}
+        Dim claus As Integer() = {eCampLlibre.signatura, eCampLlibre.titol, eCampLlibre.nomAutor, eCampLlibre.tema, eCampLlibre.ISBN, eCampLlibre.ISSN, eCampLlibre.lloc}
         For i As Integer = 0 To valors.Length - 1
             llibre.LLIBRE_CLAU_VALOR.Add(New LLIBRE_CLAU_VALOR With {.ID_CLAU_VALOR = -1, .ID_LLIBRE = -1, .CLAU = claus(i), .VALOR = valors(i), .Estat = ObjecteAmbEstat.EnumEstat.Nou})
         Next

@@ -249,7 +249,7 @@ Public Class gestorPrestec
             sqlSelectLlibres.AppendLine("SELECT DISTINCT(ID_LLIBRE) FROM " & nomTaula & " WHERE CLAU = " & CInt(idCampLlibre).ToString & " AND VALOR LIKE '%' + " & AfegeixParametre(parametres, filtre.cognomsAutor) & " + '%'")
         End If
         If Not String.IsNullOrEmpty(filtre.tema) Then
-            idCampLlibre = eCampLlibre.tema0
+            idCampLlibre = eCampLlibre.tema
             If sqlSelectLlibres.Length <> 0 Then sqlSelectLlibres.AppendLine("INTERSECT")
             sqlSelectLlibres.AppendLine("SELECT DISTINCT(ID_LLIBRE) FROM " & nomTaula & " WHERE CLAU = " & CInt(idCampLlibre).ToString & " AND VALOR LIKE '%' + " & AfegeixParametre(parametres, filtre.tema) & " + '%'")
         End If

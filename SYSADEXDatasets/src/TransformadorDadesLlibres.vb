@@ -100,9 +100,8 @@ Public Class TransformadorDadesLlibres
     End Function
 
     Public Shared Function GetMetadadesCampsSYSADEXLlibre() As Stream
-        Dim execute As Assembly = Assembly.GetExecutingAssembly
-        Dim stream As Stream = execute.GetManifestResourceStream("SYSADEX.Datasets.DSMetadadesCampsSysadexLlibre.xml") 'namespace + name resource
-        Return stream
+        Dim assemblatge As Assembly = Assembly.GetExecutingAssembly
+        Return assemblatge.GetManifestResourceStream("SYSADEX.Datasets.DSMetadadesCampsSysadexLlibre.xml") 'namespace + name resource
     End Function
 
 End Class

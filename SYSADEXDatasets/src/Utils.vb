@@ -20,8 +20,8 @@ Public NotInheritable Class Utils
     Shared Function MilisegundosDesde(ByVal t As DateTime) As Long
         Dim ahora As DateTime
         ahora = Now
-        Dim nov As TimeSpan = ahora.Subtract(t)
-        Return nov.Duration.TotalMilliseconds
+        Dim tempsTranscorregut As TimeSpan = ahora.Subtract(t)
+        Return tempsTranscorregut.Duration.TotalMilliseconds
     End Function
 
     ''' <summary>
@@ -123,7 +123,7 @@ Public NotInheritable Class Utils
         'Fet que els objecte DataSet els pugui serialitzar requereix configurar en DataColumn
         'Per dates provisional (hora del client) -> DateTimeMode = System.Data.DataSetDateTime.Unspecified
         'Per dates utilitza la informaciò de la zona horaria  -> DateTimeMode = DataSetDateTime.Utc
-        'Per defecte que es el que encara fa microsoft es DateTimeMode = System.Data.DataSetDateTime.UtcLocal des de el Client fins al Servidor (on es guarda com UTC)
+        'Per defecte que es el que encara fa microsoft es DateTimeMode = System.Data.DataSetDateTime.UnspecifiedLocal des de el Client fins al Servidor (on es guarda com UTC)
         For Each tab As DataTable In ds.Tables
             For Each col As DataColumn In tab.Columns
                 If col.DataType Is GetType(System.DateTime) Then
@@ -142,7 +142,7 @@ Public NotInheritable Class Utils
         'Fet que els objecte DataSet els pugui serialitzar requereix configurar en DataColumn
         'Per dates provisional (hora del client) -> DateTimeMode = System.Data.DataSetDateTime.Unspecified
         'Per dates utilitza la informaciò de la zona horaria  -> DateTimeMode = DataSetDateTime.Utc
-        'Per defecte que es el que encara fa microsoft es DateTimeMode = System.Data.DataSetDateTime.UtcLocal des de el Client fins al Servidor (on es guarda com UTC)
+        'Per defecte que es el que encara fa microsoft es DateTimeMode = System.Data.DataSetDateTime.UnspecifiedLocal des de el Client fins al Servidor (on es guarda com UTC)
         For Each tab As DataTable In ds.Tables
             For Each col As DataColumn In tab.Columns
                 If col.DataType Is GetType(System.DateTime) Then
@@ -223,17 +223,17 @@ Public NotInheritable Class Utils
         If tablaBorrados Is Nothing Then Return Nothing
 
         For Each filaBorrada As DataRow In tablaBorrados.Rows
-            Dim filaAcumulada As DataRow = filaBorrada
+            Dim filaCoincident As DataRow = filaBorrada
 
             For Each columnaKey As System.Data.DataColumn In tabla.PrimaryKey
                 Dim nombre As String = columnaKey.ColumnName
                 If fila.Item(nombre) <> filaBorrada.Item(nombre, DataRowVersion.Original) Then
-                    filaAcumulada = Nothing
+                    filaCoincident = Nothing
                     Exit For
                 End If
             Next
 
-            If Not filaAcumulada Is Nothing Then Return filaAcumulada.Item(columna.ColumnName, DataRowVersion.Original)
+            If Not filaCoincident Is Nothing Then Return filaCoincident.Item(columna.ColumnName, DataRowVersion.Original)
         Next
 
         Return Nothing

@@ -5,7 +5,7 @@ Public Enum eCampLlibre
     signatura = TransformadorDadesLlibres.CAMP_SIGNATURA
     titol = TransformadorDadesLlibres.CAMP_TITOL
     nomAutor = TransformadorDadesLlibres.CAMP_AUTOR
-    tema0 = TransformadorDadesLlibres.CAMP_TEMA
+    tema = TransformadorDadesLlibres.CAMP_TEMA
     ISBN = TransformadorDadesLlibres.CAMP_ISBN
     ISSN = TransformadorDadesLlibres.CAMP_ISSN
     lloc = TransformadorDadesLlibres.CAMP_LLOC_PUB
