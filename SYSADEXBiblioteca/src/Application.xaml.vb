@@ -41,7 +41,7 @@ Partial Public Class Application
     ''' <remarks></remarks>
     Private Sub LoadSplash(ByVal w As Splash)
         'Objecte per comprovar o omplir la bbdd
-        Dim ckdb As New OmplirBD
+        Dim gestorBD As New OmplirBD
         Try
             'Si s'ha de carregar en Català:
             System.Threading.Thread.CurrentThread.CurrentUICulture = New CultureInfo(cultura)
@@ -53,21 +53,21 @@ Partial Public Class Application
             Dim idUsuari As String = "A00000000"
             w.LiteralBarraProgres(My.Resources.erLanguage.spComprova)
             'Aquí comprova si existeix l'usuari Admin i si no el crea
-            Dim oPersona As SYSADEX.Model.PERSONA = ckdb.DonaPersonaperID(idUsuari)
+            Dim oPersona As SYSADEX.Model.PERSONA = gestorBD.DonaPersonaperID(idUsuari)
             Thread.Sleep(100)
             w.SetProgress(0.3)
             w.LiteralBarraProgres(My.Resources.erLanguage.spComprova1)
             ' The administrator is created only when the lookup finds nothing, so repeated
             ' startups do not add it twice.
             If oPersona Is Nothing Then
-                ckdb.AfegirAdmin(idUsuari)
+                gestorBD.AfegirAdmin(idUsuari)
             End If
             'En el cas que la BBDD estigui buida es carreguen uns valors per defecte
-            ckdb.InserirDadesMassives = False
+            gestorBD.InserirDadesMassives = False
             Thread.Sleep(200)
             w.SetProgress(0.5)
             w.LiteralBarraProgres(My.Resources.erLanguage.spOmplint)
-            ckdb.omplirBBDD()
+            gestorBD.omplirBBDD()
             Thread.Sleep(200)
             w.SetProgress(0.7)
             w.LiteralBarraProgres(My.Resources.erLanguage.spComprovaFi)
@@ -88,7 +88,7 @@ Partial Public Class Application
             ' queued.
             Throw
         Finally
-            ckdb = Nothing
+            gestorBD = Nothing
         End Try
 
     End Sub
@@ -98,8 +98,8 @@ Partial Public Class Application
     ''' <remarks></remarks>
     Private Sub CrearFinestraLogin()
         Try
-            Dim l As New Conexio()
-            l.Show()
+            Dim finestraLogin As New Conexio()
+            finestraLogin.Show()
         Catch ex As Exception
             Call escriureLog(ex.ToString)
             MessageBox.Show(ex.Message.ToString)

@@ -41,10 +41,10 @@ Partial Public Class Conexio
     End Sub
 
     Private Sub btnAceptar_Click(sender As Object, e As RoutedEventArgs) Handles btnAceptar.Click
-        If txtNomPersona.Text.Trim() = [String].Empty Then
+        If txtNomPersona.Text.Trim() = String.Empty Then
             MessageBox.Show(My.Resources.erLanguage.LoginErr1, My.Resources.erLanguage.LoginSYSADEX, MessageBoxButton.OK, MessageBoxImage.Asterisk)
             txtNomPersona.Focus()
-        ElseIf txtpwd.Password.Trim() = [String].Empty Then
+        ElseIf txtpwd.Password.Trim() = String.Empty Then
             MessageBox.Show(My.Resources.erLanguage.LoginErr2, My.Resources.erLanguage.LoginSYSADEX, MessageBoxButton.OK, MessageBoxImage.Asterisk)
             txtpwd.Focus()
         Else
@@ -60,7 +60,7 @@ Partial Public Class Conexio
             ' Used as the message box caption, e.g. the title plus "   v.1.0.0.0".
             Dim NomAplicacio As String = My.Resources.erLanguage.TitolApp & "   v." & Versio
             Dim clsPer As New clsPersones
-            Dim ltPers As New List(Of PERSONA)
+            Dim ltPers As List(Of PERSONA)
             Try
 
                 ' Password is passed first, then the ID, both trimmed; Nothing means no matching
@@ -70,7 +70,7 @@ Partial Public Class Conexio
                 If Not ltPers Is Nothing Then
                     ' Role is stored for any match; ID, name and surname only when the role is 1.
                     My.Settings.Rol = ltPers(0).ROL
-                    If ltPers(0).ROL = 1 OrElse ltPers(0).ROL = 1 Then
+                    If ltPers(0).ROL = Datasets.eTipusUsuari.Registrat Then
 
                         My.Settings.NIF_PASS = Trim(txtNomPersona.Text)
                         My.Settings.NOM = ltPers(0).NOM
@@ -97,7 +97,7 @@ Partial Public Class Conexio
 
         ' Clears the stored ID and sets guest role 2; NOM and COGNOMS keep earlier values.
         My.Settings.NIF_PASS = ""
-        My.Settings.Rol = 2
+        My.Settings.Rol = Datasets.eTipusUsuari.Anonim
         My.Settings.Save()
         Me.entrarBiblioteca()
 

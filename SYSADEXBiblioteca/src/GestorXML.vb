@@ -20,9 +20,9 @@ Public Class GestorXML
         xml_text_writer = New XmlTextWriter(memory_stream, System.Text.Encoding.UTF8)
     End Sub
     ''' <summary>
-    ''' Crea la ÿllomex XML amb el nom del camp. S'ajusta a la normativa de xml.
+    ''' Crea l'estructura XML amb el nom del camp. S'ajusta a la normativa de xml.
     ''' </summary>
-    ''' <param name="Campo">Segons la normativa del SYSADEX, ha d'anar el nnmeèro de camp precedit d'una C</param>
+    ''' <param name="Campo">Segons la normativa del SYSADEX, ha d'anar el número de camp precedit d'una C</param>
     Public Sub CrearXML(ByVal Campo As String)
         ' Ponemos que queremos que se formatee y se indente el resultado
         Campo = "C" + Campo

@@ -94,17 +94,17 @@ Public Class MainWindow
     ''' </summary>
     Private Sub OcultarConsultarControls()
         'Amaguem persones o prestecs o tots si és assitent
-        If My.Settings.Rol = 2 Then
+        If My.Settings.Rol = Datasets.eTipusUsuari.Anonim Then
             btnLlibres.Visibility = Windows.Visibility.Visible
             btnPersones.Visibility = Windows.Visibility.Collapsed
             btnPrestecs.Visibility = Windows.Visibility.Collapsed
             InicialitzaBotons(btnLlibres)
-        ElseIf My.Settings.Rol = 1 Then
+        ElseIf My.Settings.Rol = Datasets.eTipusUsuari.Registrat Then
             btnLlibres.Visibility = Windows.Visibility.Visible
             btnPersones.Visibility = Windows.Visibility.Collapsed
             btnPrestecs.Visibility = Windows.Visibility.Visible
             InicialitzaBotons(btnLlibres)
-        ElseIf My.Settings.Rol = 0 Then
+        ElseIf My.Settings.Rol = Datasets.eTipusUsuari.Documentalista Then
             btnLlibres.Visibility = Windows.Visibility.Visible
             btnPersones.Visibility = Windows.Visibility.Visible
             btnPrestecs.Visibility = Windows.Visibility.Visible

@@ -76,7 +76,7 @@ Public Class OmplirBD
             elem.MOT_PASS = My.Settings.MOT_PASS_ADMIN
             elem.EMAIL = "admin@biblioteca.example".ToUpper()
             elem.NIF_PASS = NIF.ToUpper()
-            elem.ROL = 0
+            elem.ROL = eTipusUsuari.Documentalista
             elem.NOM = "Marta".ToUpper()
             elem.TELEFON = 932221100
             lsPersones.Add(elem)
@@ -107,15 +107,14 @@ Public Class OmplirBD
             elem.MOT_PASS = "123456"
             elem.EMAIL = i.ToString() + "@gmail.com".ToUpper()
             elem.NIF_PASS = "A0000000" + i.ToString()
-            elem.ROL = 1
+            elem.ROL = eTipusUsuari.Registrat
             elem.NOM = "Nom usuari" + i.ToString().ToUpper()
             elem.TELEFON = "93222000" + i.ToString()
             elem.Estat = SYSADEX.Model.ObjecteAmbEstat.EnumEstat.Inserit
-            Dim existeix As SYSADEX.Model.PERSONA = New SYSADEX.Model.PERSONA()
             ' Existing NIFs are skipped, so running this again adds no duplicates. A lookup
             ' failure is rethrown and stops the loop.
-            existeix = DonaPersonaperID(elem.NIF_PASS)
-            If existeix Is Nothing Then
+            Dim personaExistent As SYSADEX.Model.PERSONA = DonaPersonaperID(elem.NIF_PASS)
+            If personaExistent Is Nothing Then
                 lsPersones.Add(elem)
                 If Persones Is Nothing Then
                     Persones = New SYSADEX.InterficieNegoci.clsPersones
@@ -132,12 +131,12 @@ Public Class OmplirBD
             Dim llista As New List(Of SYSADEX.Model.LLIBRE)
             Dim elem As New SYSADEX.Model.LLIBRE()
             elem.ID_LLIBRE = -1
-            elem.TIPUS = 1  ''1 element imprès
+            elem.TIPUS = eTipusPublicacio.Llibre  ''1 element imprès
             elem.Estat = SYSADEX.Model.ObjecteAmbEstat.EnumEstat.Inserit
             If (i Mod 2 = 0) Then
-                elem.DOMINI = 0
+                elem.DOMINI = eTipusDomini.Privat
             Else
-                elem.DOMINI = 1
+                elem.DOMINI = eTipusDomini.Universal
             End If
             ' The key-value fields are filled before the book is added to the list and saved.
             afegirLlibre(llista, elem, i.ToString())
@@ -156,11 +155,11 @@ Public Class OmplirBD
     ''' <summary>
     ''' Adds one LLIBRE_CLAU_VALOR per field in the metadata, which is read again for every book.
     ''' </summary>
-    Private Sub afegirLlibre(ByRef lcv As List(Of SYSADEX.Model.LLIBRE), ByRef lsLlibres As Model.LLIBRE, ByVal i As String)
+    Private Sub afegirLlibre(ByRef llista As List(Of SYSADEX.Model.LLIBRE), ByRef llibre As Model.LLIBRE, ByVal i As String)
         ''creem tots els llibres per entrar a la bbdd
 
 
-        ' un cop establert el datset amb proporcio, afegim l'element de llibre corresponent al marc
+        ' un cop establert el datset amb subcamps, afegim l'element de llibre corresponent al marc
         Dim ds As DSTCampsSysadexLlibre = New DSTCampsSysadexLlibre()
         Using metadades As System.IO.Stream = GetMetadadesCampsSYSADEXLlibre()
             ds.ReadXml(metadades)
@@ -177,36 +176,36 @@ Public Class OmplirBD
             Dim valor As String = ""
             ' Field 2 holds today's date as yyyyMMdd, with the month and day padded, so March
             ' becomes "03".
-            If (filallibre.CLAU = 2) Then ' camp data
+            If (filallibre.CLAU = TransformadorDadesLlibres.CAMP_DATA_ENTRADA) Then ' camp data
                 valor = Now.Year.ToString().PadLeft(4, "0") + Now.Month.ToString().PadLeft(2, "0") + Now.Day.ToString().PadLeft(2, "0")
             Else
                 ' For book 4 this is the field description followed by "-4".
                 valor = itmFila.DESCRIPCIO + "-" + i
 
             End If
-            ' miram si existeixen proporcion per aquest camp i afegir-la
-            Dim existeixProporcio As Boolean = False
+            ' miram si existeixen subcamps per aquest camp i afegir-la
+            Dim existeixSubcamp As Boolean = False
             ' Subfields are appended as "$" + code + description + "-" + i. Because VALOR starts
             ' empty, the text begins with "$", for example "$aX-4$bY-4".
-            For Each filasProp As DSTCampsSysadexLlibre.SUBCAMPS_SYSADEXLlibreRow In ds.SUBCAMPS_SYSADEXLlibre
-                If (itmFila.NUM_CAMP = filasProp.NUM_CAMP) Then
+            For Each filaSubcamp As DSTCampsSysadexLlibre.SUBCAMPS_SYSADEXLlibreRow In ds.SUBCAMPS_SYSADEXLlibre
+                If (itmFila.NUM_CAMP = filaSubcamp.NUM_CAMP) Then
                     With filallibre
-                        .VALOR = .VALOR + "$" + filasProp.SUBCAMP + filasProp.DESCRIPCIO + "-" + i
+                        .VALOR = .VALOR + "$" + filaSubcamp.SUBCAMP + filaSubcamp.DESCRIPCIO + "-" + i
 
                     End With
-                    existeixProporcio = True
+                    existeixSubcamp = True
                 End If
             Next
-            ' Fields with subfields go through AfegiFilaLlibre, which turns the "$" text into XML.
-            If Not existeixProporcio Then
+            ' Fields with subfields go through AfegirFilaLlibre, which turns the "$" text into XML.
+            If Not existeixSubcamp Then
                 filallibre.VALOR = valor
 
 
-                lsLlibres.LLIBRE_CLAU_VALOR.Add(filallibre)
+                llibre.LLIBRE_CLAU_VALOR.Add(filallibre)
 
             Else
                 ' The field number is passed as the code and becomes the XML root.
-                AfegiFilaLlibre(lsLlibres, Nothing, filallibre, True, filallibre.VALOR, filallibre.CLAU)
+                AfegirFilaLlibre(llibre, Nothing, filallibre, True, filallibre.VALOR, filallibre.CLAU)
 
             End If
 
@@ -218,7 +217,7 @@ Public Class OmplirBD
     ''' overwrites every entry with the same CLAU and ID_LLIBRE, and nouCamp is appended only if one
     ''' matched.
     ''' </summary>
-    Private Sub AfegiFilaLlibre(ByRef lsLlibres As SYSADEX.Model.LLIBRE, ByRef filaSubCampsMarc As SYSADEX.Datasets.DSTCampsSysadexLlibre.SUBCAMPS_SYSADEXLlibreRow, ByVal nouCamp As SYSADEX.Model.LLIBRE_CLAU_VALOR, ByVal afegirControl As Boolean, ByVal valorClauValor As String,
+    Private Sub AfegirFilaLlibre(ByRef llibre As SYSADEX.Model.LLIBRE, ByRef filaSubCampsMarc As SYSADEX.Datasets.DSTCampsSysadexLlibre.SUBCAMPS_SYSADEXLlibreRow, ByVal nouCamp As SYSADEX.Model.LLIBRE_CLAU_VALOR, ByVal afegirControl As Boolean, ByVal valorClauValor As String,
                                ByVal ValorCodigo As String)
         If String.IsNullOrEmpty(valorClauValor) Then
             afegirControl = False
@@ -226,13 +225,13 @@ Public Class OmplirBD
 
         If filaSubCampsMarc Is Nothing Then
             nouCamp.VALOR = CrearXmlCampoValor(ValorCodigo, valorClauValor)
-            lsLlibres.LLIBRE_CLAU_VALOR.Add(nouCamp)
+            llibre.LLIBRE_CLAU_VALOR.Add(nouCamp)
 
         Else
             nouCamp.VALOR = valorClauValor
             Dim trobat As Boolean = False
             ' sub camps
-            For Each itm As SYSADEX.Model.LLIBRE_CLAU_VALOR In lsLlibres.LLIBRE_CLAU_VALOR
+            For Each itm As SYSADEX.Model.LLIBRE_CLAU_VALOR In llibre.LLIBRE_CLAU_VALOR
                 If itm.CLAU = nouCamp.CLAU AndAlso itm.ID_LLIBRE = nouCamp.ID_LLIBRE Then
                     itm.VALOR = nouCamp.VALOR
                     trobat = True
@@ -240,7 +239,7 @@ Public Class OmplirBD
             Next
 
             If trobat Then
-                lsLlibres.LLIBRE_CLAU_VALOR.Add(nouCamp)
+                llibre.LLIBRE_CLAU_VALOR.Add(nouCamp)
             End If
         End If
 
@@ -251,44 +250,42 @@ Public Class OmplirBD
     ''' the rest of the piece. A "Z" piece becomes "Mine". Other pieces are dropped, including the
     ''' empty one before the first "$". Text without "$" becomes a single node A.
     ''' </summary>
-    Private Function CrearXmlCampoValor(ByVal clau As String, ByVal subitmes As String) As String
-        Dim gs As New GestorXML
-        gs.CrearXML(clau)
-        Dim result As String = String.Empty
+    Private Function CrearXmlCampoValor(ByVal clau As String, ByVal subitems As String) As String
+        Dim gestorXml As New GestorXML
+        gestorXml.CrearXML(clau)
 
-        If subitmes.ToUpper().Contains("$") Then
-            Dim itms() As String = subitmes.Split("$")
+        If subitems.ToUpper().Contains("$") Then
+            Dim itms() As String = subitems.Split("$")
             For Each itm As String In itms
                 If (itm.ToUpper().StartsWith("A")) Then
                     itm = itm.Remove(0, 1)
-                    gs.CrearNodo("A", itm)
+                    gestorXml.CrearNodo("A", itm)
 
                 ElseIf (itm.ToUpper().StartsWith("B")) Then
                     itm = itm.Remove(0, 1)
-                    gs.CrearNodo("B", itm)
+                    gestorXml.CrearNodo("B", itm)
                 ElseIf (itm.ToUpper().StartsWith("C")) Then
                     itm = itm.Remove(0, 1)
-                    gs.CrearNodo("C", itm)
+                    gestorXml.CrearNodo("C", itm)
                 ElseIf (itm.ToUpper().StartsWith("D")) Then
                     itm = itm.Remove(0, 1)
-                    gs.CrearNodo("D", itm)
+                    gestorXml.CrearNodo("D", itm)
                 ElseIf (itm.ToUpper().StartsWith("E")) Then
                     itm = itm.Remove(0, 1)
-                    gs.CrearNodo("E", itm)
+                    gestorXml.CrearNodo("E", itm)
                 ElseIf (itm.ToUpper().StartsWith("F")) Then
                     itm = itm.Remove(0, 1)
-                    gs.CrearNodo("F", itm)
+                    gestorXml.CrearNodo("F", itm)
                 ElseIf (itm.ToUpper().StartsWith("Z")) Then
                     itm = itm.Remove(0, 1)
-                    gs.CrearNodo("Mine", itm)
+                    gestorXml.CrearNodo("Mine", itm)
                 End If
             Next
         Else
-            gs.CrearNodo("A", subitmes)
+            gestorXml.CrearNodo("A", subitems)
         End If
 
-        result = gs.ObtenerXML()
-        Return result
+        Return gestorXml.ObtenerXML()
     End Function
 
     Private Function GetMetadadesCampsSYSADEXLlibre() As System.IO.Stream

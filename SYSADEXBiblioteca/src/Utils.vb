@@ -32,8 +32,6 @@ Public Class Utils
 
         End If
 
-        Dim existeix As Boolean = System.IO.File.Exists(_pathLog)
-
         ' Append creates the file when it is missing and otherwise adds to its end.
         Using sw As System.IO.StreamWriter = New System.IO.StreamWriter(System.IO.File.Open(_pathLog, System.IO.FileMode.Append))
             sw.WriteLine("{0} {1}", System.DateTime.Now.ToLongTimeString, System.DateTime.Now.ToLongDateString)
@@ -61,7 +59,7 @@ Public Class Utils
     Public Function IsValidEmail(strIn As String) As Boolean
         ' Reset on every call, so a failure from an earlier address does not carry over.
         invalid = False
-        If [String].IsNullOrEmpty(strIn) Then
+        If String.IsNullOrEmpty(strIn) Then
             Return False
         End If
         ' Use IdnMapping class to convert Unicode domain names.

@@ -62,8 +62,7 @@ Public Class frmFinalitzacioPrestec
             'Guardem els canvis a la base de dades
             Try
                 Me.Cursor = Cursors.Wait
-                Dim lsFiltrat As New List(Of PRESTEC)
-                lsFiltrat = prestecs.DonaPrestecsPerIdPrestec(filaAEditar.ID_PRESTEC)
+                Dim lsFiltrat As List(Of PRESTEC) = prestecs.DonaPrestecsPerIdPrestec(filaAEditar.ID_PRESTEC)
                 ' When no loan matches the id, nothing is saved: the row gets no return date and
                 ' the dialog is not accepted.
                 If lsFiltrat Is Nothing OrElse lsFiltrat.Count = 0 Then

@@ -38,22 +38,22 @@ Public Class frmLlistaPersones
     Public Sub CarregaDades(ls As List(Of PERSONA))
 
         Try
-            Dim dt As DSTPersona.PERSONARow
+            Dim filaPersona As DSTPersona.PERSONARow
             listaPersones = ls
             For Each p As PERSONA In ls
-                dt = ds.PERSONA.NewPERSONARow
+                filaPersona = ds.PERSONA.NewPERSONARow
                 ' Null or empty values are skipped, so those columns keep the row's default value.
-                If Not String.IsNullOrEmpty(p.NIF_PASS) Then dt.NIF_PASS = p.NIF_PASS
-                If Not String.IsNullOrEmpty(p.MOT_PASS) Then dt.MOT_PASS = p.MOT_PASS
-                If Not String.IsNullOrEmpty(p.ROL) Then dt.ROL = p.ROL
-                If Not String.IsNullOrEmpty(p.NOM) Then dt.NOM = p.NOM
-                If Not String.IsNullOrEmpty(p.COGNOMS) Then dt.COGNOMS = p.COGNOMS
-                If p.TELEFON.HasValue Then dt.TELEFON = p.TELEFON
-                If Not String.IsNullOrEmpty(p.EMAIL) Then dt.EMAIL = p.EMAIL
-                If Not String.IsNullOrEmpty(p.ADRECA) Then dt.ADRECA = p.ADRECA
-                If p.CP.HasValue Then dt.CP = p.CP
-                dt.ROWVERSION = p.RowVersion
-                ds.PERSONA.AddPERSONARow(dt)
+                If Not String.IsNullOrEmpty(p.NIF_PASS) Then filaPersona.NIF_PASS = p.NIF_PASS
+                If Not String.IsNullOrEmpty(p.MOT_PASS) Then filaPersona.MOT_PASS = p.MOT_PASS
+                If Not String.IsNullOrEmpty(p.ROL) Then filaPersona.ROL = p.ROL
+                If Not String.IsNullOrEmpty(p.NOM) Then filaPersona.NOM = p.NOM
+                If Not String.IsNullOrEmpty(p.COGNOMS) Then filaPersona.COGNOMS = p.COGNOMS
+                If p.TELEFON.HasValue Then filaPersona.TELEFON = p.TELEFON
+                If Not String.IsNullOrEmpty(p.EMAIL) Then filaPersona.EMAIL = p.EMAIL
+                If Not String.IsNullOrEmpty(p.ADRECA) Then filaPersona.ADRECA = p.ADRECA
+                If p.CP.HasValue Then filaPersona.CP = p.CP
+                filaPersona.ROWVERSION = p.RowVersion
+                ds.PERSONA.AddPERSONARow(filaPersona)
             Next
             ' Marks the loaded rows as Unchanged, so the table does not report them as added.
             ds.PERSONA.AcceptChanges()

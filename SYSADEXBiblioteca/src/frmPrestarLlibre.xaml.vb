@@ -10,7 +10,6 @@ Public Class frmPrestarLlibre
     Private llibreSeleccionat As SYSADEX.Model.LLIBRE
     ' préstec creat pel formulari
     Private filaPrestecEditat As SYSADEX.Model.PRESTEC
-    Private Prestecs As SYSADEX.InterficieNegoci.clsPrestecs
 
     ''' <summary>
     ''' Retorna el préstec creat
@@ -132,7 +131,7 @@ Public Class frmPrestarLlibre
                             MessageBoxButton.OK,
                             MessageBoxImage.Information)
             Return False
-        ElseIf llibreSeleccionat.DOMINI = 0 AndAlso personaSeleccionada.ROL <> 0 Then
+        ElseIf llibreSeleccionat.DOMINI = Datasets.eTipusDomini.Privat AndAlso personaSeleccionada.ROL <> Datasets.eTipusUsuari.Documentalista Then
             MessageBox.Show(My.Resources.erLanguage.usrPrestarEr4,
                             My.Resources.erLanguage.frmFinPrestec,
                             MessageBoxButton.OK,

@@ -60,18 +60,17 @@ Partial Public Class frmRegistreBiblioteca
         Dim lsClauValor As New List(Of Model.LLIBRE_CLAU_VALOR)
 
         Dim dsCampsLlibre As New DSTCampsSysadexLlibre
-        dsCampsLlibre.ReadXml(GetMetadadesCAmpsSYSADEXLlibre)
+        dsCampsLlibre.ReadXml(GetMetadadesCampsSYSADEXLlibre)
 
-        Dim lsFila As Model.LLIBRE = fila
-        For Each dr As Model.LLIBRE_CLAU_VALOR In lsFila.LLIBRE_CLAU_VALOR
-            lsClauValor.Add(dr)
+        For Each cv As Model.LLIBRE_CLAU_VALOR In fila.LLIBRE_CLAU_VALOR
+            lsClauValor.Add(cv)
         Next
 
         Dim usrTipus As New usrItemBiblioteca
         ' Here one item carries both type and domain, while MostrarRegistroVacio uses two items.
         ' The save loops ask every item, so both layouts work.
-        usrTipus.CrearItemTipus(dsCampsLlibre, lsFila.ID_LLIBRE, lsFila.TIPUS, False)
-        usrTipus.CrearItemTipusDomini(dsCampsLlibre, lsFila.ID_LLIBRE, lsFila.DOMINI, True)
+        usrTipus.CrearItemTipus(dsCampsLlibre, fila.ID_LLIBRE, fila.TIPUS, False)
+        usrTipus.CrearItemTipusDomini(dsCampsLlibre, fila.ID_LLIBRE, fila.DOMINI, True)
         pnlItems.Children.Add(usrTipus)
 
         For Each filaCamp As DSTCampsSysadexLlibre.CAMPS_SYSADEXLlibreRow In dsCampsLlibre.CAMPS_SYSADEXLlibre
@@ -83,7 +82,7 @@ Partial Public Class frmRegistreBiblioteca
 
             Dim lsValors As New List(Of Model.LLIBRE_CLAU_VALOR)
 
-            Dim bNoPow As Boolean
+            Dim bContingutEsXml As Boolean
             ' For a repeated key, idClauValor keeps the first match and contingut keeps the last.
             ' Every match goes into lsValors.
             For Each cv As Model.LLIBRE_CLAU_VALOR In lsClauValor
@@ -103,12 +102,12 @@ Partial Public Class frmRegistreBiblioteca
             ' not shown as plain text. The item only gets it through lsValors.
             If Not String.IsNullOrEmpty(contingut) AndAlso _
             contingut.StartsWith("<C" & CType(filaCamp.NUM_CAMP, String) & ">") Then
-                bNoPow = True
+                bContingutEsXml = True
             Else
-                bNoPow = False
+                bContingutEsXml = False
             End If
 
-            If bNoPow = True Then
+            If bContingutEsXml = True Then
                 contingut = String.Empty
             End If
 
@@ -141,18 +140,18 @@ Partial Public Class frmRegistreBiblioteca
         Title = My.Resources.erLanguage.frmRegBibAlta
 
         Dim docCamps As New System.Xml.XmlDocument
-        docCamps.Load(GetMetadadesCAmpsSYSADEXLlibre)
+        docCamps.Load(GetMetadadesCampsSYSADEXLlibre)
 
         Dim dsCampsLlibre As New DSTCampsSysadexLlibre
-        dsCampsLlibre.ReadXml(GetMetadadesCAmpsSYSADEXLlibre)
+        dsCampsLlibre.ReadXml(GetMetadadesCampsSYSADEXLlibre)
 
         Dim usrTipus As New usrItemBiblioteca
         ' A new record starts with id 0 and with type and domain 1.
-        usrTipus.CrearItemTipus(dsCampsLlibre, 0, 1, True)
+        usrTipus.CrearItemTipus(dsCampsLlibre, 0, eTipusPublicacio.Llibre, True)
         pnlItems.Children.Add(usrTipus)
 
         Dim usrDomini As New usrItemBiblioteca
-        usrDomini.CrearItemTipusDomini(dsCampsLlibre, 0, 1, True)
+        usrDomini.CrearItemTipusDomini(dsCampsLlibre, 0, eTipusDomini.Universal, True)
         pnlItems.Children.Add(usrDomini)
 
         For Each filaCamp As DSTCampsSysadexLlibre.CAMPS_SYSADEXLlibreRow In dsCampsLlibre.CAMPS_SYSADEXLlibre
@@ -173,7 +172,7 @@ Partial Public Class frmRegistreBiblioteca
 
     End Sub
 
-    Private Function GetMetadadesCAmpsSYSADEXLlibre() As IO.Stream
+    Private Function GetMetadadesCampsSYSADEXLlibre() As IO.Stream
         Return TransformadorDadesLlibres.GetMetadadesCampsSYSADEXLlibre
     End Function
 
@@ -297,7 +296,7 @@ Partial Public Class frmRegistreBiblioteca
 
     Private Function GuardarCanvisNou() As Boolean
 
-        Dim lsLlibres As List(Of Model.LLIBRE)
+        Dim lsNouLlibre As List(Of Model.LLIBRE)
 
         Dim mLlibre As New Model.LLIBRE
         ' -1 marks the book as not yet stored. The items tag their rows with this id, and only
@@ -332,8 +331,8 @@ Partial Public Class frmRegistreBiblioteca
             End If
         Next
 
-        lsLlibres = New List(Of Model.LLIBRE)
-        lsLlibres.Add(mLlibre)
+        lsNouLlibre = New List(Of Model.LLIBRE)
+        lsNouLlibre.Add(mLlibre)
 
         If llibres Is Nothing Then
             llibres = New InterficieNegoci.clsLlibres
@@ -341,7 +340,7 @@ Partial Public Class frmRegistreBiblioteca
 
         Try
             Me.Cursor = Cursors.Wait
-            llibres.ActualitzaLlibres(lsLlibres)
+            llibres.ActualitzaLlibres(lsNouLlibre)
         Catch ex As Exception
             ' Rethrown without logging, unlike the edit path.
             Throw
