@@ -42,12 +42,12 @@ Partial Public Class usrBuscadorLlibres
     Try
       Cursor = System.Windows.Input.Cursors.Wait
       Dim Llibres As New List(Of LLIBRE)
-      Dim clsObj As New clsLlibres
-      Dim F As New FiltreDadesLlibres
+      Dim negociLlibres As New clsLlibres
+      Dim filtre As New FiltreDadesLlibres
       ' The filter is filled from the entry control before the query runs, so it uses whatever
       ' is entered at call time.
-      usrDadesBuscarLlibres.OmplirFiltreBuscarLlibres(F)
-      Llibres = clsObj.DonaLlibresPerFiltre(F)
+      usrDadesBuscarLlibres.OmplirFiltreBuscarLlibres(filtre)
+      Llibres = negociLlibres.DonaLlibresPerFiltre(filtre)
       If Llibres Is Nothing OrElse Llibres.Count = 0 Then
         MessageBox.Show(My.Resources.erLanguage.UsrBuscarLlibrelblBuscarLlibreNoTrobat, My.Resources.erLanguage.UsrBuscarLlibrelblBuscarLlibreBusca, MessageBoxButton.OK, MessageBoxImage.Information)
       ElseIf Llibres.Count >= 2000 Then

@@ -52,15 +52,15 @@ Public Class usrBuscadorPersones
 
             Me.Cursor = Cursors.Wait
 
-            Dim nom As String = String.Empty
-            Dim cognom As String = String.Empty
             Dim nif As String = String.Empty
+            Dim nom As String = String.Empty
+            Dim cognoms As String = String.Empty
             Dim Lst As New List(Of PERSONA)
 
-            Dim map As New SYSADEX.InterficieNegoci.clsPersones
+            Dim negociPersones As New SYSADEX.InterficieNegoci.clsPersones
 
-            Me.usrDadesBuscarPersones.OmplirDadesBuscarPersones(nom, cognom, nif)
-            Lst = map.DonaPersonesPerIdNomCognom(nom, cognom, nif)
+            Me.usrDadesBuscarPersones.OmplirDadesBuscarPersones(nif, nom, cognoms)
+            Lst = negociPersones.DonaPersonesPerIdNomCognom(nif, nom, cognoms)
 
             ' These messages only inform. The event below is still raised, and at 2000 or more
             ' results the full list is passed on unchanged.

@@ -57,8 +57,8 @@ Partial Public Class usrBuscadorPrestecs
         Try
             Cursor = System.Windows.Input.Cursors.Wait
             Dim Prestecs As New List(Of PRESTEC)
-            Dim clsObj As New SYSADEX.InterficieNegoci.clsPrestecs
-            Dim F As New SYSADEX.Datasets.FiltreDadesLlibres
+            Dim negociPrestecs As New SYSADEX.InterficieNegoci.clsPrestecs
+            Dim filtre As New SYSADEX.Datasets.FiltreDadesLlibres
             Dim sDataIni As String = String.Empty
             Dim sDataFi As String = String.Empty
             Dim estat As SYSADEX.Datasets.eEstatPrestec = SYSADEX.Datasets.eEstatPrestec.Tots
@@ -75,10 +75,10 @@ Partial Public Class usrBuscadorPrestecs
             ElseIf chkEstatFinalitzats.IsChecked Then
                 estat = SYSADEX.Datasets.eEstatPrestec.Finalitzats
             End If
-            usrDadesBuscarLlibres.OmplirFiltreBuscarLlibres(F)
+            usrDadesBuscarLlibres.OmplirFiltreBuscarLlibres(filtre)
             usrDadesBuscarPersones.OmplirDadesBuscarPersones(nif, nom, cognoms)
 
-            Prestecs = clsObj.DonaPrestecsPerFiltres(sDataIni, sDataFi, estat, nif, nom, cognoms, F)
+            Prestecs = negociPrestecs.DonaPrestecsPerFiltres(sDataIni, sDataFi, estat, nif, nom, cognoms, filtre)
             If Prestecs Is Nothing OrElse Prestecs.Count = 0 Then
                 MessageBox.Show(My.Resources.erLanguage.UsrBuscarLlibrelblBuscarLlibreNoTrobat, My.Resources.erLanguage.UsrBuscarLlibrelblBuscarLlibreBusca, MessageBoxButton.OK, MessageBoxImage.Information)
             ElseIf Prestecs.Count >= 2000 Then

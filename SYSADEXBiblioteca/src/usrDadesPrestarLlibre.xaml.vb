@@ -19,17 +19,16 @@ Public Class usrDadesPrestarLlibre
         ' Values below are set only for non-null columns, so clearing first keeps an earlier
         ' book's values from showing. The type text is not cleared and keeps its last value.
         NetejarCamps()
-        Dim ds As New Datasets.DSTLlibresRejilla
         Dim llistaLlibres As New List(Of LLIBRE)
         llistaLlibres.Add(fila)
-        ds = ObtenirDadesLlibresRejilla(llistaLlibres)
+        Dim ds As Datasets.DSTLlibresRejilla = ObtenirDadesLlibresRejilla(llistaLlibres)
         ' Takes the first row of the table built from the one-book list.
-        Dim R = ds.LLIBRES_REJILLA(0)
+        Dim filaRejilla = ds.LLIBRES_REJILLA(0)
         If fila IsNot Nothing Then
-            If Not R.IsDESC_TIPUSNull Then txtTipusPublicacio.Text = R.DESC_TIPUS
-            If Not R.IsSIGNATURANull Then txtSignatura.Text = R.SIGNATURA
-            If Not R.IsTITOLNull Then txtTitol.Text = R.TITOL
-            If Not R.IsAUTORNull Then txtAutor.Text = R.AUTOR
+            If Not filaRejilla.IsDESC_TIPUSNull Then txtTipusPublicacio.Text = filaRejilla.DESC_TIPUS
+            If Not filaRejilla.IsSIGNATURANull Then txtSignatura.Text = filaRejilla.SIGNATURA
+            If Not filaRejilla.IsTITOLNull Then txtTitol.Text = filaRejilla.TITOL
+            If Not filaRejilla.IsAUTORNull Then txtAutor.Text = filaRejilla.AUTOR
         End If
     End Sub
 

@@ -37,7 +37,7 @@ Partial Public Class usrEditPersona
         End If
 
         If (filaAEditar IsNot Nothing) Then
-            If (filaAEditar.ROL = 0) Then
+            If (filaAEditar.ROL = Datasets.eTipusUsuari.Documentalista) Then
                 chkEsDocumentalista.IsChecked = True
             Else
                 chkEsUsuari.IsChecked = True
@@ -136,9 +136,9 @@ Partial Public Class usrEditPersona
 
         ' Continuem recuperant els camps que podem modificar.
         If chkEsDocumentalista.IsChecked Then
-            pers.ROL = 0
+            pers.ROL = Datasets.eTipusUsuari.Documentalista
         Else
-            pers.ROL = 1
+            pers.ROL = Datasets.eTipusUsuari.Registrat
         End If
         pers.NOM = txtNomPersona.Text.Trim
         pers.MOT_PASS = txtPwd.Text.Trim
@@ -146,7 +146,7 @@ Partial Public Class usrEditPersona
         If Not txtTelefon.Text.Trim = String.Empty Then pers.TELEFON = CLng(Convert.ToInt32(txtTelefon.Text.Trim())) Else pers.TELEFON = Nothing
         If txtEMailPersona.Text.Trim = String.Empty Then pers.EMAIL = "" Else pers.EMAIL = txtEMailPersona.Text.Trim
         If txtAdrecaPersona.Text.Trim = String.Empty Then pers.ADRECA = "" Else pers.ADRECA = txtAdrecaPersona.Text.Trim
-        If Not txtCodiPostal.Text.Trim = String.Empty Then pers.CP = CType(Convert.ToInt32(txtCodiPostal.Text.Trim()), Integer) Else pers.CP = Nothing
+        If Not txtCodiPostal.Text.Trim = String.Empty Then pers.CP = Convert.ToInt32(txtCodiPostal.Text.Trim()) Else pers.CP = Nothing
         filaAEditar = pers
 
         ' Finalment, grabem els canvis

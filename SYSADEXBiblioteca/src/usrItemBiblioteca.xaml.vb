@@ -30,8 +30,8 @@ Public Class usrItemBiblioteca
     ''' subfields after the existing controls.
     ''' </summary>
     Private Sub Replicar()
-        ObtenirRepicable(_dsMetadadesCampsMarc, _LlibresClauValor, _codigo)
-        ObtenorSubItemsBuit(_dsMetadadesCampsMarc, _LlibresClauValor, _id_Llibre, _codigo)
+        ObtenirReplicable(_dsMetadadesCampsMarc, _LlibresClauValor, _codigo)
+        ObtenirSubItemsBuits(_dsMetadadesCampsMarc, _LlibresClauValor, _id_Llibre, _codigo)
     End Sub
 
     Public Sub CrearItemTipus(ByVal dsMetadadesCampsMarc As DSTCampsSysadexLlibre, ByVal idLlibre As Long, ByVal indexSeleccionado As Long, ByVal editable As Boolean)
@@ -81,7 +81,7 @@ Public Class usrItemBiblioteca
     ''' Stores the state that Replicar uses later. The heading comes first, then the subfields,
     ''' either from matching rows or empty ones from the metadata.
     ''' </summary>
-    Public Sub CrearItem(ByVal lFilasCampo As List(Of LLIBRE_CLAU_VALOR), ByVal dsMetadadesCampsMarc As DSTCampsSysadexLlibre, ByVal idLllibre As Long, ByVal idClauValor As Long,
+    Public Sub CrearItem(ByVal lFilasCampo As List(Of LLIBRE_CLAU_VALOR), ByVal dsMetadadesCampsMarc As DSTCampsSysadexLlibre, ByVal idLlibre As Long, ByVal idClauValor As Long,
                          ByVal campo As String, ByVal valor As String, ByVal codigo As Double, ByVal subitem As String, ByVal esReplicable As Boolean, ByVal esSubItem As Boolean, MostrarValor As Boolean)
         'Cargasmos o cambiamos el estado de los elementos del formulario. 
         _campo = campo
@@ -91,7 +91,7 @@ Public Class usrItemBiblioteca
         _LlibresClauValor = lFilasCampo
         _dsMetadadesCampsMarc = dsMetadadesCampsMarc
         _mostrarValor = MostrarValor
-        _id_Llibre = idLllibre
+        _id_Llibre = idLlibre
 
         If esReplicable = False Then
             btnReplicar.Visibility = Visibility.Hidden
@@ -99,13 +99,13 @@ Public Class usrItemBiblioteca
         'Crear primers campos.
         'suportar trimestracions i subitems al cdigo
         'per cada clauValor afegir ues filasCampos al usrCampoValor.
-        CrearCampValor(idLllibre, idClauValor, campo, valor, codigo, subitem, False, True, MostrarValor) 'False perq no volen mostrar el boton per poder replicar
+        CrearCampValor(idLlibre, idClauValor, campo, valor, codigo, subitem, False, True, MostrarValor) 'False perq no volen mostrar el boton per poder replicar
         'Carregar subitems.
         If lFilasCampo.Count > 0 Then
             ObtenirSubItems(dsMetadadesCampsMarc, lFilasCampo, codigo, False)
         Else
             'Si no hi algun item amb el codi buscat, cal mostrar el subitemsbuits.
-            ObtenorSubItemsBuit(dsMetadadesCampsMarc, lFilasCampo, idLllibre, codigo)
+            ObtenirSubItemsBuits(dsMetadadesCampsMarc, lFilasCampo, idLlibre, codigo)
         End If
     End Sub
 
@@ -123,7 +123,7 @@ Public Class usrItemBiblioteca
             Return
         End If
 
-        If codigo = 2 Then
+        If codigo = TransformadorDadesLlibres.CAMP_DATA_ENTRADA Then
             Dim data As New usrDatePicker
             If String.IsNullOrEmpty(valor) = False Then
                 Dim dia As Integer
@@ -135,8 +135,8 @@ Public Class usrItemBiblioteca
                 any = valor.Substring(0, 4)
                 mes = valor.Substring(4, 2)
                 dia = valor.Substring(6, 2)
-                Dim dataActual As New Date(any, mes, dia)
-                data.Data = dataActual
+                Dim dataValor As New Date(any, mes, dia)
+                data.Data = dataValor
             Else
                 ' An empty value shows today's date without a time part.
                 Dim dataActual As New Date(Now.Year, Now.Month, Now.Day)
@@ -168,7 +168,7 @@ Public Class usrItemBiblioteca
                 Ccontrol_NIVELLANALISI.IndexCampo = (System.Enum.Parse(GetType(SYSADEX.Datasets.eNivellAnalisi), valor))
             End If
             If String.IsNullOrEmpty(valor) Then
-                Ccontrol_NIVELLANALISI.ValorCampo = CType(SYSADEX.Datasets.eNivellAnalisi.M, SYSADEX.Datasets.eNivellAnalisi).ToString
+                Ccontrol_NIVELLANALISI.ValorCampo = SYSADEX.Datasets.eNivellAnalisi.M.ToString
 
             End If
             ' ObtenirFilaLlibre detects this combo by code 1 and stores the enum name instead
@@ -208,7 +208,7 @@ Public Class usrItemBiblioteca
                 Dim dFilaSCampF As DSTCampsSysadexLlibre.SUBCAMPS_SYSADEXLlibreRow
 
                 'Obtener nombre del campo para el texto raónico.
-                dFilaSCamp = dsMetadadesCampsMarc.SUBCAMPS_SYSADEXLlibre.FindByNUM_CAMPSUBCAMP(CInt(iCodigo), "A")
+                dFilaSCamp = dsMetadadesCampsMarc.SUBCAMPS_SYSADEXLlibre.FindByNUM_CAMPSUBCAMP(iCodigo, "A")
                 If (dFilaSCamp IsNot Nothing) Then 'Mientras haya algo
                     Dim valorA As String = String.Empty
                     If valorVacio = False Then
@@ -226,7 +226,7 @@ Public Class usrItemBiblioteca
                     End If
                 End If
 
-                dFilaSCampB = dsMetadadesCampsMarc.SUBCAMPS_SYSADEXLlibre.FindByNUM_CAMPSUBCAMP(CInt(iCodigo), "B")
+                dFilaSCampB = dsMetadadesCampsMarc.SUBCAMPS_SYSADEXLlibre.FindByNUM_CAMPSUBCAMP(iCodigo, "B")
                 If (dFilaSCampB IsNot Nothing) Then 'Mientras haya algo
                     Dim valorB As String = String.Empty
                     If valorVacio = False Then
@@ -235,14 +235,14 @@ Public Class usrItemBiblioteca
                     CrearCampValor(ClauValor.ID_LLIBRE, ClauValor.ID_CLAU_VALOR, dFilaSCampB.DESCRIPCIO, valorB, dFilaSCampB.NUM_CAMP, dFilaSCampB.SUBCAMP, False, True, True)
                 End If
 
-                dFilaSCampC = dsMetadadesCampsMarc.SUBCAMPS_SYSADEXLlibre.FindByNUM_CAMPSUBCAMP(CInt(iCodigo), "C")
+                dFilaSCampC = dsMetadadesCampsMarc.SUBCAMPS_SYSADEXLlibre.FindByNUM_CAMPSUBCAMP(iCodigo, "C")
                 If (dFilaSCampC IsNot Nothing) Then 'Mientras haya algo
                     Dim valorC As String = String.Empty
                     valorC = TransformadorDadesLlibres.LlegirValorTagXML(valor, dFilaSCampC.NUM_CAMP, dFilaSCampC.SUBCAMP.ToString())
                     CrearCampValor(ClauValor.ID_LLIBRE, ClauValor.ID_CLAU_VALOR, dFilaSCampC.DESCRIPCIO, valorC, dFilaSCampC.NUM_CAMP, dFilaSCampC.SUBCAMP, False, True, True)
                 End If
 
-                dFilaSCampD = dsMetadadesCampsMarc.SUBCAMPS_SYSADEXLlibre.FindByNUM_CAMPSUBCAMP(CInt(iCodigo), "D")
+                dFilaSCampD = dsMetadadesCampsMarc.SUBCAMPS_SYSADEXLlibre.FindByNUM_CAMPSUBCAMP(iCodigo, "D")
                 If (dFilaSCampD IsNot Nothing) Then 'Mientras haya algo
                     Dim valorD As String = String.Empty
                     If valorVacio = False Then
@@ -251,7 +251,7 @@ Public Class usrItemBiblioteca
                     CrearCampValor(ClauValor.ID_LLIBRE, ClauValor.ID_CLAU_VALOR, dFilaSCampD.DESCRIPCIO, valorD, dFilaSCampD.NUM_CAMP, dFilaSCampD.SUBCAMP, False, True, True)
                 End If
 
-                dFilaSCampE = dsMetadadesCampsMarc.SUBCAMPS_SYSADEXLlibre.FindByNUM_CAMPSUBCAMP(CInt(iCodigo), "E")
+                dFilaSCampE = dsMetadadesCampsMarc.SUBCAMPS_SYSADEXLlibre.FindByNUM_CAMPSUBCAMP(iCodigo, "E")
                 If (dFilaSCampE IsNot Nothing) Then 'Mientras haya algo
                     Dim valorE As String = String.Empty
                     If valorVacio = False Then
@@ -260,7 +260,7 @@ Public Class usrItemBiblioteca
                     CrearCampValor(ClauValor.ID_LLIBRE, ClauValor.ID_CLAU_VALOR, dFilaSCampE.DESCRIPCIO, valorE, dFilaSCampE.NUM_CAMP, dFilaSCampE.SUBCAMP, False, True, True)
                 End If
 
-                dFilaSCampF = dsMetadadesCampsMarc.SUBCAMPS_SYSADEXLlibre.FindByNUM_CAMPSUBCAMP(CInt(iCodigo), "F")
+                dFilaSCampF = dsMetadadesCampsMarc.SUBCAMPS_SYSADEXLlibre.FindByNUM_CAMPSUBCAMP(iCodigo, "F")
                 If (dFilaSCampF IsNot Nothing) Then 'Mientras haya algo
                     Dim valorF As String = String.Empty
                     If valorVacio = False Then
@@ -276,7 +276,7 @@ Public Class usrItemBiblioteca
     ''' Adds one empty control per metadata subfield of codigo, in table order. idClauValor 0
     ''' marks that no stored row exists yet.
     ''' </summary>
-    Private Sub ObtenorSubItemsBuit(ByVal dsMetadadesCampsMarc As DSTCampsSysadexLlibre, ByVal lLlibresClauValor As List(Of LLIBRE_CLAU_VALOR), ByVal idLlibre As Long, ByVal codigo As Double)
+    Private Sub ObtenirSubItemsBuits(ByVal dsMetadadesCampsMarc As DSTCampsSysadexLlibre, ByVal lLlibresClauValor As List(Of LLIBRE_CLAU_VALOR), ByVal idLlibre As Long, ByVal codigo As Double)
         For Each itemsSubCamps As DSTCampsSysadexLlibre.SUBCAMPS_SYSADEXLlibreRow In dsMetadadesCampsMarc.SUBCAMPS_SYSADEXLlibre
             If codigo = itemsSubCamps.NUM_CAMP Then 'Modificamos el registro que encontramos.
                 Dim valor As String = String.Empty
@@ -290,7 +290,7 @@ Public Class usrItemBiblioteca
     ''' Adds the field's heading from CAMPS_SYSADEXLlibre with the flags stored by CrearItem. With
     ''' _mostrarValor False it becomes only a label.
     ''' </summary>
-    Private Sub ObtenirRepicable(ByVal dsMetadadesCampsMarc As DSTCampsSysadexLlibre, ByVal lLlibresClauValor As List(Of LLIBRE_CLAU_VALOR), ByVal codigo As Double)
+    Private Sub ObtenirReplicable(ByVal dsMetadadesCampsMarc As DSTCampsSysadexLlibre, ByVal lLlibresClauValor As List(Of LLIBRE_CLAU_VALOR), ByVal codigo As Double)
         For Each itemSubCamps As DSTCampsSysadexLlibre.CAMPS_SYSADEXLlibreRow In dsMetadadesCampsMarc.CAMPS_SYSADEXLlibre
             If codigo = itemSubCamps.NUM_CAMP Then 'Modificamos el registro que encontramos.
                 Dim valor As String = String.Empty
@@ -313,42 +313,42 @@ Public Class usrItemBiblioteca
         ' The three passes run in a fixed order (combos, date pickers, then text fields), so
         ' rows are appended in that order whatever the order on screen.
         For Each control As Controls.Control In wpItem.Children
-            Dim ctFrlldsCBoxDependents As usrCbox
-            ctFrlldsCBoxDependents = TryCast(control, usrCbox)
-            If Not ctFrlldsCBoxDependents Is Nothing Then
+            Dim ctCBoxCamp As usrCbox
+            ctCBoxCamp = TryCast(control, usrCbox)
+            If Not ctCBoxCamp Is Nothing Then
                 filaCampsMarc = _dsMetadadesCampsMarc.CAMPS_SYSADEXLlibre.FindByNUM_CAMP(1)
                 hlpClauValor.ID_LLIBRE = IdLLibre
-                If Not String.IsNullOrEmpty(ctFrlldsCBoxDependents.ValorCodigo) Then
-                    hlpClauValor.CLAU = CType(ctFrlldsCBoxDependents.ValorCodigo, Integer)
+                If Not String.IsNullOrEmpty(ctCBoxCamp.ValorCodigo) Then
+                    hlpClauValor.CLAU = CType(ctCBoxCamp.ValorCodigo, Integer)
                 End If
                 ' The type combo clears esNivellAnalisi for the rows that follow.
-                If CType(ctFrlldsCBoxDependents.ValorCodigo, Integer) = 9999 Then
+                If CType(ctCBoxCamp.ValorCodigo, Integer) = 9999 Then
                     esNivellAnalisi = False
                 End If
-                If Not String.IsNullOrEmpty(ctFrlldsCBoxDependents.ValorCodigo) AndAlso hlpClauValor.CLAU = 1 Then
-                    If Not String.IsNullOrEmpty(ctFrlldsCBoxDependents.ValorCodigo) Then
+                If Not String.IsNullOrEmpty(ctCBoxCamp.ValorCodigo) AndAlso hlpClauValor.CLAU = 1 Then
+                    If Not String.IsNullOrEmpty(ctCBoxCamp.ValorCodigo) Then
                         ' An index outside 0 to 3 is stored as its number in text.
-                        valor = ctFrlldsCBoxDependents.IndexCampo
-                        If ctFrlldsCBoxDependents.IndexCampo = 0 Then
-                            valor = CType(SYSADEX.Datasets.eNivellAnalisi.M, SYSADEX.Datasets.eNivellAnalisi).ToString
+                        valor = ctCBoxCamp.IndexCampo
+                        If ctCBoxCamp.IndexCampo = 0 Then
+                            valor = SYSADEX.Datasets.eNivellAnalisi.M.ToString
                         End If
-                        If ctFrlldsCBoxDependents.IndexCampo = 1 Then
-                            valor = CType(SYSADEX.Datasets.eNivellAnalisi.N, SYSADEX.Datasets.eNivellAnalisi).ToString
+                        If ctCBoxCamp.IndexCampo = 1 Then
+                            valor = SYSADEX.Datasets.eNivellAnalisi.N.ToString
                         End If
-                        If ctFrlldsCBoxDependents.IndexCampo = 2 Then
-                            valor = CType(SYSADEX.Datasets.eNivellAnalisi.Z, SYSADEX.Datasets.eNivellAnalisi).ToString
+                        If ctCBoxCamp.IndexCampo = 2 Then
+                            valor = SYSADEX.Datasets.eNivellAnalisi.Z.ToString
                         End If
-                        If ctFrlldsCBoxDependents.IndexCampo = 3 Then
-                            valor = CType(SYSADEX.Datasets.eNivellAnalisi.PS, SYSADEX.Datasets.eNivellAnalisi).ToString
+                        If ctCBoxCamp.IndexCampo = 3 Then
+                            valor = SYSADEX.Datasets.eNivellAnalisi.PS.ToString
                         End If
                     End If
                 Else
-                    valor = ctFrlldsCBoxDependents.ValorCampo
+                    valor = ctCBoxCamp.ValorCampo
                 End If
                 ' filaSubCampsMarc is only assigned in the text-field pass, so it is still
                 ' Nothing for combos and dates. Their values are stored raw, not wrapped in
                 ' XML.
-                AfegiFilaLlibre(lsLlibres, filaSubCampsMarc, hlpClauValor, esNivellAnalisi, valor, "1")
+                AfegirFilaLlibre(lsLlibres, filaSubCampsMarc, hlpClauValor, esNivellAnalisi, valor, "1")
                 ' The row just added is in the list; the next one needs its own object.
                 hlpClauValor = New LLIBRE_CLAU_VALOR
 
@@ -361,15 +361,15 @@ Public Class usrItemBiblioteca
                 Try
                     ' A picker with no selected date throws on this conversion. The empty
                     ' Catch then skips it, so that picker adds no row.
-                    Dim dataActual As Date = CType(ctCampData.dtData.SelectedDate, Date)
-                    filaCampsMarc = _dsMetadadesCampsMarc.CAMPS_SYSADEXLlibre.FindByNUM_CAMP(2)
+                    Dim dataSeleccionada As Date = CType(ctCampData.dtData.SelectedDate, Date)
+                    filaCampsMarc = _dsMetadadesCampsMarc.CAMPS_SYSADEXLlibre.FindByNUM_CAMP(TransformadorDadesLlibres.CAMP_DATA_ENTRADA)
                     hlpClauValor.ID_LLIBRE = IdLLibre
-                    hlpClauValor.CLAU = 2
+                    hlpClauValor.CLAU = TransformadorDadesLlibres.CAMP_DATA_ENTRADA
                     ' This writes the same layout that CrearCampValor reads: four-digit year,
                     ' then two-digit month and day. For example, year 7, month 3 and day 5
                     ' give "00070305".
-                    valor = dataActual.Year.ToString.PadLeft(4, "0") & dataActual.Month.ToString().PadLeft(2, "0") & dataActual.Day.ToString().PadLeft(2, "0")
-                    AfegiFilaLlibre(lsLlibres, filaSubCampsMarc, hlpClauValor, esNivellAnalisi, valor, "2")
+                    valor = dataSeleccionada.Year.ToString.PadLeft(4, "0") & dataSeleccionada.Month.ToString().PadLeft(2, "0") & dataSeleccionada.Day.ToString().PadLeft(2, "0")
+                    AfegirFilaLlibre(lsLlibres, filaSubCampsMarc, hlpClauValor, esNivellAnalisi, valor, "2")
                     hlpClauValor = New LLIBRE_CLAU_VALOR
                 Catch ex As Exception
 
@@ -391,7 +391,7 @@ Public Class usrItemBiblioteca
                     ' gathered, the previous occurrence is closed: it is added as its own row,
                     ' so each repetition becomes a separate LLIBRE_CLAU_VALOR. The closed row
                     ' uses filaSubCampsMarc from the previous control.
-                    AfegiFilaLlibre(lsLlibres, filaSubCampsMarc, hlpClauValor, esNivellAnalisi, valor, ctCampValor.ValorCodigo)
+                    AfegirFilaLlibre(lsLlibres, filaSubCampsMarc, hlpClauValor, esNivellAnalisi, valor, ctCampValor.ValorCodigo)
                     ' A new object is needed because the previous one is already in
                     ' lsLlibres.LLIBRE_CLAU_VALOR. Reusing it would overwrite the CLAU and
                     ' VALOR of the row just added.
@@ -419,7 +419,7 @@ Public Class usrItemBiblioteca
         ' ctCampValor is the TryCast result for the last child of wpItem, so the last gathered
         ' field is added here only when the last child is a usrCampoValor.
         If Not ctCampValor Is Nothing Then
-            AfegiFilaLlibre(lsLlibres, filaSubCampsMarc, hlpClauValor, esNivellAnalisi, valor, ctCampValor.ValorCodigo)
+            AfegirFilaLlibre(lsLlibres, filaSubCampsMarc, hlpClauValor, esNivellAnalisi, valor, ctCampValor.ValorCodigo)
         End If
 
     End Sub
@@ -432,7 +432,7 @@ Public Class usrItemBiblioteca
         tipusSuport = 0
         For Each control As Controls.Control In wpItem.Children
             ctCampCBox = TryCast(control, usrCbox)
-            If Not ctCampCBox Is Nothing AndAlso Not String.IsNullOrEmpty(ctCampCBox.ValorCodigo) AndAlso ctCampCBox.ValorCodigo = 9999 AndAlso Not String.IsNullOrEmpty(ctCampCBox.ValorCodigo) Then
+            If Not ctCampCBox Is Nothing AndAlso Not String.IsNullOrEmpty(ctCampCBox.ValorCodigo) AndAlso ctCampCBox.ValorCodigo = 9999 Then
                 tipusSuport = ctCampCBox.IndexCampo + 1
                 Return True
             End If
@@ -443,21 +443,20 @@ Public Class usrItemBiblioteca
     ''' The index is returned unchanged, so it is 0-based. A result of 0 can mean either the
     ''' first option or no domain combo found; only the Boolean result tells them apart.
     ''' </summary>
-    Public Function ObtenerTipusDomini(ByVal IdLLibre As Long, ByRef tipusSuport As Integer) As Boolean
+    Public Function ObtenerTipusDomini(ByVal IdLLibre As Long, ByRef tipusDomini As Integer) As Boolean
         Dim ctCampCBox As New usrCbox
-        tipusSuport = 0
+        tipusDomini = 0
         For Each control As Controls.Control In wpItem.Children
             ctCampCBox = TryCast(control, usrCbox)
-            If Not ctCampCBox Is Nothing AndAlso Not String.IsNullOrEmpty(ctCampCBox.ValorCodigo) AndAlso ctCampCBox.ValorCodigo = 9998 AndAlso Not String.IsNullOrEmpty(ctCampCBox.ValorCodigo) Then
-                tipusSuport = ctCampCBox.IndexCampo
+            If Not ctCampCBox Is Nothing AndAlso Not String.IsNullOrEmpty(ctCampCBox.ValorCodigo) AndAlso ctCampCBox.ValorCodigo = 9998 Then
+                tipusDomini = ctCampCBox.IndexCampo
                 Return True
             End If
         Next
         Return False
     End Function
 
-    Private Sub AfegiFilaLlibre(ByRef lsLlibres As Model.LLIBRE, ByRef filaSubCampsMarc As DSTCampsSysadexLlibre.SUBCAMPS_SYSADEXLlibreRow, ByVal nouCamp As LLIBRE_CLAU_VALOR, ByVal afegirControl As Boolean, ByVal valorClauValor As String, ByVal ValorCodigo As String)
-        Dim esTrimestracio As Boolean
+    Private Sub AfegirFilaLlibre(ByRef lsLlibres As Model.LLIBRE, ByRef filaSubCampsMarc As DSTCampsSysadexLlibre.SUBCAMPS_SYSADEXLlibreRow, ByVal nouCamp As LLIBRE_CLAU_VALOR, ByVal afegirControl As Boolean, ByVal valorClauValor As String, ByVal ValorCodigo As String)
         If String.IsNullOrEmpty(valorClauValor) Then
             afegirControl = False
         End If
@@ -465,19 +464,15 @@ Public Class usrItemBiblioteca
             valorClauValor = CrearXmlCampoValor(ValorCodigo, valorClauValor) 'Ara ja no cal transformar-ho a XML aquí, fem un mètode per contruirlo segons el valor de les Subcampos.
         End If
         nouCamp.VALOR = valorClauValor 'Creamos el XML
-        esTrimestracio = False
-        If esTrimestracio = False Then
-            ' esTrimestracio is always False here, so every call appends nouCamp.
-            lsLlibres.LLIBRE_CLAU_VALOR.Add(nouCamp)
-        End If
+        lsLlibres.LLIBRE_CLAU_VALOR.Add(nouCamp)
     End Sub
 
-    Private Function CrearXmlCampoValor(ByVal clau As String, ByVal subitmes As String) As String
+    Private Function CrearXmlCampoValor(ByVal clau As String, ByVal subitems As String) As String
         Dim gXml As New GestorXML()
         gXml.CrearXML(clau)
-        If subitmes.ToUpper().Contains("$") Then
+        If subitems.ToUpper().Contains("$") Then
             'per defecte tenim un vector de 2 camps.
-            Dim cadena As String() = subitmes.Split("$"c)
+            Dim cadena As String() = subitems.Split("$"c)
             For Each itemCadena As String In cadena
                 ' Letters match in either case, and the node name is always the uppercase
                 ' letter. Pieces starting with any letter other than A to F or Z are dropped,
@@ -507,12 +502,10 @@ Public Class usrItemBiblioteca
             Next
         Else
             ' Without any "$", the whole text becomes subfield A.
-            gXml.CrearNodo("A", subitmes)
+            gXml.CrearNodo("A", subitems)
         End If
 
-        Dim xml As String = String.Empty
-        xml = gXml.ObtenerXML()
-        Return xml
+        Return gXml.ObtenerXML()
     End Function
 
 
@@ -520,11 +513,10 @@ Public Class usrItemBiblioteca
         Dim lstXmlCampoValor As New List(Of String)
         Dim xml As String
         For Each control As Controls.Control In wpItem.Children
-            Dim campoValoer As New usrCampoValor
-            campoValoer = TryCast(control, usrCampoValor)
-            If Not campoValoer Is Nothing Then
+            Dim campoValor As usrCampoValor = TryCast(control, usrCampoValor)
+            If Not campoValor Is Nothing Then
                 ' NombreCampo is used as the element name at both levels of the document.
-                xml = CrearXML(campoValoer.NombreCampo, campoValoer.NombreCampo, campoValoer.ValorCampo)
+                xml = CrearXML(campoValor.NombreCampo, campoValor.NombreCampo, campoValor.ValorCampo)
                 lstXmlCampoValor.Add(xml)
                 Debug.WriteLine(xml)
             End If

@@ -27,19 +27,19 @@ Partial Public Class usrLlibres
 
         ' Roles 1 and 2 can only consult, and role 0 gets every action. Any other value leaves the
         ' buttons as they were, which is visible as declared in the XAML.
-        If My.Settings.Rol = 2 Then
+        If My.Settings.Rol = eTipusUsuari.Anonim Then
             btnPrestar.Visibility = Visibility.Collapsed
             btnConsultar.Visibility = Visibility.Visible
             btnNou.Visibility = Visibility.Collapsed
             btnEditar.Visibility = Visibility.Collapsed
             btnEliminar.Visibility = Visibility.Collapsed
-        ElseIf My.Settings.Rol = 1 Then
+        ElseIf My.Settings.Rol = eTipusUsuari.Registrat Then
             btnPrestar.Visibility = Visibility.Collapsed
             btnConsultar.Visibility = Visibility.Visible
             btnNou.Visibility = Visibility.Collapsed
             btnEditar.Visibility = Visibility.Collapsed
             btnEliminar.Visibility = Visibility.Collapsed
-        ElseIf My.Settings.Rol = 0 Then
+        ElseIf My.Settings.Rol = eTipusUsuari.Documentalista Then
             btnPrestar.Visibility = Visibility.Visible
             btnConsultar.Visibility = Visibility.Visible
             btnNou.Visibility = Visibility.Visible
@@ -243,8 +243,6 @@ Partial Public Class usrLlibres
 
                 If lsPrestecs IsNot Nothing Then
                     If lsPrestecs(0) IsNot Nothing Then
-                        Dim prestecActiu As PRESTEC
-                        prestecActiu = lsPrestecs.Item(0)
                         MessageBox.Show(My.Resources.erLanguage.usrLlibrePedentEditar, My.Resources.erLanguage.usrLlibresPrestar, MessageBoxButton.OK, MessageBoxImage.Asterisk)
                         Exit Sub
                     End If
@@ -359,7 +357,7 @@ Partial Public Class usrLlibres
 
             If lsPrestecs IsNot Nothing Then
                 If lsPrestecs(0) IsNot Nothing Then
-                    MessageBox.Show(String.Format(My.Resources.erLanguage.usrLlibrePrestecAvisEliminar & ""), My.Resources.erLanguage.usrLlibresEliminar, MessageBoxButton.OK, MessageBoxImage.Asterisk)
+                    MessageBox.Show(My.Resources.erLanguage.usrLlibrePrestecAvisEliminar, My.Resources.erLanguage.usrLlibresEliminar, MessageBoxButton.OK, MessageBoxImage.Asterisk)
                     Exit Sub
                 End If
             End If

@@ -57,22 +57,22 @@ Partial Public Class usrPersones
         ' settings, the DataGrid's last item is its new-row placeholder, which is not a PERSONA.
         If Me.rjPersones.Items.Count > 0 AndAlso Me.rjPersones.SelectedIndex >= 0 AndAlso Me.rjPersones.SelectedIndex < Me.rjPersones.Items.Count - 1 Then
             If MessageBox.Show(My.Resources.erLanguage.usrPersonesSegur, My.Resources.erLanguage.usrLlibresEliminar, MessageBoxButton.YesNo, MessageBoxImage.Question) = MessageBoxResult.Yes Then
-                Dim mPerosna As Model.PERSONA = CType(Me.rjPersones.SelectedItem, Model.PERSONA)
+                Dim mPersona As Model.PERSONA = CType(Me.rjPersones.SelectedItem, Model.PERSONA)
                 ' The default person is recognised by this NIF_PASS and is never deleted, even
                 ' after the user confirms.
-                If mPerosna.NIF_PASS = "A00000000" Then
+                If mPersona.NIF_PASS = "A00000000" Then
                     MessageBox.Show(My.Resources.erLanguage.usrLlibresNoEliminar, My.Resources.erLanguage.usrLlibresNoEliminar, MessageBoxButton.OK, MessageBoxImage.Exclamation)
                     Me.Cursor = Cursors.Arrow
                     Exit Sub
                 End If
                 ' Deletion goes through ActualitzaPersones as an update of a person whose state is
                 ' Eliminat.
-                mPerosna.Estat = Model.ObjecteAmbEstat.EnumEstat.Eliminat
+                mPersona.Estat = Model.ObjecteAmbEstat.EnumEstat.Eliminat
 
                 Try
                     Me.Cursor = Cursors.Wait
                     Dim personesEliminar As New List(Of Model.PERSONA)
-                    personesEliminar.Add(mPerosna)
+                    personesEliminar.Add(mPersona)
                     Dim negociPersones As New InterficieNegoci.clsPersones
                     negociPersones.ActualitzaPersones(personesEliminar)
                     RecarregarRejilla()

@@ -34,15 +34,15 @@ Partial Public Class usrPrestecs
     ''' </summary>
     Private Sub OcultarConsultarControls()
         ' si no és bibliotecari, ocultem els controls
-        If My.Settings.Rol = 2 Then
+        If My.Settings.Rol = eTipusUsuari.Anonim Then
             btnFinalitzar.Visibility = Windows.Visibility.Collapsed
             btnDesfinalitzar.Visibility = Windows.Visibility.Collapsed
             btnEliminar.Visibility = Windows.Visibility.Collapsed
-        ElseIf My.Settings.Rol = 1 Then
+        ElseIf My.Settings.Rol = eTipusUsuari.Registrat Then
             btnFinalitzar.Visibility = Windows.Visibility.Collapsed
             btnDesfinalitzar.Visibility = Windows.Visibility.Collapsed
             btnEliminar.Visibility = Windows.Visibility.Collapsed
-        ElseIf My.Settings.Rol = 0 Then
+        ElseIf My.Settings.Rol = eTipusUsuari.Documentalista Then
             btnFinalitzar.Visibility = Windows.Visibility.Visible
             btnDesfinalitzar.Visibility = Windows.Visibility.Visible
             btnEliminar.Visibility = Windows.Visibility.Visible
@@ -204,7 +204,7 @@ Partial Public Class usrPrestecs
 
         ' This stays Nothing. Assigning it to DATA_TORNADA below clears the return date, which
         ' reopens the loan.
-        Dim dataventa As DateTime? = Nothing
+        Dim dataTornada As DateTime? = Nothing
 
         ' All three buttons always get the same visibility in OcultarConsultarControls, so
         ' checking the finalize button is enough here.
@@ -245,7 +245,7 @@ Partial Public Class usrPrestecs
             drw.SetDATA_TORNADANull()
 
             ' per actualitzar el prestec, hem de passar el total d'objectes a actualitzar. Només passarem 1
-            Dim inf As New clsPrestecs
+            Dim negociPrestecs As New clsPrestecs
 
             Dim prestec As New List(Of SYSADEX.Model.PRESTEC)
 
@@ -255,7 +255,7 @@ Partial Public Class usrPrestecs
 
                 ' The loan is fetched again by ID, and the update is applied to that model
                 ' object, not to the grid row.
-                prestec = inf.DonaPrestecsPerIdPrestec(drw.ID_PRESTEC)
+                prestec = negociPrestecs.DonaPrestecsPerIdPrestec(drw.ID_PRESTEC)
 
             Catch ex As Exception
                 Throw
@@ -278,14 +278,14 @@ Partial Public Class usrPrestecs
             End If
 
             ' establim el nou estat:
-            prestec(0).DATA_TORNADA = dataventa
+            prestec(0).DATA_TORNADA = dataTornada
 
             Try
 
                 Me.Cursor = Cursors.Wait
 
                 ' actualitzem
-                inf.ActualitzaPrestec(prestec)
+                negociPrestecs.ActualitzaPrestec(prestec)
 
             Catch ex As Exception
                 Throw
@@ -331,16 +331,16 @@ Partial Public Class usrPrestecs
             Try
 
                 ' l'eliminació serà lògica, cal posar l'estat = Esborrat
-                Dim inf As New clsPrestecs
+                Dim negociPrestecs As New clsPrestecs
 
                 Me.Cursor = Cursors.Wait
 
-                Dim perLaReserva As New List(Of SYSADEX.Model.PRESTEC)
+                Dim prestecsEliminar As New List(Of SYSADEX.Model.PRESTEC)
 
-                perLaReserva = inf.DonaPrestecsPerIdPrestec(drw.ID_PRESTEC)
+                prestecsEliminar = negociPrestecs.DonaPrestecsPerIdPrestec(drw.ID_PRESTEC)
 
                 ' si no hem trobat cap prèstec amb aquest id..
-                If perLaReserva Is Nothing OrElse perLaReserva.Count = 0 Then
+                If prestecsEliminar Is Nothing OrElse prestecsEliminar.Count = 0 Then
 
                     MessageBox.Show(My.Resources.erLanguage.usrPrestarErr8, My.Resources.erLanguage.frmFinPrestec, MessageBoxButton.OK, MessageBoxImage.Information)
 
@@ -350,14 +350,14 @@ Partial Public Class usrPrestecs
 
                 ' ActualitzaPrestec receives a one-item list, and the state on that item
                 ' decides what gets persisted.
-                perLaReserva(0).Estat = Model.ObjecteAmbEstat.EnumEstat.Esborrat
+                prestecsEliminar(0).Estat = Model.ObjecteAmbEstat.EnumEstat.Esborrat
 
                 Try
 
                     Me.Cursor = Cursors.Wait
 
                     ' finalment, esborrem
-                    inf.ActualitzaPrestec(perLaReserva)
+                    negociPrestecs.ActualitzaPrestec(prestecsEliminar)
 
                 Catch ex As Exception
                     Throw

@@ -22,7 +22,7 @@ Public Class usrDadesBuscarPersones
     Private Sub btnNetejar_Click(sender As Object, e As RoutedEventArgs) Handles btnNetejar.Click
         ' For role 1, clearing puts back the stored user's own ID, name and surnames instead of
         ' emptying the fields, matching what Loaded fills in.
-        If My.Settings.Rol = 1 Then
+        If My.Settings.Rol = Datasets.eTipusUsuari.Registrat Then
             txtIdPersona.Text = My.Settings.NIF_PASS
             txtNomPersona.Text = My.Settings.NOM
             txtCognomsPersona.Text = My.Settings.COGNOMS
@@ -41,7 +41,7 @@ Public Class usrDadesBuscarPersones
         Asterics.Text = My.Resources.erLanguage.usrDadesBuscarLlibreAsterisc
         ' Role 1 sees only its own data, so the criteria come from settings and the boxes are
         ' disabled to keep them fixed.
-        If My.Settings.Rol = 1 Then
+        If My.Settings.Rol = Datasets.eTipusUsuari.Registrat Then
             txtIdPersona.Text = My.Settings.NIF_PASS
             txtNomPersona.Text = My.Settings.NOM
             txtCognomsPersona.Text = My.Settings.COGNOMS
