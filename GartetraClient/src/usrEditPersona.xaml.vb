@@ -81,55 +81,55 @@ Public Class usrEditPersona
         End If
 
         'Crear la nova fila si cal
-        Dim newFila As DSTPersones.PERSONESRow
+        Dim filaPersona As DSTPersones.PERSONESRow
         If filaAEditar Is Nothing Then
             'Comproba que la persona que es vol crear no existeixi
-            Dim dsP As DSTPersones
+            Dim dsPersonaExistent As DSTPersones
             ' Looks up the same trimmed value that is stored in NIF_PASS below, so spacing cannot
             ' hide a duplicate.
-            dsP = persones.LlenaPersonesPorId(Me.txtIdPersona.Text.Trim)
-            If dsP.PERSONES.Count > 0 Then
+            dsPersonaExistent = persones.LlenaPersonesPorId(Me.txtIdPersona.Text.Trim)
+            If dsPersonaExistent.PERSONES.Count > 0 Then
                 MessageBox.Show("La persona especificada ja existeix, si vol modificar les seves dades primer seleccioni-la a la llista de persones", "Edició de persona", MessageBoxButton.OK, MessageBoxImage.Asterisk)
                 Return False
             Else
                 ' The new row stays detached until AddPERSONESRow, so failing validation above
                 ' leaves the table unchanged.
-                newFila = dsPersones.PERSONES.NewPERSONESRow
-                newFila.NIF_PASS = Me.txtIdPersona.Text.Trim
+                filaPersona = dsPersones.PERSONES.NewPERSONESRow
+                filaPersona.NIF_PASS = Me.txtIdPersona.Text.Trim
             End If
         Else
-            newFila = filaAEditar
+            filaPersona = filaAEditar
         End If
 
         'Omplir les dades a la fila
-        newFila.NOM = Me.txtNomPersona.Text.Trim
-        newFila.COGNOMS = Me.txtCognomsPersona.Text.Trim
+        filaPersona.NOM = Me.txtNomPersona.Text.Trim
+        filaPersona.COGNOMS = Me.txtCognomsPersona.Text.Trim
         ' Blank optional fields are stored as nulls, not as empty text or zero.
         If Me.txtTelefon.Text.Trim = String.Empty Then
-            newFila.SetTELEFONNull()
+            filaPersona.SetTELEFONNull()
         Else
-            newFila.TELEFON = CInt(Me.txtTelefon.Text.Trim)
+            filaPersona.TELEFON = CInt(Me.txtTelefon.Text.Trim)
         End If
         If Me.txtEMailPersona.Text.Trim = String.Empty Then
-            newFila.SetEMAILNull()
+            filaPersona.SetEMAILNull()
         Else
-            newFila.EMAIL = Me.txtEMailPersona.Text.Trim
+            filaPersona.EMAIL = Me.txtEMailPersona.Text.Trim
         End If
         If Me.txtAdrecaPersona.Text.Trim = String.Empty Then
-            newFila.SetADRECANull()
+            filaPersona.SetADRECANull()
         Else
-            newFila.ADRECA = Me.txtAdrecaPersona.Text.Trim
+            filaPersona.ADRECA = Me.txtAdrecaPersona.Text.Trim
         End If
         If Me.txtCodiPostal.Text.Trim = String.Empty Then
-            newFila.SetCPNull()
+            filaPersona.SetCPNull()
         Else
-            newFila.CP = CInt(Me.txtCodiPostal.Text.Trim)
+            filaPersona.CP = CInt(Me.txtCodiPostal.Text.Trim)
         End If
 
         ' An edited row already belongs to the table, so only a new one is added.
         If filaAEditar Is Nothing Then
             'Afegir la nova fila
-            dsPersones.PERSONES.AddPERSONESRow(newFila)
+            dsPersones.PERSONES.AddPERSONESRow(filaPersona)
         End If
         'Commit de la fila
         persones.ActualizaPersones(dsPersones)

@@ -22,12 +22,12 @@ Public Class usrPersones
     Public Sub btnNou_Click( _
     ByVal sender As Object, ByVal e As EventArgs)
 
-        Dim frmPersones As New frmEditPersona
+        Dim vista As New frmEditPersona
         ' The person is added to the same DataSet the grid shows, so it appears in the list
         ' without reloading.
-        Dim dv As DataView = CType(Me.rjPersones.DameCollectionView.SourceCollection, DataView)
-        frmPersones.EstablirItem(Nothing, dv.Table.DataSet)
-        frmPersones.ShowDialog()
+        Dim vistaDades As DataView = CType(Me.rjPersones.DameCollectionView.SourceCollection, DataView)
+        vista.EstablirItem(Nothing, vistaDades.Table.DataSet)
+        vista.ShowDialog()
 
     End Sub
 
@@ -38,11 +38,11 @@ Public Class usrPersones
         ' A hidden button disables editing, including by double-click.
         If btnEditar.Visibility = Windows.Visibility.Visible Then
             If Not Me.rjPersones.DameCollectionView.CurrentItem Is Nothing Then
-                Dim frmPersones As New frmEditPersona
+                Dim vista As New frmEditPersona
                 ' Passes the live row, so changes made in the form are reflected in the grid.
-                Dim rw As DataRow = CType(Me.rjPersones.DameCollectionView.CurrentItem, DataRowView).Row
-                frmPersones.EstablirItem(rw, rw.Table.DataSet)
-                frmPersones.ShowDialog()
+                Dim fila As DataRow = CType(Me.rjPersones.DameCollectionView.CurrentItem, DataRowView).Row
+                vista.EstablirItem(fila, fila.Table.DataSet)
+                vista.ShowDialog()
             End If
         End If
 
@@ -57,16 +57,16 @@ Public Class usrPersones
             If Me.rjPersones.DameCollectionView.CurrentItem Is Nothing Then
                 MessageBox.Show("Ha de seleccionar una persona a eliminar", "Eliminar", MessageBoxButton.OK, MessageBoxImage.Information)
             Else
-                Dim r As MessageBoxResult
-                r = MessageBox.Show("Està segur de voler eliminar la persona seleccionada?", "Eliminar", MessageBoxButton.YesNo, MessageBoxImage.Question)
-                If r = MessageBoxResult.Yes Then
-                    Dim rw As DataRow = CType(Me.rjPersones.DameCollectionView.CurrentItem, DataRowView).Row
+                Dim resposta As MessageBoxResult
+                resposta = MessageBox.Show("Està segur de voler eliminar la persona seleccionada?", "Eliminar", MessageBoxButton.YesNo, MessageBoxImage.Question)
+                If resposta = MessageBoxResult.Yes Then
+                    Dim fila As DataRow = CType(Me.rjPersones.DameCollectionView.CurrentItem, DataRowView).Row
                     ' Delete only marks the row. The database removal happens when the DataSet is
                     ' passed to ActualizaPersones.
-                    rw.Delete()
+                    fila.Delete()
                     Try
                         Dim persones As New clsPersones
-                        persones.ActualizaPersones(CType(rw.Table.DataSet, DSTPersones))
+                        persones.ActualizaPersones(CType(fila.Table.DataSet, DSTPersones))
                     Catch ex As Exception
                         Throw
                     End Try
