@@ -40,14 +40,14 @@ Public Class clsLlibres
     Public Function DonaLlibresPerIdLlibre(ID_LLIBRE As Long) As LLIBRE
         Try
             If srvLlibres Is Nothing Then srvLlibres = New serveiLlibres.srvLlibresSoapClient
-            Dim llibres As LLIBRE
+            Dim llibre As LLIBRE
             Dim collLlibresNet As String
 
             ' CStr of a Long gives plain digits, e.g. 42 -> "42". That is the same text
             ' JsonConvert produces for a Long.
             collLlibresNet = srvLlibres.DonaLlibresPerIdLlibre(CStr(ID_LLIBRE))
-            llibres = JsonConvert.DeserializeObject(Of LLIBRE)(collLlibresNet)
-            Return llibres
+            llibre = JsonConvert.DeserializeObject(Of LLIBRE)(collLlibresNet)
+            Return llibre
         Catch ex As Exception
             Throw
         End Try

@@ -16,8 +16,8 @@ Public Class clsPrestecs
             ' text CStr would give.
             Dim idPrestec As String = JsonConvert.SerializeObject(P_ID_PRESTEC)
             Dim collPrestecIsJson As String = srvPrestecs.DonaPrestec(idPrestec)
-            Dim collPrestec As PRESTEC = JsonConvert.DeserializeObject(Of PRESTEC)(collPrestecIsJson)
-            Return collPrestec
+            Dim prestec As PRESTEC = JsonConvert.DeserializeObject(Of PRESTEC)(collPrestecIsJson)
+            Return prestec
         Catch ex As Exception
             Throw
         End Try
@@ -36,12 +36,10 @@ Public Class clsPrestecs
                                            filtreLlibres As FiltreDadesLlibres) As List(Of PRESTEC)
         Try
             If srvPrestecs Is Nothing Then srvPrestecs = New serveiPrestecs.srvPrestecsSoapClient
-            Dim filtreLlibresToNet As String = ""
-
             ' A Nothing filter serializes to the text "null" rather than an empty string.
-            filtreLlibresToNet = JsonConvert.SerializeObject(filtreLlibres)
+            Dim filtreLlibresToNet As String = JsonConvert.SerializeObject(filtreLlibres)
 
-            Dim collPrestes As String = srvPrestecs.DonaPrestecsPerFiltres(dP_DATA_PRESTEC_INI, _
+            Dim collPrestecsIsJson As String = srvPrestecs.DonaPrestecsPerFiltres(dP_DATA_PRESTEC_INI, _
                                                                  dP_DATA_PRESTEC_FI, _
                                                                  estatPrestec, _
                                                                  sP_NIF_PASS, _
@@ -50,7 +48,7 @@ Public Class clsPrestecs
                                                                  filtreLlibresToNet)
 
             ' A JSON "null" reply gives Nothing, not an empty list.
-            Return JsonConvert.DeserializeObject(Of List(Of PRESTEC))(collPrestes)
+            Return JsonConvert.DeserializeObject(Of List(Of PRESTEC))(collPrestecsIsJson)
 
 
         Catch ex As Exception
@@ -102,7 +100,6 @@ Public Class clsPrestecs
             Dim idPrestecToNet As String = JsonConvert.SerializeObject(ID_PRESTEC)
             Dim collPrestecIsJson As String = srvPrestecs.DonaPrestecsPerIdPrestec(idPrestecToNet)
 
-            collPrestec = New List(Of PRESTEC)
             collPrestec = JsonConvert.DeserializeObject(Of List(Of PRESTEC))(collPrestecIsJson)
 
             ' An empty list throws ArgumentOutOfRangeException, and a "null" reply throws

@@ -186,7 +186,7 @@ Namespace serveiPrestecs
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function DonaPrestecsPerFiltres(ByVal request As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPerFiltresRequest) As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPerFiltresResponse Implements SYSADEX.InterficieNegoci.serveiPrestecs.srvPrestecsSoap.DonaPrestecsPerFiltres
+        Public Function serveiPrestecs_srvPrestecsSoap_DonaPrestecsPerFiltres(ByVal request As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPerFiltresRequest) As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPerFiltresResponse Implements SYSADEX.InterficieNegoci.serveiPrestecs.srvPrestecsSoap.DonaPrestecsPerFiltres
             Return MyBase.Channel.DonaPrestecsPerFiltres(request)
         End Function
         
@@ -211,7 +211,7 @@ Namespace serveiPrestecs
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function DonaPrestecsPerFiltresAsync(ByVal request As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPerFiltresRequest) As System.Threading.Tasks.Task(Of SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPerFiltresResponse) Implements SYSADEX.InterficieNegoci.serveiPrestecs.srvPrestecsSoap.DonaPrestecsPerFiltresAsync
+        Public Function serveiPrestecs_srvPrestecsSoap_DonaPrestecsPerFiltresAsync(ByVal request As SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPerFiltresRequest) As System.Threading.Tasks.Task(Of SYSADEX.InterficieNegoci.serveiPrestecs.DonaPrestecsPerFiltresResponse) Implements SYSADEX.InterficieNegoci.serveiPrestecs.srvPrestecsSoap.DonaPrestecsPerFiltresAsync
             Return MyBase.Channel.DonaPrestecsPerFiltresAsync(request)
         End Function
         
