@@ -88,7 +88,7 @@ Public Class srvPrestecsSoapClient
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-    Function DonaPrestecsPerFiltres(ByVal request As SYSADEX.Biblioteca.serveiPrestecs.DonaPrestecsPerFiltresRequest) As SYSADEX.Biblioteca.serveiPrestecs.DonaPrestecsPerFiltresResponse Implements SYSADEX.Biblioteca.serveiPrestecs.srvPrestecsSoap.DonaPrestecsPerFiltres
+    Function serveiPrestecs_srvPrestecsSoap_DonaPrestecsPerFiltres(ByVal request As SYSADEX.Biblioteca.serveiPrestecs.DonaPrestecsPerFiltresRequest) As SYSADEX.Biblioteca.serveiPrestecs.DonaPrestecsPerFiltresResponse Implements SYSADEX.Biblioteca.serveiPrestecs.srvPrestecsSoap.DonaPrestecsPerFiltres
         Return MyBase.Channel.DonaPrestecsPerFiltres(request)
     End Function
     
@@ -114,7 +114,7 @@ Public Class srvPrestecsSoapClient
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-    Function DonaPrestecsPerFiltresAsync(ByVal request As SYSADEX.Biblioteca.serveiPrestecs.DonaPrestecsPerFiltresRequest) As System.Threading.Tasks.Task(Of SYSADEX.Biblioteca.serveiPrestecs.DonaPrestecsPerFiltresResponse) Implements SYSADEX.Biblioteca.serveiPrestecs.srvPrestecsSoap.DonaPrestecsPerFiltresAsync
+    Function serveiPrestecs_srvPrestecsSoap_DonaPrestecsPerFiltresAsync(ByVal request As SYSADEX.Biblioteca.serveiPrestecs.DonaPrestecsPerFiltresRequest) As System.Threading.Tasks.Task(Of SYSADEX.Biblioteca.serveiPrestecs.DonaPrestecsPerFiltresResponse) Implements SYSADEX.Biblioteca.serveiPrestecs.srvPrestecsSoap.DonaPrestecsPerFiltresAsync
         Return MyBase.Channel.DonaPrestecsPerFiltresAsync(request)
     End Function
     
