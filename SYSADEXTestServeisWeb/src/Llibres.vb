@@ -6,7 +6,7 @@ Public Class Llibres
     Public Shared Function executaTest() As Boolean
         Try
             AfegirLlibre()
-            Dim lnous As List(Of Model.LLIBRE) = DonaLlibresPerFiltre()
+            DonaLlibresPerFiltre()
             Return True
         Catch ex As Exception
             Throw
@@ -17,7 +17,7 @@ Public Class Llibres
             Dim claus As New List(Of Model.LLIBRE_CLAU_VALOR)
             Dim llibres As New List(Of Model.LLIBRE)
             Dim llibre As New Model.LLIBRE
-            llibre.TIPUS = 1 'Libre
+            llibre.TIPUS = Datasets.eTipusPublicacio.Llibre
             ' -1 is the value this tool sends for a record to be created, as the comments mark it.
             llibre.ID_LLIBRE = -1 'Nou registre
             Dim clau As New Model.LLIBRE_CLAU_VALOR
@@ -27,58 +27,57 @@ Public Class Llibres
             claus.Add(clau)
 
             Dim clau2 As New Model.LLIBRE_CLAU_VALOR
-            clau2.CLAU = 5 'Signatura
+            clau2.CLAU = Datasets.TransformadorDadesLlibres.CAMP_SIGNATURA
             clau2.VALOR = "cv_CAMP_SIGNATURA"
             clau2.ID_LLIBRE = -1 'Nou registre
             claus.Add(clau2)
 
             Dim clau3 As New Model.LLIBRE_CLAU_VALOR
-            clau3.CLAU = 245 'Titol
+            clau3.CLAU = Datasets.TransformadorDadesLlibres.CAMP_TITOL
             clau3.VALOR = "cv_CAMP_TITOL"
             clau3.ID_LLIBRE = -1 'Nou registre
             claus.Add(clau3)
 
             Dim clau4 As New Model.LLIBRE_CLAU_VALOR
-            clau4.CLAU = 100 'Autor
+            clau4.CLAU = Datasets.TransformadorDadesLlibres.CAMP_AUTOR
             clau4.VALOR = "cv_CAMP_AUTOR"
             clau4.ID_LLIBRE = -1 'Nou registre
             claus.Add(clau4)
 
             Dim clau5 As New Model.LLIBRE_CLAU_VALOR
-            clau5.CLAU = 650 'Tema
+            clau5.CLAU = Datasets.TransformadorDadesLlibres.CAMP_TEMA
             clau5.VALOR = "cv_CAMP_TEMA"
             clau5.ID_LLIBRE = -1 'Nou registre
             claus.Add(clau5)
 
             Dim clau6 As New Model.LLIBRE_CLAU_VALOR
-            clau6.CLAU = 21 'ISBN
+            clau6.CLAU = Datasets.TransformadorDadesLlibres.CAMP_ISBN
             clau6.VALOR = "cv_CAMP_ISBN"
             clau6.ID_LLIBRE = -1 'Nou registre
             claus.Add(clau6)
 
             Dim clau7 As New Model.LLIBRE_CLAU_VALOR
-            clau7.CLAU = 22 'ISSN
+            clau7.CLAU = Datasets.TransformadorDadesLlibres.CAMP_ISSN
             clau7.VALOR = "cv_CAMP_ISSN"
             clau7.ID_LLIBRE = -1 'Nou registre
             claus.Add(clau7)
 
             Dim clau8 As New Model.LLIBRE_CLAU_VALOR
-            clau8.CLAU = 259 'Lloc_publicacio
+            clau8.CLAU = Datasets.TransformadorDadesLlibres.CAMP_LLOC_PUB
             clau8.VALOR = "cv_CAMP_LLOC_PUB"
             clau8.ID_LLIBRE = -1 'Nou registre
             claus.Add(clau8)
 
             Dim clau9 As New Model.LLIBRE_CLAU_VALOR
-            clau9.CLAU = 2 'Data d'entrada
+            clau9.CLAU = Datasets.TransformadorDadesLlibres.CAMP_DATA_ENTRADA
             clau9.VALOR = "cv_CAMP_DATA_ENTRADA"
             clau9.ID_LLIBRE = -1 'Nou registre
             claus.Add(clau9)
 
             ' The assignment makes nclau refer to the same key object, so the book holds the keys
             ' built above rather than copies of them.
-            For Each _clau As Model.LLIBRE_CLAU_VALOR In claus
-                Dim nclau As New Model.LLIBRE_CLAU_VALOR()
-                nclau = _clau
+            For Each clauLlibre As Model.LLIBRE_CLAU_VALOR In claus
+                Dim nclau As Model.LLIBRE_CLAU_VALOR = clauLlibre
                 llibre.LLIBRE_CLAU_VALOR.Add(nclau)
             Next
             ' The service takes a JSON array, so a single book still goes inside a list.
@@ -109,7 +108,7 @@ Public Class Llibres
             filtre.nomAutor = "cv_CAMP_AUTOR"
             filtre.signatura = "CAMP_SIGNATURA"
             filtre.tema = "cv_CAMP_TEMA"
-            filtre.tipusPublicacio = Datasets.eTipusPublicacio.llibre
+            filtre.tipusPublicacio = Datasets.eTipusPublicacio.Llibre
             filtre.titol = "cv_CAMP_TITOL"
             Dim client As New serveiLlibres.srvLlibresSoapClient
             Dim lretorn As New List(Of Model.LLIBRE)

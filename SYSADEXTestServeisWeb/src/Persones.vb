@@ -26,14 +26,14 @@ Public Class Persones
             nperson.MOT_PASS = "123456"
             nperson.EMAIL = "lector@biblioteca.example"
             nperson.NIF_PASS = NIF
-            nperson.ROL = 1
+            nperson.ROL = Datasets.eTipusUsuari.Registrat
             nperson.NOM = "Nom Lector"
             nperson.TELEFON = 932221100
             ' The service takes a JSON array of persons, so the one record is sent inside a list.
             lpersones.Add(nperson)
-            Dim cprestatges As New serveiPersones.srvPersonesSoapClient
+            Dim client As New serveiPersones.srvPersonesSoapClient
             Dim sjson As String = Newtonsoft.Json.JsonConvert.SerializeObject(lpersones)
-            cprestatges.ActualitzaPersones(sjson)
+            client.ActualitzaPersones(sjson)
         Catch ex As Exception
             Throw
         End Try
