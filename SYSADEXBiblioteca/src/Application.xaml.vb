@@ -1,7 +1,6 @@
 Imports System.Globalization
 Imports System.Threading
 Imports System.Windows.Threading
-Imports SYSADEX.Datasets.dsBibliotecaTableAdapters
 
 ''' <summary>
 ''' Interaction logic for App.xaml

@@ -1,5 +1,4 @@
 Imports System.ComponentModel
-Imports SYSADEX.InterficieNegoci.NegociGen
 Imports System.Windows
 Imports System.Windows.Controls
 Imports System.Windows.Markup

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports SYSADEX.Datasets.DSTCampsSysadexLlibreTableAdapters
 Imports SYSADEX.Datasets
 Imports System.Linq
 Imports System.Windows
